@@ -1,0 +1,47 @@
+Public Class DiaProduction
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+
+        Dim SNIndex As String = TxtUpDown.Value.ToString
+        ' The spinner tops out at 99999, so this always gives five digits, e.g. 1 becomes 00001.
+        SNIndex = SNIndex.PadLeft(5, "0")
+
+
+        Dim ModifiedRFC As String
+        ' Each record is a two-digit code, a colon, a value padded to 17 characters, then a '+'
+        ' separator.
+        ModifiedRFC = "21:" & SNIndex.PadRight(17, " ") & "+"
+        ' CDate throws if the date box text cannot be parsed.
+        ModifiedRFC = ModifiedRFC & "22:" & Format(CDate(TxtMfgDate.Text), "yyMMddHHmm").PadRight(17, " ") & "+"
+        ModifiedRFC = ModifiedRFC & "24:" & TxtStationName.Text.PadRight(17, " ") & "+"
+        ModifiedRFC = ModifiedRFC & "25:" & TxtCompanyName.Text.PadRight(17, " ") & "+"
+
+        Dim ModifiedDate As String = Format(Now, "yy") & Format(Now, "MM") & Format(Now, "dd") & Format(Now, "HH") & Format(Now, "mm")
+        ModifiedRFC = ModifiedRFC & "03:" & ModifiedDate.PadRight(17, " ") & "+"
+
+        ModifiedRFC = ModifiedRFC & "99:Y                +"
+
+        ' The final '+' leaves an empty last element.
+        Records = ModifiedRFC.Split("+")
+
+        Dim outputfile As Object = tpSettings.ImportPath & "X0000000.TPI"
+
+        If IO.Directory.Exists(tpSettings.ImportPath) Then
+            tpWriteFile(outputfile, Records)
+            Records = Nothing
+            MsgBox("File created successfully!", vbInformation)
+        Else
+            MsgBox("A USB drive was not detect on " & tpSettings.ImportPath.Substring(0, 2), vbExclamation)
+        End If
+
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub DiaProduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TxtMfgDate.Text = Format(Now, "MMM dd, yyyy HH:mm")
+    End Sub
+End Class

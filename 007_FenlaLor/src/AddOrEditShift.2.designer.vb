@@ -1,0 +1,76 @@
+Partial Class AddOrEditShift
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tabctrlDailyShiftLunch As System.Windows.Forms.TabControl
+    Friend WithEvents tabDailyShiftLunch As System.Windows.Forms.TabPage
+    Friend WithEvents tabSnap As System.Windows.Forms.TabPage
+
+    Friend WithEvents taTblShift As FenlaLor.DSSetupTableAdapters.tblShiftTableAdapter
+    Friend WithEvents tamAddOrEditShift As FenlaLor.DSSetupTableAdapters.TableAdapterManager
+    Friend WithEvents dsSetup As FenlaLor.DSSetup
+    Friend WithEvents bsTblShift As System.Windows.Forms.BindingSource
+    Friend WithEvents gbMain As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCopy As System.Windows.Forms.Button
+    Friend WithEvents lblSun4 As System.Windows.Forms.Label
+    Friend WithEvents lblSun3 As System.Windows.Forms.Label
+    Friend WithEvents lblSun2 As System.Windows.Forms.Label
+    Friend WithEvents lblSun1 As System.Windows.Forms.Label
+    Friend WithEvents lblSat4 As System.Windows.Forms.Label
+    Friend WithEvents lblSat3 As System.Windows.Forms.Label
+    Friend WithEvents lblSat2 As System.Windows.Forms.Label
+    Friend WithEvents lblSat1 As System.Windows.Forms.Label
+    Friend WithEvents lblFri4 As System.Windows.Forms.Label
+    Friend WithEvents lblFri3 As System.Windows.Forms.Label
+    Friend WithEvents lblFri2 As System.Windows.Forms.Label
+    Friend WithEvents lblFri1 As System.Windows.Forms.Label
+    Friend WithEvents lblThu4 As System.Windows.Forms.Label
+    Friend WithEvents lblThu3 As System.Windows.Forms.Label
+    Friend WithEvents lblThu2 As System.Windows.Forms.Label
+    Friend WithEvents lblThu1 As System.Windows.Forms.Label
+    Friend WithEvents lblWed4 As System.Windows.Forms.Label
+    Friend WithEvents lblWed3 As System.Windows.Forms.Label
+    Friend WithEvents lblWed2 As System.Windows.Forms.Label
+    Friend WithEvents lblWed1 As System.Windows.Forms.Label
+    Friend WithEvents lblTue4 As System.Windows.Forms.Label
+    Friend WithEvents lblTue3 As System.Windows.Forms.Label
+    Friend WithEvents lblTue2 As System.Windows.Forms.Label
+    Friend WithEvents lblTue1 As System.Windows.Forms.Label
+    Friend WithEvents lblMon4 As System.Windows.Forms.Label
+    Friend WithEvents lblMon3 As System.Windows.Forms.Label
+    Friend WithEvents lblMon2 As System.Windows.Forms.Label
+    Friend WithEvents lblMon1 As System.Windows.Forms.Label
+    Friend WithEvents cboxSunday As System.Windows.Forms.CheckBox
+    Friend WithEvents cboxMonday As System.Windows.Forms.CheckBox
+    Friend WithEvents cboxWednesday As System.Windows.Forms.CheckBox
+    Friend WithEvents cboxThursday As System.Windows.Forms.CheckBox
+    Friend WithEvents cboxSaturday As System.Windows.Forms.CheckBox
+    Friend WithEvents cboxTuesday As System.Windows.Forms.CheckBox
+    Friend WithEvents cboxFriday As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpLeSun As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLeSat As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLeFri As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLeThu As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLeWed As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLeTue As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLeMon As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbSun As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbSat As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbFri As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbThu As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbWed As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbTue As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpLbMon As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeSun As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeSat As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeFri As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeThu As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeWed As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeTue As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSeMon As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSbSun As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSbSat As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSbFri As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSbThu As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSbWed As System.Windows.Forms.DateTimePicker
+
+End Class

@@ -1,0 +1,5 @@
+Option Strict Off
+Option Explicit On 
+
+Partial Class ZalvaRexDataSet
+End Class
