@@ -79,11 +79,13 @@ Public Class FrmMain
         Dim password As String
         password = taAccessUsers.GetAdminPassword
 
-        ' A missing or blank admin password fails silently, with no message.
+        ' A missing or blank admin password ends the program with a message.
         If password Is Nothing Then
-            Return False
+            password = ""
         End If
         If password.Trim = "" Then
+            MsgBox("The ZalvaRex Administrator password has not been set." + vbCrLf + vbCrLf + _
+                   "Run tpCentral to configure.", 48)
             Return False
         End If
 

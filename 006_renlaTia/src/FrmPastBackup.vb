@@ -268,9 +268,9 @@ Public Class FrmPastBackup
             strFileName = Path.Combine(lblBackupLoc.Text, strFileName)
             ' An existing backup with the same name is never overwritten.
             If File.Exists(strFileName) = False Then
-                ' The source is always TPDataPath.Database; the selected company and period only
-                ' decide the file name.
-                FileCopy(TPDataPath.Database, strFileName)
+                ' The source is the selected period's database, Root\Company\Period\tpData.mdb, the
+                ' file FrmPastRestore puts the backup back into.
+                FileCopy(TPDataPath.Root & cboxCompanies.Text & "\" & lstTimePeriods.Text & "\tpData.mdb", strFileName)
                 MsgBox("The database was backed up successfully!", MsgBoxStyle.Information)
 
                 ' Relists the folder so the new backup appears.

@@ -6,7 +6,7 @@ Imports System.Reflection
 ''' Serial checks below set the edition flags in tpSysInfo, which the rest of the program reads from
 ''' here.
 ''' </summary>
-Module ModRestore
+Public Module ModRestore
 
     Public Wizard_F As Boolean
 
