@@ -65,6 +65,24 @@ Namespace My
                 Return CType(Me("TPDataConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("255.255.255.255")>  _
+        Public ReadOnly Property VetroBroadcastAddress() As String
+            Get
+                Return CType(Me("VetroBroadcastAddress"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("4520")>  _
+        Public ReadOnly Property VetroPort() As Integer
+            Get
+                Return CType(Me("VetroPort"),Integer)
+            End Get
+        End Property
     End Class
 End Namespace
 
