@@ -80,7 +80,6 @@ Partial Public Class AddOrEditShift
     'Prevents comboboxes from displaying values until filled
     'TRUE if done loading, FALSE if still loading
     '</summary>
-    Private doneLoading As Boolean
 
     '<summary>
     'Holds a date and updates to whatever the last date selected is

@@ -11,7 +11,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetForegroundWindow Lib "user32.dll" () As IntPtr
 
 #Region "Cloud.................................................................................."
     Private Sub mnuConnectToCloud_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnectToCloud.Click

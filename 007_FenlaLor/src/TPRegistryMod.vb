@@ -33,6 +33,8 @@ Module TPRegistryMod
         Dim Root9 As String
         Dim currentPayPeriod As Boolean
         Dim CloudPath As String
+        Dim ActiveProfileName As String
+        Dim ActiveProfileDatabase As String
     End Structure
 	
 	Sub TPGetRegistryEntries()
@@ -317,6 +319,49 @@ Module TPRegistryMod
 	    TPGetDataPath = True
 		
 	End Function
+	
+	''' <summary>
+	''' Makes NewPath the data folder (Root) and moves the earlier ones down the list, dropping an
+	''' older copy of NewPath.
+	''' </summary>
+	Public Sub TPInsertTPDataPath(ByVal NewPath As String)
+		If Not NewPath.EndsWith("\") Then
+			NewPath = NewPath + "\"
+		End If
+
+		With TPDataPath
+			.Root9 = .Root8
+			.Root8 = .Root7
+			.Root7 = .Root6
+			.Root6 = .Root5
+			.Root5 = .Root4
+			.Root4 = .Root3
+			.Root3 = .Root2
+			.Root2 = .Root1
+			.Root1 = .Root
+			.Root = NewPath
+
+			If .Root1 = NewPath Then
+				.Root1 = ""
+			ElseIf .Root2 = NewPath Then
+				.Root2 = ""
+			ElseIf .Root3 = NewPath Then
+				.Root3 = ""
+			ElseIf .Root4 = NewPath Then
+				.Root4 = ""
+			ElseIf .Root5 = NewPath Then
+				.Root5 = ""
+			ElseIf .Root6 = NewPath Then
+				.Root6 = ""
+			ElseIf .Root7 = NewPath Then
+				.Root7 = ""
+			ElseIf .Root8 = NewPath Then
+				.Root8 = ""
+			ElseIf .Root9 = NewPath Then
+				.Root9 = ""
+			End If
+		End With
+	End Sub
 	
 	Public Function TPUpdateDataPathRegistry() As Boolean
 		

@@ -1,0 +1,35 @@
+''' <summary>
+''' Summary report with each profile's ID.
+''' </summary>
+Public Class rptSummaryIDs
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        AddTable("tblTransactions1", _
+            "NameCompany", "NameLocation", "NameDepartment", "NameShift", "NamePayType", "NameLong", _
+            "UserID", "StationName", "TransDate", "CalcAsTransDate", "TransDateOUT", "CalcAsOUT", _
+            "Status", "TransType", "TransTotal", "DailyTotal", "WeekTotal", "RegularTime", _
+            "OT1Total", "OT2Total", "OT3Total", "PayRate", "Approved", "OnTimeStatus", _
+            "OnTimeAmount", "Note")
+        AddGroup("tblTransactions1", "NameCompany")
+        AddGroup("tblTransactions1", "NameLong")
+        AddFormula("ModDateFrom", """""")
+        AddFormula("SupervisorSignature", "True")
+        AddFormula("GTitleVac", """Vac""")
+        AddFormula("GTitleSick", """Sick""")
+        AddFormula("GTitleHol", """Hol""")
+        AddFormula("GTitlePTO", """PTO""")
+        AddHeader("Summary Report w/ID")
+        AddHeader("@ModDateFrom")
+        AddColumn("ID", "UserID", 10)
+        AddColumn("Name", "NameLong", 28)
+        AddColumn("Regular", "RegularTime", 9, "HOURS")
+        AddColumn("OT1", "OT1Total", 8, "HOURS")
+        AddColumn("OT2", "OT2Total", 8, "HOURS")
+        AddColumn("OT3", "OT3Total", 8, "HOURS")
+        AddColumn("Total", "TransTotal", 9, "HOURS")
+        AddGroupFooter("Supervisor Signature: ____________________________", "SupervisorSignature")
+        SummaryOnly = True
+    End Sub
+
+End Class

@@ -1,0 +1,49 @@
+''' <summary>
+''' Detailed transaction report: the transactions with station, pay rate and note.
+''' </summary>
+Public Class rptTransDetail
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        AddTable("tblTransactions1", _
+            "NameCompany", "NameLocation", "NameDepartment", "NameShift", "NamePayType", "NameLong", _
+            "UserID", "StationName", "TransDate", "CalcAsTransDate", "TransDateOUT", "CalcAsOUT", _
+            "Status", "TransType", "TransTotal", "DailyTotal", "WeekTotal", "RegularTime", _
+            "OT1Total", "OT2Total", "OT3Total", "PayRate", "Approved", "OnTimeStatus", _
+            "OnTimeAmount", "Note")
+        AddGroup("tblTransactions1", "NameCompany")
+        AddGroup("tblTransactions1", "NameLong", "PageBreak")
+        AddFormula("ModDateFrom", """""")
+        AddFormula("ModTransReportHeader", """""")
+        AddFormula("FormatTransDate", "{tblTransactions1.CalcAsTransDate}")
+        AddFormula("FormatTransDOW", "{tblTransactions1.CalcAsTransDate}")
+        AddFormula("FormatTransTime", "{tblTransactions1.CalcAsTransDate}")
+        AddFormula("AMPM", "False")
+        AddFormula("PageBreak", "False")
+        AddFormula("EmployeeSignature", "True")
+        AddFormula("SupervisorSignature", "True")
+        AddFormula("SuppressPayRate", "True")
+        AddFormula("GTitleVac", """Vac""")
+        AddFormula("GTitleSick", """Sick""")
+        AddFormula("GTitleHol", """Hol""")
+        AddFormula("GTitlePTO", """PTO""")
+        AddFormula("GTitleJury", """Jury""")
+        AddFormula("GTitleBerv", """Berv""")
+        AddHeader("Transaction Detail Report")
+        AddHeader("@ModTransReportHeader")
+        AddHeader("@ModDateFrom")
+        AddColumn("Date", "@FormatTransDate", 11, "DATE")
+        AddColumn("Day", "@FormatTransDOW", 5, "DOW")
+        AddColumn("In", "@FormatTransTime", 10, "TIME")
+        AddColumn("Out", "CalcAsOUT", 10, "TIME")
+        AddColumn("Total", "TransTotal", 8, "HOURS")
+        AddColumn("Daily", "DailyTotal", 8, "HOURS")
+        AddColumn("Station", "StationName", 14)
+        AddColumn("Pay Rate", "PayRate", 10, "0.00", "SuppressPayRate")
+        AddColumn("Note", "Note", 30)
+        AddGroupFooter("Employee Signature: ______________________________", "EmployeeSignature")
+        AddGroupFooter("Supervisor Signature: ____________________________", "SupervisorSignature")
+        SortFields = "CalcAsTransDate"
+    End Sub
+
+End Class
