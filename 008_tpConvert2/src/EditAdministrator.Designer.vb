@@ -126,7 +126,6 @@ Partial Class EditAdministrator
         'btnQuitSave
         '
         Me.btnQuitSave.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnQuitSave.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnQuitSave.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnQuitSave.Location = New System.Drawing.Point(84, 218)
         Me.btnQuitSave.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)

@@ -123,8 +123,8 @@ Public Class FrmMain
         tpOrigDBPath = tpNewDBPath
 
         ' Repointed before DiaProgress and EditAdministrator are shown.
-        My.Settings.Item("TPDataConnectionString") = _
-            tpChangeDatabaseDataSource(My.Settings.Item("TPDataConnectionString"), tpNewDBPath)
+        My.Settings.Item("tpDataConnectionString") = _
+            tpChangeDatabaseDataSource(My.Settings.Item("tpDataConnectionString"), tpNewDBPath)
 
         '***
         '**Copy Network Settings into TPNetwork.mdb file
@@ -373,9 +373,9 @@ Public Class FrmMain
                 DrNew = DtNew.NewRow()
                 DrOld = DtOld.Rows(iComputer)
 
-                DrNew("ComputerName") = DrOld.Item("ComputerName")
+                DrNew("ComputerName") = DrOld.Item("Computer Name")
                 DrNew("Index") = DrOld.Item("Index")
-                DrNew("LogicalName") = DrOld.Item("LogicalName")
+                DrNew("LogicalName") = DrOld.Item("Logical Name")
 
                 DtNew.Rows.Add(DrNew)
 

@@ -8,7 +8,7 @@ Partial Public Class dsTPDataSet
         Inherits Global.System.Data.TypedTableBase(Of tblTransactionsRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddtblTransactionsRow( _
+        Public Overloads Function AddtblTransactionsRow( _
                     ByVal idxTransaction As Double,  _
                     ByVal parenttblProfileRowBytblProfiletblTransactions As tblProfileRow,  _
                     ByVal Status As Integer,  _

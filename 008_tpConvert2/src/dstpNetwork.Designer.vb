@@ -25,6 +25,10 @@ Partial Public Class dstpNetwork
     
     Private tabletblSys As tblSysDataTable
     
+    Private tabletbl4520 As tbl4520DataTable
+    
+    Private tabletblPhone As tblPhoneDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -150,6 +154,24 @@ Partial Public Class dstpNetwork
     Public ReadOnly Property tblSys() As tblSysDataTable
         Get
             Return Me.tabletblSys
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property tbl4520() As tbl4520DataTable
+        Get
+            Return Me.tabletbl4520
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property tblPhone() As tblPhoneDataTable
+        Get
+            Return Me.tabletblPhone
         End Get
     End Property
     
@@ -304,6 +326,18 @@ Partial Public Class dstpNetwork
                 Me.tabletblSys.InitVars
             End If
         End If
+        Me.tabletbl4520 = CType(MyBase.Tables("tbl4520"),tbl4520DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tabletbl4520) Is Nothing) Then
+                Me.tabletbl4520.InitVars
+            End If
+        End If
+        Me.tabletblPhone = CType(MyBase.Tables("tblPhone"),tblPhoneDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tabletblPhone) Is Nothing) Then
+                Me.tabletblPhone.InitVars
+            End If
+        End If
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -327,6 +361,10 @@ Partial Public Class dstpNetwork
         MyBase.Tables.Add(Me.tabletblComputer)
         Me.tabletblSys = New tblSysDataTable()
         MyBase.Tables.Add(Me.tabletblSys)
+        Me.tabletbl4520 = New tbl4520DataTable()
+        MyBase.Tables.Add(Me.tabletbl4520)
+        Me.tabletblPhone = New tblPhoneDataTable()
+        MyBase.Tables.Add(Me.tabletblPhone)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
