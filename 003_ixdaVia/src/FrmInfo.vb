@@ -139,7 +139,7 @@ Public Class FrmInfo
 
 
         Try
-            tmp = RegMod.wReg.DownloadString("http://registration.example/reg.asp?" & tmp)
+            tmp = RegMod.wReg.DownloadString(My.Settings.RegistrationPage & "?" & tmp)
             Return True
         Catch ex As Exception
             Dim result As Integer = MsgBox("Unable to connect to the internet to activate your software" & vbCrLf & vbCrLf & "Do you want to activate over the phone?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)

@@ -131,7 +131,7 @@ Public Class FrmMain
         Dim processID As Integer
         Dim i As Integer
 
-        programName = targetDIR & "\ixdaVia.exe"
+        programName = Path.Combine(targetDIR, "ixdaVia.exe")
         If File.Exists(programName) Then
             pInfo.FileName = programName
 
@@ -170,7 +170,7 @@ Public Class FrmMain
         Dim processID As Integer
         Dim i As Integer
 
-        programName = targetDIR & "\tpRepair.exe"
+        programName = Path.Combine(targetDIR, "tpRepair.exe")
         If File.Exists(programName) Then
             pInfo.FileName = programName
 
