@@ -115,10 +115,10 @@ Public Class FrmDriverMain
 
         TimerStartup.Enabled = True
         TimerConnectionStatus.Enabled = True
-        StartUSB()
         ' TimerUSBStart sends nothing until this flag reads True. Until then it only keeps polling
-        ' every 250 ms.
+        ' every 250 ms. It is cleared before the receive thread starts, which sets it.
         USBDriver.USBStarted_F = False
+        StartUSB()
 
         TimerUSBStart.Interval = 250
         TimerUSBStart.Enabled = True
@@ -442,11 +442,11 @@ Public Class FrmDriverMain
         End If
 
     End Sub
-    Private Sub MenuStartUSB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuStartUSB.Click
+    Private Sub MenuStartUSB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuStartUSB.Click, MenuStart2.Click
         TimerConnectionStatus.Enabled = True
         StartUSB()
     End Sub
-    Private Sub MenuStopUSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStopUSB.Click
+    Private Sub MenuStopUSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStopUSB.Click, MenuStop.Click
         Done_F = False
         USBDriver.Quit_F = True
         If USBDriver.ThreadUSBRx Is Nothing Then

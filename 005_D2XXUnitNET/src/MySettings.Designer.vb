@@ -2,6 +2,7 @@ Option Strict On
 Option Explicit On
 
 
+Namespace My
 
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "9.0.0.0"),  _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -36,3 +37,17 @@ Partial Friend NotInheritable Class MySettings
         End Get
     End Property
 End Class
+
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+ Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+ Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+Friend Module MySettingsProperty
+
+    <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+    Friend ReadOnly Property Settings() As Global.D2XXUnit_NET.My.MySettings
+        Get
+            Return Global.D2XXUnit_NET.My.MySettings.Default
+        End Get
+    End Property
+End Module
+End Namespace

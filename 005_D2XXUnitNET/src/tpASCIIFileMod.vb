@@ -6,7 +6,7 @@ Imports System.Data
 Imports System.Data.DataColumn
 Imports System.Data.SqlClient
 Imports D2XXUnit_NET.tpCommonMod
-Module tpASCIIFileMod
+Public Module tpASCIIFileMod
     ''' <summary>
     ''' Widths of the 21 employee fields in file order, 78 characters per record; tpFillEmpRec
     ''' slices by these, so tpCreateEmpIntRec must emit exactly the same widths.

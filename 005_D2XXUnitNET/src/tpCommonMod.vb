@@ -3,12 +3,13 @@ Imports Microsoft.Win32
 Imports System.Runtime.InteropServices
 Imports System.Security.AccessControl
 
-Module tpCommonMod
+Public Module tpCommonMod
 
 	''' <summary>
 	''' Standard Windows key whose values start programs at user logon.
 	''' </summary>
 	Public Const Reg_Startup_Path As String = "Software\Microsoft\Windows\CurrentVersion\Run"
+	Public Const tpRegPath As String = "Software\ZalvaRex Corporation\Time and Attendance\"
 
 	' ACCUMULATE MINUTES UDT
 	Public Structure Acc_Mins_Rec
@@ -128,6 +129,7 @@ Module tpCommonMod
 		Dim Hours As Boolean
 		Dim LogicalName As String
 		Dim Language As String
+		Dim StnName As String
 	End Structure
 
 	Public Structure tpSystem

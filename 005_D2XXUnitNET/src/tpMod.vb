@@ -1,6 +1,6 @@
 Imports System.IO
 
-Module tpMod
+Public Module tpMod
     ''' <summary>
     ''' Module-level state shared by every routine below. tpCalcProfile loads it for one profile, so
     ''' the other routines only give meaningful results while that profile is loaded, and two

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Module tpTransMod
+Public Module tpTransMod
 #Region " Variables & Declarations "
 
     Public tpOntime_Values As tpOnTime_Record
@@ -66,6 +66,17 @@ Module tpTransMod
         Bereavement = 30
         ' add new transaction -- 2010/05/03
         ExcessBreakTime = 69
+        ' Types tested by tpOTQualify/tpQualify; no transaction of this part is written with them
+        ' and they have no tpTransTypes entry.
+        PW = 70
+        SW = 71
+        EW = 72
+        EarnedTime_Origin = 73
+        EarnedTime_Deduction = 74
+        tMinus = 75
+        tPlus = 76
+        tRate = 77
+        tFlat = 78
     End Enum
 
     Public Structure TransTypeRec
@@ -376,20 +387,18 @@ Module tpTransMod
 	''' </summary>
 	Sub PreFillTrans()
 		' prefill the new (empty) transaction record with the ID info from the profile record
-		With tpASCIIFileMod
-			.rowTrans.Item("PtrProfile") = .rowProfile.Item("idxProfile")
-			.rowTrans.Item("ptrDepartment") = .rowProfile.Item("ptrDepartment")
-			.rowTrans.Item("ptrShift") = .rowProfile.Item("ptrShift")
-			.rowTrans.Item("ptrLocation") = .rowProfile.Item("ptrLocation")
-			.rowTrans.Item("ptrCompany") = .rowProfile.Item("ptrCompany")
-			.rowTrans.Item("Deleted") = False
-			.rowTrans.Item("Modified") = False
-			.rowTrans.Item("Inserted") = False
-			.rowTrans.Item("ptrAccessUser") = System.DBNull.Value
-			.rowTrans.Item("ptrJob1") = System.DBNull.Value
-			' The station name always comes from the first entry of tpStnOpt.
-			.rowTrans.Item("StationName") = tpCommonMod.tpStnOpt(0).LogicalName
-		End With
+		tpASCIIFileMod.rowTrans.Item("PtrProfile") = tpASCIIFileMod.rowProfile.Item("idxProfile")
+		tpASCIIFileMod.rowTrans.Item("ptrDepartment") = tpASCIIFileMod.rowProfile.Item("ptrDepartment")
+		tpASCIIFileMod.rowTrans.Item("ptrShift") = tpASCIIFileMod.rowProfile.Item("ptrShift")
+		tpASCIIFileMod.rowTrans.Item("ptrLocation") = tpASCIIFileMod.rowProfile.Item("ptrLocation")
+		tpASCIIFileMod.rowTrans.Item("ptrCompany") = tpASCIIFileMod.rowProfile.Item("ptrCompany")
+		tpASCIIFileMod.rowTrans.Item("Deleted") = False
+		tpASCIIFileMod.rowTrans.Item("Modified") = False
+		tpASCIIFileMod.rowTrans.Item("Inserted") = False
+		tpASCIIFileMod.rowTrans.Item("ptrAccessUser") = System.DBNull.Value
+		tpASCIIFileMod.rowTrans.Item("ptrJob1") = System.DBNull.Value
+		' The station name always comes from the first entry of tpStnOpt.
+		tpASCIIFileMod.rowTrans.Item("StationName") = tpCommonMod.tpStnOpt(0).LogicalName
 	End Sub
 	
 #End Region

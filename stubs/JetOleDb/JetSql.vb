@@ -2,6 +2,7 @@
 ' SQLite statements, and Jet's values into SQLite's and back.
 '  - positional ? parameters become @p1, @p2, ... (bound in order);
 '  - "text" literals become 'text'; a table named by a number (FROM 2830) is quoted;
+'  - the & that joins strings becomes ||;
 '  - ALTER TABLE t ADD [COLUMN] a T, b T / DROP [COLUMN] a, b becomes one statement per column;
 '  - COUNTER PRIMARY KEY (AutoNumber) becomes INTEGER PRIMARY KEY AUTOINCREMENT;
 '  - text columns that CREATE TABLE / ADD COLUMN make compare without case (COLLATE NOCASE), as Jet's do;
@@ -185,7 +186,7 @@ Namespace Global.System.Data.OleDb
                     lastWord = word.ToUpperInvariant()
                     Continue Do
                 End If
-                tokens.Add(c.ToString())
+                tokens.Add(If(c = "&"c, "||", c.ToString()))
                 If c <> ","c AndAlso c <> "("c Then lastWord = ""
                 i += 1
             Loop

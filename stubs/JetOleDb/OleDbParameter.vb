@@ -225,6 +225,8 @@ Namespace Global.System.Data.OleDb
         ' Yes/No as 1/0, numbers as the column's type asks.
         Friend Function SqliteValue() As Object
             Dim v As Object = _value
+            ' A Jet Yes/No field holds no Null: Null stored there is No.
+            If (v Is Nothing OrElse TypeOf v Is DBNull) AndAlso _oleDbType = OleDbType.Boolean AndAlso Not _sourceColumnNullMapping Then Return 0
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
             If _sourceColumnNullMapping Then Return JetValue.Plain(v)
             Select Case _oleDbType

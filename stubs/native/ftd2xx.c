@@ -14,12 +14,13 @@
  * the data, an EE read frame (cmd 0x41: address, length) is answered with an EE data frame
  * (cmd 0x30, length, data).
  *
- * Strings cross Mono's P/Invoke boundary as UTF-8, while the program builds its frames with VB's
- * Chr/Asc, i.e. one Windows-1252 character per byte. So written strings are decoded back to those
- * bytes, and read bytes are handed out as the UTF-8 of their characters. Mono copies a read buffer
+ * The program builds its frames with VB's Chr/Asc, i.e. one Windows-1252 character per byte. A frame
+ * written comes as those characters in UTF-16 (D2XX_Unit_NET passes it so) and is turned back into
+ * its bytes. A read buffer is a VB string buffer, which Mono hands over as UTF-8, so read bytes are
+ * handed out as the UTF-8 of their characters. Mono copies a read buffer
  * back using as many bytes as the buffer string had characters (RxBytes + 1), so FT_GetQueueStatus
  * offers at most one byte above 0x7F at a time; bytes whose character takes three UTF-8 bytes
- * (0x80, 0x82-0x8C, 0x8E... those mapped above U+07FF) cannot fit and are delivered as '?'.
+ * (0x80, 0x82, 0x84-0x87, 0x89, 0x8B, 0x91-0x97, 0x99, 0x9B) cannot fit and are delivered as '?'.
  */
 #include <fcntl.h>
 #include <pthread.h>
@@ -150,15 +151,14 @@ static size_t chunk_locked(void)
     return n;
 }
 
+/* The terminal sends what is added to the input after the device is opened. */
 static void *reader_main(void *arg)
 {
-    (void)arg;
-    const char *path = getenv("FTD2XX_STANDIN_IN");
-    int fd = -1;
+    int fd = (int)(intptr_t)arg;
     unsigned char buf[512];
     while (!stop_reader) {
         if (fd < 0)
-            fd = open(path, O_RDONLY | O_NONBLOCK);
+            fd = open(getenv("FTD2XX_STANDIN_IN"), O_RDONLY | O_NONBLOCK);
         ssize_t r = fd >= 0 ? read(fd, buf, sizeof buf) : -1;
         if (r > 0) {
             pthread_mutex_lock(&lock);
@@ -268,7 +268,10 @@ int FT_OpenEx(const char *pArg1, unsigned int dwFlags, int *pHandle)
     event_mask = 0;
     stop_reader = 0;
     pthread_mutex_unlock(&lock);
-    reader_running = pthread_create(&reader, NULL, reader_main, NULL) == 0;
+    int fd = open(getenv("FTD2XX_STANDIN_IN"), O_RDONLY | O_NONBLOCK);
+    if (fd >= 0)
+        lseek(fd, 0, SEEK_END);
+    reader_running = pthread_create(&reader, NULL, reader_main, (void *)(intptr_t)fd) == 0;
     *pHandle = HANDLE_VALUE;
     return FT_OK;
 }
@@ -349,7 +352,7 @@ int FT_Read(int ftHandle, char *lpBuffer, unsigned int dwBytesToRead, unsigned i
         return FT_INVALID_HANDLE;
     pthread_mutex_lock(&lock);
     size_t room = (size_t)dwBytesToRead + 1, used = 0, n = 0;
-    while (n < dwBytesToRead && n < q_len) {
+    while (n < dwBytesToRead && q_len > 0) {
         unsigned int cp = code_point(queue[q_head]);
         if (used + (size_t)utf8_len(cp) > room)
             break;
@@ -364,26 +367,15 @@ int FT_Read(int ftHandle, char *lpBuffer, unsigned int dwBytesToRead, unsigned i
     return FT_OK;
 }
 
-int FT_Write(int ftHandle, const char *lpBuffer, unsigned int dwBytesToWrite, unsigned int *lpBytesWritten)
+int FT_Write(int ftHandle, const unsigned short *lpBuffer, unsigned int dwBytesToWrite, unsigned int *lpBytesWritten)
 {
     if (check(ftHandle) != FT_OK)
         return FT_INVALID_HANDLE;
     unsigned char out[1024];
     size_t n = 0;
-    const unsigned char *s = (const unsigned char *)lpBuffer;
     while (n < dwBytesToWrite && n < sizeof out) {
-        unsigned int cp;
-        if (s[0] < 0x80) {
-            cp = s[0];
-            s += 1;
-        } else if ((s[0] & 0xE0) == 0xC0) {
-            cp = ((s[0] & 0x1Fu) << 6) | (s[1] & 0x3Fu);
-            s += 2;
-        } else {
-            cp = ((s[0] & 0x0Fu) << 12) | ((s[1] & 0x3Fu) << 6) | (s[2] & 0x3Fu);
-            s += 3;
-        }
-        out[n++] = byte_of(cp);
+        out[n] = byte_of(lpBuffer[n]);
+        n++;
     }
     const char *path = getenv("FTD2XX_STANDIN_OUT");
     if (path && *path) {

@@ -1,0 +1,101 @@
+Imports System.Reflection
+Imports D2XXUnit_NET
+Imports Xunit
+
+''' <summary>
+''' The rules a punch and the start rest on: snapping to the shift, rounding, on-time status (tpMod,
+''' tpCommonMod), and the start's refusal of an unconfigured installation.
+''' </summary>
+Public Class RuleTests
+
+    ''' <summary>The template's shift: Mon-Fri 08:00-17:00, lunch 12:00-13:00.</summary>
+    Private Shared Function Shift(ByVal snapInBefore As Integer, ByVal snapOutAfter As Integer) As DataRow
+        Dim ds As New dstpData
+        Dim t As DataTable = ds.tblShift
+        Dim r As DataRow = t.NewRow()
+        For Each d As String In {"Mon", "Tue", "Wed", "Thu", "Fri", "Sat", "Sun"}
+            r("Enable" & d) = (d <> "Sat" AndAlso d <> "Sun")
+            r("Begin" & d) = #8:00:00 AM#
+            r("End" & d) = #5:00:00 PM#
+            r("LunchBegin" & d) = #12:00:00 PM#
+            r("LunchEnd" & d) = #1:00:00 PM#
+        Next
+        For Each c As DataColumn In t.Columns
+            If c.ColumnName.StartsWith("Snap") OrElse (c.ColumnName.EndsWith("Enable") AndAlso Not c.ColumnName.StartsWith("Enable")) Then
+                r(c) = If(c.DataType Is GetType(Boolean), CObj(False), CObj(0))
+            ElseIf c.ColumnName.EndsWith("Time") AndAlso c.DataType IsNot GetType(Date) Then
+                r(c) = 0
+            End If
+        Next
+        r("SnapInBeforeEnable") = snapInBefore > 0
+        r("SnapInBeforeTime") = snapInBefore
+        r("SnapOutAfterEnable") = snapOutAfter > 0
+        r("SnapOutAfterTime") = snapOutAfter
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub SnapMovesAPunchInsideTheWindowToTheShiftTime()
+        Dim snapped As Boolean
+        ' Wednesday 2024-01-03.
+        Dim r As DataRow = Shift(10, 15)
+        Assert.Equal(#1/3/2024 8:00:00 AM#, tpMod.TPResolveSnapTo2(tpTransMod.TPStatus.ClockIn, #1/3/2024 7:52:00 AM#, snapped, r))
+        Assert.True(snapped)
+        Assert.Equal(#1/3/2024 7:45:00 AM#, tpMod.TPResolveSnapTo2(tpTransMod.TPStatus.ClockIn, #1/3/2024 7:45:00 AM#, snapped, r))
+        Assert.False(snapped)
+        Assert.Equal(#1/3/2024 5:00:00 PM#, tpMod.TPResolveSnapTo2(tpTransMod.TPStatus.ClockOut, #1/3/2024 5:10:00 PM#, snapped, r))
+        Assert.True(snapped)
+        ' No shift on Saturday: nothing snaps.
+        Assert.Equal(#1/6/2024 7:55:00 AM#, tpMod.TPResolveSnapTo2(tpTransMod.TPStatus.ClockIn, #1/6/2024 7:55:00 AM#, snapped, r))
+        Assert.False(snapped)
+    End Sub
+
+    <Fact>
+    Public Sub RoundingFollowsTheCompanyRoundingType()
+        ' 1: nearest step (half rounds down), 5: forward, 6: back, 4: towards the direction.
+        Assert.Equal(#1/3/2024 8:15:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:08:30 AM#, "1", 1, 15))
+        Assert.Equal(#1/3/2024 8:00:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:07:00 AM#, "1", 1, 15))
+        Assert.Equal(#1/4/2024 12:00:00 AM#, tpCommonMod.TPRound(#1/3/2024 11:53:00 PM#, "1", 1, 15))
+        Assert.Equal(#1/3/2024 8:15:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:01:00 AM#, "0", 5, 15))
+        Assert.Equal(#1/3/2024 8:00:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:14:00 AM#, "0", 6, 15))
+        Assert.Equal(#1/3/2024 8:15:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:01:00 AM#, ">", 4, 15))
+        Assert.Equal(#1/3/2024 8:00:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:14:00 AM#, "1", 4, 15))
+        ' No rounding type: seconds dropped only.
+        Assert.Equal(#1/3/2024 8:07:00 AM#, tpCommonMod.TPRound(#1/3/2024 8:07:42 AM#, "1", 0, 15))
+    End Sub
+
+    <Fact>
+    Public Sub OnTimeStatusJudgesThePunchAgainstTheShift()
+        Dim r As DataRow = Shift(0, 0)
+        For Each c As String In {"InEarlyEnable", "InLateEnable", "OutEarlyEnable", "OutLateEnable"}
+            r(c) = True
+        Next
+        r("InEarlyTime") = 10 : r("InLateTime") = 5 : r("OutEarlyTime") = 5 : r("OutLateTime") = 10
+        Dim late As tpTransMod.tpOnTime_Record = tpMod.TPResolveOnTime2(tpTransMod.TPStatus.ClockIn, #1/3/2024 8:20:00 AM#, r)
+        Assert.Equal(tpTransMod.TPOnTime("InLate"), late.OnTime_Value)
+        Assert.Equal(20, late.OnTime_Amount)
+        Dim onTime As tpTransMod.tpOnTime_Record = tpMod.TPResolveOnTime2(tpTransMod.TPStatus.ClockIn, #1/3/2024 8:03:00 AM#, r)
+        Assert.Equal(tpTransMod.TPOnTime("OnTime"), onTime.OnTime_Value)
+        Dim early As tpTransMod.tpOnTime_Record = tpMod.TPResolveOnTime2(tpTransMod.TPStatus.ClockOut, #1/3/2024 4:30:00 PM#, r)
+        Assert.Equal(tpTransMod.TPOnTime("OutEarly"), early.OnTime_Value)
+    End Sub
+
+    ''' <summary>The start goes on only with a tblSystem row and at least one profile.</summary>
+    <Fact>
+    Public Sub StartRefusesAnInstallationWithoutProfileOrSystemRow()
+        Dim dir As String = DriverHarness.MakeDataFolder(False, False)
+        Using f As New FrmDriverMain
+            For Each name As String In {"taSystem", "taProfile"}
+                Dim ta As Object = DriverHarness.Find(Of Object)(f, name)
+                Dim cn As Object = ta.GetType().GetProperty("Connection", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(ta, Nothing)
+                cn.ConnectionString = DriverHarness.ConnectionString(dir, "tpData.mdb")
+            Next
+            Assert.False(f.tpGetSystemInformation())
+            DriverHarness.Execute(dir, "INSERT INTO tblProfile (idxProfile, UserID, NameDisplay, Active, Deleted) VALUES (?, ?, ?, ?, ?)", 7.0, 7, "Al", True, False)
+            Assert.True(f.tpGetSystemInformation())
+            Assert.Equal("1234-56789", tpCommonMod.tpSysInfo.SN)
+            DriverHarness.Execute(dir, "DELETE FROM tblSystem")
+            Assert.False(f.tpGetSystemInformation())
+        End Using
+    End Sub
+End Class
