@@ -13,10 +13,9 @@ Public Class DiaEmailData
         Dim SMTP = New SmtpClient
 
         SMTP.Host = tpSettings.EmailSMTP
-        SMTP.Credentials = New Net.NetworkCredential("sender@example.com", "YOUR_SMTP_PASSWORD")
-        SMTP.Port = 587
-        SMTP.Host = "smtp.gmail.com"
-        SMTP.EnableSsl = True
+        SMTP.Credentials = New Net.NetworkCredential(tpSettings.EmailUserName, tpSettings.EmailPassword)
+        SMTP.Port = tpSettings.EmailPort
+        SMTP.EnableSsl = tpSettings.EmailSSLEnabled
 
         Dim MyMessage = New MailMessage
 

@@ -149,7 +149,7 @@ Public Class DiaImportPrompt
                                     .Item("ptrProfile") = tpProfile
 
                                     ' The first year digit doubles as the in/out flag: 8 or 9
-                                    ' gives status 1 (out), 0 to 7 gives 0 (in). This is why the
+                                    ' gives ClockOut (0), 0 to 7 gives ClockIn (1). This is why the
                                     ' year parse strips 80.
                                     tpValue = DetermineStatus(tpName)
                                     .Item("Status") = tpValue
@@ -480,9 +480,9 @@ Public Class DiaImportPrompt
         Num = Asc(tp) - 48
 
         If Num > 7 Then
-            Return 1 'Checked out...
+            Return TPStatus.ClockOut 'Checked out...
         Else
-            Return 0 'Checked in...
+            Return TPStatus.ClockIn 'Checked in...
         End If
 
     End Function

@@ -112,8 +112,10 @@ Public Class DiaPreferences
             ' If the box is already unchecked, this raises no event, so this branch fills in the
             ' system dates itself.
             ChkDayLightManualSet.Checked = False
-            DTPDayLightStart.Value = myInfo.Start
-            DTPDayLightEnds.Value = myInfo.End
+            ' Where the time zone has no Daylight Saving Time both dates are Date.MinValue, which a
+            ' DateTimePicker refuses; its MinDate stands for them.
+            DTPDayLightStart.Value = If(myInfo.Start < DTPDayLightStart.MinDate, DTPDayLightStart.MinDate, myInfo.Start)
+            DTPDayLightEnds.Value = If(myInfo.End < DTPDayLightEnds.MinDate, DTPDayLightEnds.MinDate, myInfo.End)
             DTPDayLightEnds.Enabled = False
             DTPDayLightStart.Enabled = False
         Else
@@ -196,8 +198,10 @@ Public Class DiaPreferences
         Dim iYear As Integer = (Now.Year)
         myInfo = TimeZone.CurrentTimeZone.GetDaylightChanges(iYear)
         If ChkDayLightManualSet.Checked = False Then
-            DTPDayLightStart.Value = myInfo.Start
-            DTPDayLightEnds.Value = myInfo.End
+            ' Where the time zone has no Daylight Saving Time both dates are Date.MinValue, which a
+            ' DateTimePicker refuses; its MinDate stands for them.
+            DTPDayLightStart.Value = If(myInfo.Start < DTPDayLightStart.MinDate, DTPDayLightStart.MinDate, myInfo.Start)
+            DTPDayLightEnds.Value = If(myInfo.End < DTPDayLightEnds.MinDate, DTPDayLightEnds.MinDate, myInfo.End)
             DTPDayLightEnds.Enabled = False
             DTPDayLightStart.Enabled = False
         Else

@@ -16,7 +16,7 @@ Public Class DiaUSBDetect
         Dim I As Object
         Dim NewDriveList() As String
 
-        NewDriveList = Directory.GetLogicalDrives
+        NewDriveList = DriveFolders.GetLogicalDrives
 
         ' Only a growing drive list counts; a removal just lowers the baseline, so reinsertion is
         ' caught.
@@ -37,7 +37,7 @@ Public Class DiaUSBDetect
     End Sub
 
     Private Sub DiaUSBDetect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        DriveList = Directory.GetLogicalDrives
+        DriveList = DriveFolders.GetLogicalDrives
         ' This is the upper bound, not the count: three drives give 2.
         DriveCount = DriveList.GetUpperBound(0)
         OK_Button.Enabled = False

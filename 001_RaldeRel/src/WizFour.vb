@@ -56,7 +56,7 @@ Public Class WizFour
             Dim cDrive() As String
             Dim NextDrive As String
 
-            cDrive = Directory.GetLogicalDrives
+            cDrive = DriveFolders.GetLogicalDrives
 
             For Each NextDrive In cDrive
                 ' The loop exits right after a match, so sDrive is left holding the drive where

@@ -40,7 +40,7 @@ Public Class WizThree
 
         CBoxDrives.Items.Clear()
 
-        PresentDrives = System.IO.Directory.GetLogicalDrives()
+        PresentDrives = DriveFolders.GetLogicalDrives()
         ' The count is kept so the timer can tell when drives appear or disappear.
         tpNofDrives2 = PresentDrives.GetUpperBound(0) + 1
 
@@ -65,7 +65,7 @@ Public Class WizThree
         Dim PresentDrives() As String
         Dim NofDrives, PresentDrive
 
-        PresentDrives = System.IO.Directory.GetLogicalDrives()
+        PresentDrives = DriveFolders.GetLogicalDrives()
         NofDrives = PresentDrives.GetUpperBound(0) + 1
 
         ' Only the count is compared, so swapping one drive for another does not refresh the list.

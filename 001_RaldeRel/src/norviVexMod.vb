@@ -4,7 +4,7 @@ Imports System.Globalization
 Imports Microsoft.Win32
 
 
-Module norviVexMod
+Public Module norviVexMod
     Public tpSysInfo As tpSystemInfo_Rec
     Public tpSettings As tpXSettingsRec
     Public tp2830New As tp2830Rec
@@ -689,7 +689,7 @@ Module norviVexMod
 
 
         ' sDrive is the module-level field, so it still holds the last drive after the scan.
-        For Each sDrive In System.IO.Directory.GetLogicalDrives
+        For Each sDrive In DriveFolders.GetLogicalDrives
             ' Exceptions from any drive, file or database step are swallowed here, and the loop
             ' moves on to the next drive.
             Try
@@ -926,7 +926,7 @@ Module norviVexMod
         DatabaseVersion = dTable.Rows(0).Item("DatabaseVersion")
         ' These five characters must convert to a number at the Decimal assignment below, or
         ' InvalidCastException is raised.
-        ImportVersion = tpCommonMod.tpAppPath.AppVersion.Substring(0, 5)
+        ImportVersion = tpAppPath.AppVersion.Substring(0, 5)
 
         If IsNumeric(DatabaseVersion) Then
             'get the database version
@@ -1624,7 +1624,7 @@ Module norviVexMod
 #Region "View Transactions, ResetStationMemory"
     ''' <summary>
     ''' Brings a running process with the name checked below to the front by its id. Otherwise
-    ''' starts tpCentral.Exe from this program's folder.
+    ''' starts ZalvaRex Central.exe from its folder beside this program's.
     ''' </summary>
     Public Function View_Transactions() As Boolean
         Dim oProcess() As Process
@@ -1642,7 +1642,7 @@ Module norviVexMod
             AppActivate(id)
         Else
             Try
-                Process.Start(TP_Central_Path & "\tpCentral.Exe")
+                Process.Start(TP_Central_Path & "\..\ZalvaRex Central\ZalvaRex Central.exe")
             Catch
                 MsgBox("Failed to launch ZalvaRex Central." & vbCrLf & vbCrLf & _
                 "Check to make sure that ZalvaRex Central is installed on this computer.", MsgBoxStyle.Exclamation)

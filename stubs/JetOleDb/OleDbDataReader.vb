@@ -36,7 +36,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
-            If _inner.IsDBNull(ordinal) Then Return DBNull.Value
+            ' Jet keeps no Null in a Yes/No column: a row stored without a value reads as False.
+            If _inner.IsDBNull(ordinal) Then Return If(ColumnTypes()(ordinal) Is GetType(Boolean), CObj(False), DBNull.Value)
             Dim v As Object
             Try
                 v = _inner.GetValue(ordinal)
@@ -148,7 +149,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
-            Return _inner.IsDBNull(ordinal)
+            Return _inner.IsDBNull(ordinal) AndAlso ColumnTypes()(ordinal) IsNot GetType(Boolean)
         End Function
 
         Public Overrides Function GetEnumerator() As IEnumerator
