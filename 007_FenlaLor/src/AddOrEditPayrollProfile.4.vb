@@ -42,7 +42,7 @@ Partial Public Class AddOrEditPayrollProfile
             Return
         End If
     End Sub
-    Private Sub txtPINNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtPINNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPINNumber.Validating
         If txtPINNumber.Text.Trim = "" Then
             txtPINNumber.Text = txtPINNumber.Text.Trim : Return
         End If

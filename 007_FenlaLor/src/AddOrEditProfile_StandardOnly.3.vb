@@ -123,7 +123,7 @@ Partial Public Class AddOrEditProfile_StandardOnly
         End If
     End Sub
 
-    Private Sub txtPINNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtPINNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPINNumber.Validating
         If txtPINNumber.Text <> "" Then
             If txtPINNumber.Text Like "####" = False Then
                 e.Cancel = True

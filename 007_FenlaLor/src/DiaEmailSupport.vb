@@ -16,7 +16,8 @@ Public Class DiaEmailSupport
             Dim sMail As New System.Net.Mail.MailMessage(sFrom, sTo, sSubject, sBody)
             ' The body is sent as HTML, so the mail program renders any markup typed in txtBody.
             sMail.IsBodyHtml = True
-            sMailSrv.Host = "mail.supportdesk.example"
+            sMailSrv.Host = My.Settings.SupportMailServer
+            sMailSrv.Port = My.Settings.SupportMailPort
             sMailSrv.Send(sMail)
             MsgBox("Mail has been sent to " & sTo & ".", MsgBoxStyle.Exclamation)
         Catch ex As Exception
@@ -42,8 +43,8 @@ Public Class DiaEmailSupport
 
             ' Encoding keeps "&" or "?" in the address from splitting the mailto query.
             to_address = System.Web.HttpUtility.UrlEncode(txtTo.Text)
-            subject = System.Web.HttpUtility.UrlEncode(subject)
-            body = System.Web.HttpUtility.UrlEncode(body)
+            subject = System.Web.HttpUtility.UrlEncode("ZalvaRex support Request")
+            body = System.Web.HttpUtility.UrlEncode(txtBody.Text)
 
             System.Diagnostics.Process.Start( _
                 "mailto:" & to_address & "?subject=" & subject & "&body=" & body)
@@ -77,7 +78,8 @@ Public Class DiaEmailSupport
         ' swapping these two lines would drop NC.
         sMailSrv.UseDefaultCredentials = False
         sMailSrv.Credentials = NC
-        sMailSrv.Host = "Mail.SupportDesk.example"
+        sMailSrv.Host = My.Settings.SupportMailServer
+        sMailSrv.Port = My.Settings.SupportMailPort
         sMailSrv.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.Network
 
         Try 'Sending email.

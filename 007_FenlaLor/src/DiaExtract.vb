@@ -129,10 +129,10 @@ Public Class DiaExtract
         '                                   CREATE THE EXTRACT DATABASE
         '****************************************************************************************************************
 
-        ExtDatabase = System.IO.Path.Combine(ExtDir, "TPData.mdb")
+        ExtDatabase = System.IO.Path.Combine(ExtDir, "tpData.mdb")
         ' The empty template database shipped beside the executable is the starting point.
         ' File.Copy throws if the target exists, which the fresh folder above rules out.
-        System.IO.File.Copy(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Database\TPData.mdb"), ExtDatabase)
+        System.IO.File.Copy(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Database\tpData.mdb"), ExtDatabase)
         
         ' From here on, every Ext adapter must be pointed at this string before it fills or
         ' updates. Otherwise it would write to the live database.
@@ -527,7 +527,8 @@ Public Class DiaExtract
     End Function
 
     ''' <summary>
-    ''' Copies every row of dtOrig into dtExtract as added rows. Columns are matched by position, so
+    ''' Copies every row of dtOrig into dtExtract as added rows; a row the template database already
+    ''' holds under the same key takes the live row's values. Columns are matched by position, so
     ''' dtExtract needs the same column order and at least as many columns. An empty source just
     ''' leaves the bar at zero.
     ''' </summary>
@@ -546,11 +547,13 @@ Public Class DiaExtract
         Application.DoEvents()
         For DataRow = 0 To dtOrig.Rows.Count - 1
             DataRowOrig = dtOrig.Rows(DataRow)
-            DataRowExtract = dtExtract.NewRow()
+            DataRowExtract = Nothing
+            If dtExtract.PrimaryKey.Length = 1 Then DataRowExtract = dtExtract.Rows.Find(DataRowOrig(dtExtract.PrimaryKey(0).Ordinal))
+            If DataRowExtract Is Nothing Then DataRowExtract = dtExtract.NewRow()
             For DataColumn = 0 To dtOrig.Columns.Count - 1
                 DataRowExtract(DataColumn) = DataRowOrig(DataColumn)
             Next DataColumn
-            dtExtract.Rows.Add(DataRowExtract)
+            If DataRowExtract.RowState = DataRowState.Detached Then dtExtract.Rows.Add(DataRowExtract)
             pBar.Value += 1
         Next DataRow
     End Sub

@@ -41,7 +41,7 @@ Public Class DiaVetroDataImport
         g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
     End Sub
 
-    Public Sub ProcessUSBFiles()
+    Public Overridable Sub ProcessUSBFiles()
         Dim fileEntries() As String
         Dim X As Integer
         Dim Z As Integer
@@ -461,7 +461,7 @@ Public Class DiaVetroDataImport
                             iButtonCombine = dtable.Rows(0).Item("iButtonCS") & dtable.Rows(0).Item("iButton") & dtable.Rows(0).Item("iButtonFamily")
                             If Not iButtonCombine = .iButton Then
                                 'just update the iButton and keep everything else the same
-                                cAdapter.SetiButtonByIdx(.iButton.Substring(0, 2), .iButton.Substring(2, 12), .iButton.Substring(14, 2), "Black", dtable.Rows(0).Item("idxProfile"))
+                                cAdapter.SetiButtonByIdx(.iButton.Substring(14, 2), .iButton.Substring(2, 12), .iButton.Substring(0, 2), "Black", dtable.Rows(0).Item("idxProfile"))
                             End If
                         Else
                             ' One unknown user aborts the whole setup. The caller then imports

@@ -134,6 +134,13 @@ Partial Public Class FrmMain
         End If
     End Sub
     Private Sub MnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
+        ' The About box shows the station manager's record of the system, so it gets this one's.
+        With RaldeRel.norviVexMod.tpSysInfo
+            .SN = If(tpSysInfo.SN Is Nothing OrElse tpSysInfo.SN.StartsWith("Eval"), "Eval", tpSysInfo.SN)
+            .FirstName = tpSysInfo.FirstName : .LastName = tpSysInfo.LastName : .Company = tpSysInfo.Company
+            .Retail = tpSysInfo.Retail : .Std = tpSysInfo.Std : .Pro = tpSysInfo.Pro : .Ent = tpSysInfo.Ent : .Australian = tpSysInfo.Australian
+        End With
+        D2XXUnit_NET.tpCommonMod.tpDataPath.Database = TPDataPath.Database
         Dim dlgAbout As New DiaAbout
         dlgAbout.ShowDialog()
     End Sub
@@ -327,7 +334,8 @@ Partial Public Class FrmMain
 
             Wizard()
 
-            Dim frmLogin As New FrmLogin
+            Dim frmLogin As New FrmLogon
+            frmLogin.ConnectionString = TPChangeDatabaseDataSource(My.Settings.Item("ZalvaRexConnectionString"), TPDataPath.Database)
             frmLogin.ShowDialog()
             ' Cancelling the login ends the whole program, since the data location has already
             ' changed.

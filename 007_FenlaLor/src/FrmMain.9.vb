@@ -124,7 +124,7 @@ Partial Public Class FrmMain
         Dim rights As DataTable = Nothing
         Dim ptrColumn As String = ""
 
-        tpListAccess = New tpAccess_Rec() {}
+        tpListAccess = New Access_Rec() {}
         TransMod.tpSysInfo.EditEnabled = True
 
         If tpLogin.IdxUser = 1 Or (tpLogin.ByCompany And tpLogin.ByDepartment And tpLogin.ByLocation And tpLogin.ByShift) Then
@@ -167,7 +167,8 @@ Partial Public Class FrmMain
         For Each row As DataRow In rights.Select("ptrAccessUser = " & CDbl(tpLogin.IdxUser))
             ReDim Preserve tpListAccess(tpListAccess.Length)
             tpListAccess(tpListAccess.Length - 1).IdxOfAccess = row(ptrColumn)
-            If Not IsDBNull(row("EditEnable")) AndAlso row("EditEnable") Then
+            tpListAccess(tpListAccess.Length - 1).Edit = Not IsDBNull(row("EditEnable")) AndAlso row("EditEnable")
+            If tpListAccess(tpListAccess.Length - 1).Edit Then
                 TransMod.tpSysInfo.EditEnabled = True
             End If
         Next
@@ -186,30 +187,25 @@ Partial Public Class FrmMain
 
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
-        With taTransactions1
-            If TPViewAllProfile = "Profile" Then
-                .FillByPtrProfile(dsTransaction.tblTransactions1, currentProfile)
-            ElseIf tpAccessType = "Full" Then
-                .FillCurrent(dsTransaction.tblTransactions1)
-            Else
-                ' One fill per granted entry, appended to the rows of the earlier ones.
-                dsTransaction.tblTransactions1.Clear()
-                .ClearBeforeFill = False
+        bsTransactions.RemoveFilter()
+        If TPViewAllProfile = "Profile" Then
+            taTransactions1.FillByPtrProfile(dsTransaction.tblTransactions1, currentProfile)
+        Else
+            taTransactions1.Fill(dsTransaction.tblTransactions1)
+            bsTransactions.Sort = "CalcAsTransDate"
+            ' Deleted and not current transactions are not shown; a limited user sees only the
+            ' companies, departments, locations or shifts granted.
+            Dim filter As String = "Deleted = False AND NotCurrent = False"
+            If tpAccessType <> "Full" Then
+                Dim granted As New List(Of String)
                 For I As Integer = 0 To tpListAccess.Length - 1
-                    Select Case tpAccessType
-                        Case "Company"
-                            .FillByCompanyAll(dsTransaction.tblTransactions1, tpListAccess(I).IdxOfAccess, tpListAccess(I).IdxOfAccess)
-                        Case "Department"
-                            .FillByDepartmentAll(dsTransaction.tblTransactions1, tpListAccess(I).IdxOfAccess, tpListAccess(I).IdxOfAccess)
-                        Case "Location"
-                            .FillByLocationAll(dsTransaction.tblTransactions1, tpListAccess(I).IdxOfAccess, tpListAccess(I).IdxOfAccess)
-                        Case "Shift"
-                            .FillByShiftAll(dsTransaction.tblTransactions1, tpListAccess(I).IdxOfAccess, tpListAccess(I).IdxOfAccess)
-                    End Select
+                    granted.Add(CStr(tpListAccess(I).IdxOfAccess))
                 Next
-                .ClearBeforeFill = True
+                If granted.Count = 0 Then granted.Add("-1")
+                filter &= " AND ptr" & tpAccessType & " IN (" & String.Join(", ", granted.ToArray()) & ")"
             End If
-        End With
+            bsTransactions.Filter = filter
+        End If
 
         tpVisibleColumns(TPViewAllProfile)
 
@@ -239,6 +235,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub OpenCurrent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenCurrent.Click
+        TPDataPath.Database = TPDataPath.Root & "tpData.mdb"
         My.Settings("ZalvaRexConnectionString") = TPChangeDatabaseDataSource(My.Settings("ZalvaRexConnectionString"), TPDataPath.Database)
         My.Settings.Save()
         UpdateTableAtapters()
@@ -331,6 +328,18 @@ Partial Public Class FrmMain
         Catch
         End Try
         TPStationList = names.ToArray()
+    End Sub
+
+    ''' <summary>
+    ''' Rewrites the cloud folder's employee files: one NNNN.csv per active profile.
+    ''' </summary>
+    Public Sub tpUpdateCloudWithActiveProfiles()
+        For Each fileName As String In Directory.GetFiles(TPCloudPath.Root, "*.csv")
+            If IsNumeric(Path.GetFileNameWithoutExtension(fileName)) Then File.Delete(fileName)
+        Next
+        For Each row As DataRow In taProfile.GetDataByActiveProfile().Rows
+            File.WriteAllText(Path.Combine(TPCloudPath.Root, CStr(row("UserID")).PadLeft(4, "0"c) & ".csv"), CreateEmployeeCSVRecord(row))
+        Next
     End Sub
 
 End Class

@@ -22,7 +22,7 @@ Partial Public Class FrmMain
                                                taHolidays, taAccessUsers, TblProfile1TableAdapter, taWarnings, taProfile, taTransactions, _
                                                taDSTransTotalsProfile, taDSTransTotalsTransactions}
             If ta IsNot Nothing Then
-                ta.Connection.ConnectionString = mainConnection
+                CType(ta.GetType().GetProperty("Connection", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(ta, Nothing), OleDb.OleDbConnection).ConnectionString = mainConnection
             End If
         Next
         If ta2700 IsNot Nothing Then

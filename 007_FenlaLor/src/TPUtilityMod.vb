@@ -11,7 +11,7 @@ Module TPUtilityMod
     ''' <summary>
     ''' The station name given to transactions entered on this PC.
     ''' </summary>
-    Public TPDefaultSystemStation As String = "PC"
+    Public TPDefaultSystemStation As String = "System"
 
     Enum TP_TotalValues
         Dash = -1000000
@@ -63,5 +63,51 @@ Module TPUtilityMod
            newdatapath & ";Persist Security Info=True;Jet OLEDB:Database Password=DATABASE_PASSWORD_PLACEHOLDER"
         Return newConstring
     End Function
+
+    ''' <summary>
+    ''' The records of a DWP file written by tpWriteSecureFile, the location password first.
+    ''' </summary>
+    Public Function tpReadSecureFile(ByVal fileName As String) As String()
+        Return System.IO.File.ReadAllLines(fileName)
+    End Function
+
+    Public Function TPRound(ByVal timeValue As DateTime, ByVal InOut As String, ByVal RndType As Integer, ByVal rndMin As Integer) As DateTime
+        Return D2XXUnit_NET.tpCommonMod.TPRound(timeValue, InOut, RndType, rndMin)
+    End Function
+
+    ''' <summary>
+    ''' Adds to cbox the names of the companies, locations, departments or shifts (tableName) it
+    ''' does not list yet; deleted ones are left out.
+    ''' </summary>
+    Public Sub TPFillComboBox(ByVal cbox As System.Windows.Forms.ComboBox, ByVal tableName As String)
+        Dim ds As New DSSetup
+        Dim table As DataTable
+        Select Case tableName
+            Case "Company"
+                Dim ta As New DSSetupTableAdapters.tblCompanyTableAdapter
+                ta.FillAndSort(ds.tblCompany)
+                table = ds.tblCompany
+            Case "Location"
+                Dim ta As New DSSetupTableAdapters.tblLocationTableAdapter
+                ta.FillAndSort(ds.tblLocation)
+                table = ds.tblLocation
+            Case "Department"
+                Dim ta As New DSSetupTableAdapters.tblDepartmentTableAdapter
+                ta.FillAndSort(ds.tblDepartment)
+                table = ds.tblDepartment
+            Case "Shift"
+                Dim ta As New DSSetupTableAdapters.tblShiftTableAdapter
+                ta.FillAndSort(ds.tblShift)
+                table = ds.tblShift
+            Case Else
+                Exit Sub
+        End Select
+
+        For Each row As DataRow In table.Rows
+            If IsDBNull(row("Deleted")) OrElse Not CBool(row("Deleted")) Then
+                If Not cbox.Items.Contains(row("Name" & tableName)) Then cbox.Items.Add(row("Name" & tableName))
+            End If
+        Next
+    End Sub
 
 End Module

@@ -1,0 +1,11 @@
+''' <summary>
+''' Tells the user that the data is open read-only (tpSysInfo.EditEnabled off), so nothing can be changed.
+''' </summary>
+Public Class DiaReadonly
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,32 @@
+Namespace My
+
+    Partial Friend NotInheritable Class MySettings
+
+        ''' <summary>
+        ''' The SMTP server DiaEmailSupport sends the support request through (a run or test points it
+        ''' at a local server).
+        ''' </summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("mail.supportdesk.example")> _
+        Public Property SupportMailServer() As String
+            Get
+                Return CType(Me("SupportMailServer"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SupportMailServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("25")> _
+        Public Property SupportMailPort() As Integer
+            Get
+                Return CType(Me("SupportMailPort"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("SupportMailPort") = value
+            End Set
+        End Property
+
+    End Class
+End Namespace
