@@ -1,4 +1,4 @@
-Module tpUtilityMod
+Public Module tpUtilityMod
 
     Function Trim_CRLF(ByVal StrIn As String) As String
         If StrIn <> "" Then

@@ -104,8 +104,7 @@ Public Class DiaUSBDataImport
             Next
             MsgBox(Valid_Count & " transactions were imported successfully!", MsgBoxStyle.Information)
             Return True
-        Catch dbgex As Exception
-            IO.File.AppendAllText("/tmp/h19/dbg.txt", dbgex.ToString())
+        Catch
             MsgBox("Importing transactions failed!", MsgBoxStyle.Exclamation)
             Return False
         End Try

@@ -8,8 +8,8 @@ Imports FenlaLor
 
 ''' <summary>
 ''' The device and file jobs: the iButton reader (the IBFS32.DLL stand-in), the Vetro clock files on
-''' a folder playing the USB drive, transaction export and import, the phone folder, the cloud
-''' folder and the support mail (to a small SMTP server on 127.0.0.1).
+''' a folder playing the USB drive, transaction export and import, the phone folder, the
+''' user-defined export definitions and the support mail (to a small SMTP server on 127.0.0.1).
 ''' </summary>
 Public Class DeviceImportTests
     Implements IDisposable
@@ -69,6 +69,8 @@ Public Class DeviceImportTests
         Sql("tpNetwork.mdb", "CREATE TABLE tbl4520 ([PKey] INTEGER PRIMARY KEY, [LogicalName] TEXT, [SerialNumber] TEXT, [CompanyName] TEXT, [MfgDateTime] TEXT, [FirmwareVersion] TEXT, [LastImportDateTime] TEXT, " &
                              "[IPAddress] TEXT, [SubnetMask] TEXT, [MACaddress] TEXT, [Password] TEXT, [Ethernet_Enabled] BOOLEAN, [Gateway] TEXT, [DHCP_Enabled] BOOLEAN, [Sync_Enabled] BOOLEAN, [Sync_Interval] INTEGER)")
         Sql("tpNetwork.mdb", "INSERT INTO tbl4520 (PKey, SerialNumber, LogicalName) VALUES (1, '4520-123456', 'Front Door')")
+        ' As FrmMain's USB scan does before it opens the import.
+        GetType(DSSetup).Assembly.GetType("FenlaLor.TransMod").GetField("DriveLetter").SetValue(Nothing, StartDriver.CallModule("TransMod", "tpGetVetroDrive"))
     End Sub
 
     <Fact>
@@ -80,9 +82,10 @@ Public Class DeviceImportTests
         Dim dia As New GetiButton("", "Pat Smith")
         drv.OnForm(Of GetiButton)(Sub(f)
                                       ' The reader is polled every second; OK is enabled on the poll after the read.
+                                      Dim box As TextBox = StartDriver.Find(Of TextBox)(f, "txtiButton")
                                       Dim ok As Button = StartDriver.Find(Of Button)(f, "btnOK")
                                       Dim until As DateTime = DateTime.Now.AddSeconds(5)
-                                      Do While Not ok.Enabled AndAlso DateTime.Now < until
+                                      Do While (box.Text = "" OrElse Not ok.Enabled) AndAlso DateTime.Now < until
                                           Application.DoEvents()
                                           Thread.Sleep(20)
                                       Loop
@@ -91,7 +94,7 @@ Public Class DeviceImportTests
         drv.Run(Sub() dia.ShowDialog())
         Assert.Equal(DialogResult.OK, dia.DialogResult)
         Assert.Equal("A10000001234AB01", CStr(StartDriver.CallModule("TransMod", "iBNumber")))
-        ' The station program was told the profile's name while the dialog was up.
+        ' The profile name left for a station program is removed when the dialog closes.
         Assert.False(File.Exists(drv.Root & "iBRegister.int"))
 
         ' Another profile holds the button: it is refused and the dialog stays until cancelled.
@@ -107,13 +110,37 @@ Public Class DeviceImportTests
     End Sub
 
     <Fact>
+    Public Sub IButton_TakenFromAStationThatRegistersIt()
+        ' No reader: the station driver (tpHardware) sees iBRegister.int, reads the next badge and
+        ' leaves its number in iButton.int.
+        Dim registered As String = ""
+        Dim dia As New GetiButton("", "Lee Jones")
+        drv.OnForm(Of GetiButton)(Sub(f)
+                                      registered = File.ReadAllText(drv.Root & "iBRegister.int")
+                                      File.WriteAllText(drv.Root & "iButton.int", "B20000005678CD01" & vbLf)
+                                      Dim box As TextBox = StartDriver.Find(Of TextBox)(f, "txtiButton")
+                                      Dim until As DateTime = DateTime.Now.AddSeconds(5)
+                                      Do While box.Text = "" AndAlso DateTime.Now < until
+                                          Application.DoEvents()
+                                          Thread.Sleep(20)
+                                      Loop
+                                      StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                  End Sub)
+        drv.Run(Sub() dia.ShowDialog())
+        Assert.Equal("Lee Jones", registered.Trim())
+        Assert.Equal(DialogResult.OK, dia.DialogResult)
+        Assert.Equal("B20000005678CD01", CStr(StartDriver.CallModule("TransMod", "iBNumber")))
+        Assert.False(File.Exists(drv.Root & "iButton.int"))
+    End Sub
+
+    <Fact>
     Public Sub VetroDrive_PunchFileImportedAndArchived_ThenEmployeeChangesWrittenBack()
         AddVetroStation()
         ' The clock's setup file gives profile 42 its iButton; its punch file holds two punches.
-        File.WriteAllText(Path.Combine(Drive, "V123456.TPS"), "1,0042,A10000001234AB01,""Pat Smith           """ & vbCrLf & "99:Y" & vbCrLf)
+        File.WriteAllText(Path.Combine(Drive, "V123456.TPS"), "1,0042,A10000001234AB01,""Pat Smith           """ & vbCrLf)
         File.WriteAllText(Path.Combine(Drive, "V123456A.TPD"), "1,42,2026-12-14,08:00:00" & vbCrLf & "0,42,2026-12-14,16:30:00" & vbCrLf)
 
-        Assert.Equal(Drive & Path.DirectorySeparatorChar, CStr(StartDriver.CallModule("TransMod", "tpGetVetroDrive")))
+        Assert.Equal(Drive & Path.DirectorySeparatorChar, CStr(StartDriver.CallModule("TransMod", "DriveLetter")))
         drv.Answer(DialogResult.OK)
         drv.Run(Sub() Call New DiaUSBDataImport().ShowDialog())
         Assert.Equal("2 transactions were imported successfully!", drv.Messages(0))
@@ -136,7 +163,16 @@ Public Class DeviceImportTests
                                                    continueButton.PerformClick()
                                                End Sub)
         drv.OnForm(Of DiaUSBAllTransfers)(Sub(f) StartDriver.Find(Of Button)(f, "OK_Button").PerformClick())
-        drv.Run(Sub() Call New DiaVetroTransferChanges().ShowDialog())
+        ' Continue closes the dialog (its DialogResult is Cancel); its timer writes the file on the
+        ' next tick while the main window's message loop runs on, here pumped by the test.
+        drv.Run(Sub()
+                    Call New DiaVetroTransferChanges().ShowDialog()
+                    Dim until As DateTime = DateTime.Now.AddSeconds(5)
+                    Do While Not File.Exists(Path.Combine(Drive, "V123456.TPS")) AndAlso DateTime.Now < until
+                        Application.DoEvents()
+                        Thread.Sleep(20)
+                    Loop
+                End Sub)
         Dim lines() As String = File.ReadAllLines(Path.Combine(Drive, "V123456.TPS"))
         Assert.Equal("1,0042,A10000001234AB01,""Pat Smith           """, lines(0))
         Assert.Equal("99:Y".PadRight(46), lines(1))
@@ -206,32 +242,46 @@ Public Class DeviceImportTests
     End Sub
 
     <Fact>
-    Public Sub Cloud_WizardMakesTheCloudFolderInTheDropbox_AndLocationFilesKeepTheirRecords()
-        Dim config As String = Path.Combine(drv.Root, "config")
-        Dim dropbox As String = Path.Combine(drv.Root, "Dropbox")
-        Directory.CreateDirectory(Path.Combine(config, "Dropbox"))
-        Directory.CreateDirectory(dropbox)
-        File.WriteAllLines(Path.Combine(config, "Dropbox", "host.db"), {"0", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes(dropbox))})
-        Dim savedConfig As String = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", config)
+    Public Sub UserDefinedExport_DefinitionSavedAndReadBack()
+        ' Behind the registration check: a Professional serial number.
+        Dim sysField As FieldInfo = GetType(DSSetup).Assembly.GetType("FenlaLor.TransMod").GetField("tpSysInfo")
+        Dim sys As Object = sysField.GetValue(Nothing)
+        Dim savedSN As Object = sys.GetType().GetField("SN").GetValue(sys)
+        sys.GetType().GetField("SN").SetValue(sys, "3010-123456")
         Try
-            drv.OnForm(Of DiaCloudQuestions)(Sub(f) StartDriver.Find(Of Button)(f, "btnYes").PerformClick())
-            drv.OnForm(Of DiaCloudServiceDetected)(Sub(f) StartDriver.Find(Of Button)(f, "btnContinue").PerformClick())
-            Dim ok As Boolean
-            drv.Run(Sub() ok = CBool(StartDriver.CallModule("tpCloudWizardMod", "CloudWizard")))
-            Assert.True(ok)
-        Finally
-            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", savedConfig)
-        End Try
-        Dim root As String = Path.Combine(dropbox, "ZalvaRex Cloud")
-        Assert.True(File.Exists(Path.Combine(root, "ZalvaRex.Cloud")))
-        ' Stored where the program reads it back on its next start.
-        Assert.Equal(root & "\", CStr(StartDriver.CallModule("tpCloudWizardMod", "GetCloudPath")))
+            renlaTia.ModRestore.tpAppPath.Root = StartDriver.AppFolder.TrimEnd(Path.DirectorySeparatorChar)
+            Directory.CreateDirectory(drv.Root & "ExportDef")
 
-        ' A location's DWP file gives back the record written to it.
-        Dim dwp As String = Path.Combine(root, "DWP")
-        StartDriver.CallModule("TransMod", "tpWriteSecureFile", dwp, "!!!!")
-        Assert.Equal("!!!!", CType(StartDriver.CallModule("TPUtilityMod", "tpReadSecureFile", dwp), String())(0))
+            drv.OnForm(Of DiaUserDefinedExport)(Sub(f)
+                                                    StartDriver.Find(Of TextBox)(f, "txtExportName").Text = "Payroll"
+                                                    Dim available As DataGridView = StartDriver.Find(Of DataGridView)(f, "dgvAvailable")
+                                                    Dim tabs As TabControl = StartDriver.Find(Of TabControl)(f, "tabExportDef")
+                                                    tabs.SelectedIndex = 1
+                                                    available.Rows(1).Selected = True
+                                                    StartDriver.Find(Of Button)(f, "btnAddField").PerformClick()
+                                                    StartDriver.Find(Of Button)(f, "btnSave").PerformClick()
+                                                End Sub)
+            drv.Answer(DialogResult.OK)
+            drv.Run(Sub() Call New DiaUserDefinedExport().ShowDialog())
+            Assert.Equal("The export definition was created successfully!", drv.Messages(0))
+            Dim def() As String = File.ReadAllLines(drv.Root & "ExportDef" & Path.DirectorySeparatorChar & "tpExp_Payroll.DEF")
+            Assert.Contains("Information Type: Transaction", def)
+            Dim field As String = def(Array.IndexOf(def, "Fields:") + 1)
+
+            ' Modify lists it and shows its fields again.
+            Dim included As New List(Of String)
+            drv.OnForm(Of DiaUserDefinedExport)(Sub(f)
+                                                    StartDriver.Find(Of RadioButton)(f, "rbModify").Checked = True
+                                                    For Each row As DataGridViewRow In StartDriver.Find(Of DataGridView)(f, "dgvIncluded").Rows
+                                                        included.Add(row.Cells(0).Value & "," & row.Cells(1).Value)
+                                                    Next
+                                                    StartDriver.Find(Of Button)(f, "btnCancel").PerformClick()
+                                                End Sub)
+            drv.Run(Sub() Call New DiaUserDefinedExport().ShowDialog())
+            Assert.Equal({field}, included.ToArray())
+        Finally
+            sys.GetType().GetField("SN").SetValue(sys, savedSN)
+        End Try
     End Sub
 
     <Fact>

@@ -140,6 +140,10 @@ Public Class StartDriver
 
     Public Sub Dispose() Implements IDisposable.Dispose
         m_Timer.Dispose()
+        ' The next test starts from the system record a new process has.
+        Dim transMod As Type = GetType(FenlaLor.SelectLanguage).Assembly.GetType("FenlaLor.TransMod")
+        transMod.GetField("tpSysInfo").SetValue(Nothing, Activator.CreateInstance(transMod.GetNestedType("tpSystem")))
+        renlaTia.ModRestore.tpSysInfo = New renlaTia.ModRestore.tpSystemInfo_Rec
         Try
             Directory.Delete(Root, True)
         Catch
