@@ -125,12 +125,12 @@ Partial Public Class AddOrEditShift
 
                 ' The day's times load only when the day handler, called directly with Nothing as
                 ' event args, returns True after Checked is set from the row.
-                dtpSbMon.Text = bsTblShift.Current.Item("BeginMon")
-                dtpSeMon.Text = bsTblShift.Current.Item("EndMon")
+                dtpSbMon.Value = bsTblShift.Current.Item("BeginMon")
+                dtpSeMon.Value = bsTblShift.Current.Item("EndMon")
 
                 If enableLunches Then
-                    dtpLbMon.Text = bsTblShift.Current.Item("LunchBeginMon")
-                    dtpLeMon.Text = bsTblShift.Current.Item("LunchEndMon")
+                    dtpLbMon.Value = bsTblShift.Current.Item("LunchBeginMon")
+                    dtpLeMon.Value = bsTblShift.Current.Item("LunchEndMon")
                 End If
                 ' Shift lengths are computed only after both the shift times and any lunch times
                 ' for this day are in place.
@@ -141,13 +141,13 @@ Partial Public Class AddOrEditShift
             cboxTuesday.Checked = bsTblShift.Current.Item("EnableTue")
 
             If anyCboxDay_click(cboxTuesday, Nothing) = True Then
-                ' Assigning Text makes the picker parse the stored value.
-                dtpSbTue.Text = bsTblShift.Current.Item("BeginTue")
-                dtpSeTue.Text = bsTblShift.Current.Item("EndTue")
+                ' Assigning Value sets the picker to the stored time.
+                dtpSbTue.Value = bsTblShift.Current.Item("BeginTue")
+                dtpSeTue.Value = bsTblShift.Current.Item("EndTue")
 
                 If enableLunches Then
-                    dtpLbTue.Text = bsTblShift.Current.Item("LunchBeginTue")
-                    dtpLeTue.Text = bsTblShift.Current.Item("LunchEndTue")
+                    dtpLbTue.Value = bsTblShift.Current.Item("LunchBeginTue")
+                    dtpLeTue.Value = bsTblShift.Current.Item("LunchEndTue")
                 End If
                 SetShiftLengths(sender, 1)
 
@@ -157,12 +157,12 @@ Partial Public Class AddOrEditShift
 
             If anyCboxDay_click(cboxWednesday, Nothing) = True Then
 
-                dtpSbWed.Text = bsTblShift.Current.Item("BeginWed")
-                dtpSeWed.Text = bsTblShift.Current.Item("EndWed")
+                dtpSbWed.Value = bsTblShift.Current.Item("BeginWed")
+                dtpSeWed.Value = bsTblShift.Current.Item("EndWed")
 
                 If enableLunches Then
-                    dtpLbWed.Text = bsTblShift.Current.Item("LunchBeginWed")
-                    dtpLeWed.Text = bsTblShift.Current.Item("LunchEndWed")
+                    dtpLbWed.Value = bsTblShift.Current.Item("LunchBeginWed")
+                    dtpLeWed.Value = bsTblShift.Current.Item("LunchEndWed")
                 End If
                 SetShiftLengths(sender, 2)
             End If
@@ -171,12 +171,12 @@ Partial Public Class AddOrEditShift
             cboxThursday.Checked = bsTblShift.Current.Item("EnableThu")
 
             If anyCboxDay_click(cboxThursday, Nothing) = True Then
-                dtpSbThu.Text = bsTblShift.Current.Item("BeginThu")
-                dtpSeThu.Text = bsTblShift.Current.Item("EndThu")
+                dtpSbThu.Value = bsTblShift.Current.Item("BeginThu")
+                dtpSeThu.Value = bsTblShift.Current.Item("EndThu")
 
                 If enableLunches Then
-                    dtpLbThu.Text = bsTblShift.Current.Item("LunchBeginThu")
-                    dtpLeThu.Text = bsTblShift.Current.Item("LunchEndThu")
+                    dtpLbThu.Value = bsTblShift.Current.Item("LunchBeginThu")
+                    dtpLeThu.Value = bsTblShift.Current.Item("LunchEndThu")
                 End If
 
                 SetShiftLengths(sender, 3)
@@ -187,12 +187,12 @@ Partial Public Class AddOrEditShift
 
             If anyCboxDay_click(cboxFriday, Nothing) = True Then
 
-                dtpSbFri.Text = bsTblShift.Current.Item("BeginFri")
-                dtpSeFri.Text = bsTblShift.Current.Item("EndFri")
+                dtpSbFri.Value = bsTblShift.Current.Item("BeginFri")
+                dtpSeFri.Value = bsTblShift.Current.Item("EndFri")
 
                 If enableLunches Then
-                    dtpLbFri.Text = bsTblShift.Current.Item("LunchBeginFri")
-                    dtpLeFri.Text = bsTblShift.Current.Item("LunchEndFri")
+                    dtpLbFri.Value = bsTblShift.Current.Item("LunchBeginFri")
+                    dtpLeFri.Value = bsTblShift.Current.Item("LunchEndFri")
                 End If
 
                 SetShiftLengths(sender, 4)
@@ -202,13 +202,13 @@ Partial Public Class AddOrEditShift
             cboxSaturday.Checked = bsTblShift.Current.Item("EnableSat")
 
             If anyCboxDay_click(cboxSaturday, Nothing) = True Then
-                dtpSbSat.Text = bsTblShift.Current.Item("BeginSat")
-                dtpSeSat.Text = bsTblShift.Current.Item("EndSat")
+                dtpSbSat.Value = bsTblShift.Current.Item("BeginSat")
+                dtpSeSat.Value = bsTblShift.Current.Item("EndSat")
 
 
                 If enableLunches Then
-                    dtpLbSat.Text = bsTblShift.Current.Item("LunchBeginSat")
-                    dtpLeSat.Text = bsTblShift.Current.Item("LunchEndSat")
+                    dtpLbSat.Value = bsTblShift.Current.Item("LunchBeginSat")
+                    dtpLeSat.Value = bsTblShift.Current.Item("LunchEndSat")
                 End If
 
                 SetShiftLengths(sender, 5)
@@ -219,12 +219,12 @@ Partial Public Class AddOrEditShift
 
             If anyCboxDay_click(cboxSunday, Nothing) = True Then
 
-                dtpSbSun.Text = bsTblShift.Current.Item("BeginSun")
-                dtpSeSun.Text = bsTblShift.Current.Item("EndSun")
+                dtpSbSun.Value = bsTblShift.Current.Item("BeginSun")
+                dtpSeSun.Value = bsTblShift.Current.Item("EndSun")
 
                 If enableLunches Then
-                    dtpLbSun.Text = bsTblShift.Current.Item("LunchBeginSun")
-                    dtpLeSun.Text = bsTblShift.Current.Item("LunchEndSun")
+                    dtpLbSun.Value = bsTblShift.Current.Item("LunchBeginSun")
+                    dtpLeSun.Value = bsTblShift.Current.Item("LunchEndSun")
                 End If
 
                 SetShiftLengths(sender, 6)

@@ -410,7 +410,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub dgvTrans_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvTrans.CellFormatting
-        If e.RowIndex < 0 OrElse tpMod.tpReportShow_F Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
         Dim rwTrans As DataRowView = TryCast(dgvTrans.Rows(e.RowIndex).DataBoundItem, DataRowView)
         If rwTrans Is Nothing Then Exit Sub
         Dim dgvColumnName As String = dgvTrans.Columns(e.ColumnIndex).Name

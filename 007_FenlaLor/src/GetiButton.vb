@@ -91,9 +91,10 @@ Public Class GetiButton
             End With
         End If
         ' Me.Close does not leave this method, so every accepted branch above falls through to
-        ' here. The tap watch is stopped and the tap file is cleared before the result is
+        ' here. The tap watch and the station poll are stopped and the tap file is cleared before the result is
         ' returned.
         tmrTapWatch.Enabled = False
+        tmrFromStation.Enabled = False
         fswTap.EnableRaisingEvents = False
         tpDeleteiBfile()
         DialogResult = Windows.Forms.DialogResult.OK
@@ -153,6 +154,7 @@ Public Class GetiButton
         File.Delete(TPDataPath.Root & "iButton.int")
         File.Delete(TPDataPath.Root & "iBRegister.int")
         tmrTapWatch.Enabled = False
+        tmrFromStation.Enabled = False
         fswTap.EnableRaisingEvents = False
         tpDeleteiBfile()
         DialogResult = Windows.Forms.DialogResult.Cancel

@@ -89,7 +89,7 @@ Partial Public Class ModifyInsertedTimeAmount
 
         transType = bsTblTransactions.Current.Item("TransType")
 
-        dtpTransTime.Text = transDate.TimeOfDay.Hours.ToString & ":" & transDate.TimeOfDay.Minutes.ToString
+        dtpTransTime.Value = dtpTransTime.Value.Date.Add(New TimeSpan(transDate.TimeOfDay.Hours, transDate.TimeOfDay.Minutes, 0))
 
         origTransType = transType
 

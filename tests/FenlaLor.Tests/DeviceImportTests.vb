@@ -78,6 +78,7 @@ Public Class DeviceImportTests
         Dim reader As String = Path.Combine(drv.Root, "reader.txt")
         File.WriteAllText(reader, "A10000001234AB01")
         Environment.SetEnvironmentVariable("IBFS32_STANDIN_IN", reader)
+        GetType(DSSetup).Assembly.GetType("FenlaLor.TransMod").GetField("iBNumber").SetValue(Nothing, "")
 
         Dim dia As New GetiButton("", "Pat Smith")
         drv.OnForm(Of GetiButton)(Sub(f)
@@ -114,6 +115,7 @@ Public Class DeviceImportTests
         ' No reader: the station driver (tpHardware) sees iBRegister.int, reads the next badge and
         ' leaves its number in iButton.int.
         Dim registered As String = ""
+        GetType(DSSetup).Assembly.GetType("FenlaLor.TransMod").GetField("iBNumber").SetValue(Nothing, "")
         Dim dia As New GetiButton("", "Lee Jones")
         drv.OnForm(Of GetiButton)(Sub(f)
                                       registered = File.ReadAllText(drv.Root & "iBRegister.int")

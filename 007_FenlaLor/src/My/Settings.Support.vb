@@ -3,11 +3,11 @@ Namespace My
     Partial Friend NotInheritable Class MySettings
 
         ''' <summary>
-        ''' The SMTP server DiaEmailSupport sends the support request through (a run or test points it
-        ''' at a local server).
+        ''' The SMTP server DiaEmailSupport sends the support request through: a local server unless
+        ''' user.config names another.
         ''' </summary>
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("mail.supportdesk.example")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")> _
         Public Property SupportMailServer() As String
             Get
                 Return CType(Me("SupportMailServer"), String)
