@@ -71,15 +71,6 @@ Partial Public Class AddOrEditShift
         nudDeduction.Enabled = chkDeduction.Checked
     End Sub
 
-    ''' <summary>
-    ''' ExcessTime is the break allowed plus the deduction beyond it, as Load splits it back.
-    ''' </summary>
-    Private Sub nudBreak_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudBreaktime.ValueChanged, nudDeduction.ValueChanged
-        If Not doneLoading OrElse bsTblShift.Current Is Nothing Then Exit Sub
-        bsTblShift.Current.Item("BreakTime") = CInt(nudBreaktime.Value)
-        bsTblShift.Current.Item("ExcessTime") = CInt(nudBreaktime.Value + nudDeduction.Value)
-    End Sub
-
     Private Sub cbSnap_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbBeforeShiftInSnap.CheckedChanged, cbAfterShiftInSnap.CheckedChanged, cbBeforeShiftOutSnap.CheckedChanged, cbAfterShiftOutSnap.CheckedChanged, cbBeforeLunchInSnap.CheckedChanged, cbAfterLunchInSnap.CheckedChanged, cbBeforeLunchOutSnap.CheckedChanged, cbAfterLunchOutSnap.CheckedChanged
         numUDSnapBeforeShiftIn.Enabled = cbBeforeShiftInSnap.Checked
         numUDSnapAfterShiftIn.Enabled = cbAfterShiftInSnap.Checked
