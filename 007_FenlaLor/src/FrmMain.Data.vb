@@ -28,6 +28,8 @@ Partial Public Class FrmMain
         If ta2700 IsNot Nothing Then
             ta2700.Connection.ConnectionString = My.Settings.tpNetworkConnectionString
         End If
+        ' 008's EditAdministrator (Login Account Setup) reads its own setting.
+        Global.tpConvert2.My.MySettings.Default("tpDataConnectionString") = mainConnection
     End Sub
 
 End Class

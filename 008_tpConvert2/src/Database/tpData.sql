@@ -1,6 +1,7 @@
 -- The blank TPData.mdb that the converter copies into the new data folder (FrmMain: "Copy Blank TPDATA.MDB").
 -- Tables and columns: the typed DataSet dsTPDataSet and dsCurrent.tblAccessUsers (database version 4.1, before
--- the 4.x upgrade DDL of the main program). No rows: the conversion writes every row, index 1 included.
+-- the 4.x upgrade DDL of the main program, so with the columns of its 4.1 step and tblTotals as the later steps
+-- find it). No rows: the conversion writes every row, index 1 included.
 -- Built into <output>\Database\tpData.mdb of this program with sqlite3 (see tpConvert2.vbproj).
 
 CREATE TABLE [tblCompany] (
@@ -336,7 +337,11 @@ CREATE TABLE [tblShift] (
     [AutoTimeTilLunch] DATETIME,
     [AutoLunchLen] DATETIME,
     [SortPriority] INTEGER,
-    [Deleted] YESNO
+    [Deleted] YESNO,
+    [BreakTime] INTEGER,
+    [EnableIgnore] YESNO,
+    [ExcessTime] INTEGER,
+    [EnableExcess] YESNO
 );
 
 CREATE TABLE [tblSystem] (
@@ -429,4 +434,20 @@ CREATE TABLE [tblAccessUsers] (
     [AccessShift] YESNO,
     [AccessLocation] YESNO,
     [SortPriority] INTEGER
+);
+
+CREATE TABLE [tblTotals] (
+    [idxTotals] DOUBLE PRIMARY KEY,
+    [ptrProfile] DOUBLE,
+    [ClockedTotal] INTEGER,
+    [HolTotal] INTEGER,
+    [VacTotal] INTEGER,
+    [SickTotal] INTEGER,
+    [PTOTotal] INTEGER,
+    [JuryTotal] INTEGER,
+    [BereavementTotal] INTEGER,
+    [RegularTotal] INTEGER,
+    [OT1] INTEGER,
+    [OT2] INTEGER,
+    [OT3] INTEGER
 );
