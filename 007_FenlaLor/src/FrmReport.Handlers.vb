@@ -20,6 +20,21 @@ Partial Public Class FrmReport
         For Each row As DataRow In Me.DSReports.tblTransactions1.Select(RangeFilter)
             Me.DSReports.tblTransactions1.Rows.Remove(row)
         Next
+        ' No Transactions: each profile without a transaction in the range still gets a row, with
+        ' no times or totals, so the reports list it too (the summaries with zero totals).
+        If chkNoTrans.Checked Then
+            For Each pro As DSReports.tblProfileRow In Me.DSReports.tblProfile.Select("Deleted = False")
+                If Me.DSReports.tblTransactions1.Select("ptrProfile = " & pro.idxProfile).Length = 0 Then
+                    Dim row As DataRow = Me.DSReports.tblTransactions1.NewRow
+                    row("idxTransaction") = -pro.idxProfile
+                    row("ptrProfile") = pro.idxProfile
+                    For Each col As String In New String() {"NameLong", "UserID", "PayRate", "NameCompany", "NameLocation", "NameDepartment", "NameShift", "NamePayType"}
+                        row(col) = pro(col)
+                    Next
+                    Me.DSReports.tblTransactions1.Rows.Add(row)
+                End If
+            Next
+        End If
 
         Select Case RptType
             Case "SumShort"
@@ -64,7 +79,7 @@ Partial Public Class FrmReport
         btnRefresh.PerformClick()
     End Sub
 
-    ''' <summary>The rules choice and the flags are read by the report's formulas.</summary>
+    ''' <summary>The rules choice and the flags are read by the report's formulas, No Transactions by the refresh.</summary>
     Private Sub Options_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxRules.SelectedIndexChanged, _
         chkNoTrans.CheckedChanged, chkPageBreak.CheckedChanged, chkShowPayrate.CheckedChanged, _
         chkEmployeeSignature.CheckedChanged, chkSupervisorSignature.CheckedChanged

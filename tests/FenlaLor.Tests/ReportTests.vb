@@ -289,4 +289,20 @@ Public Class ReportTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub NoTransactionsListsProfilesWithoutTransactions()
+        Dim factory As DbProviderFactory = DbProviderFactories.GetFactory("Mono.Data.Sqlite")
+        Using cn As DbConnection = factory.CreateConnection()
+            cn.ConnectionString = "Data Source=" & dbPath
+            cn.Open()
+            Exec(cn, "UPDATE tblTransactions SET Deleted = 1 WHERE ptrProfile = 3")
+        End Using
+        Dim frm As FrmReport = Open("SumShort")
+        Assert.DoesNotContain(Names(2), Page(frm))
+        Ctl(Of CheckBox)(frm, "chkNoTrans").Checked = True
+        Dim text As String = Page(frm)
+        Assert.Contains(Names(2).PadRight(28) & "0.00", text)
+        Assert.Contains("85.00", text)
+    End Sub
+
 End Class
