@@ -47,15 +47,7 @@ Public Class DeviceImportTests
 
     ''' <summary>SQL straight on the SQLite file behind the .mdb, as the Jet stand-in opens it.</summary>
     Private Function Sql(ByVal db As String, ByVal text As String) As Object
-        Dim factory As Common.DbProviderFactory = Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite")
-        Using cn As Common.DbConnection = factory.CreateConnection()
-            cn.ConnectionString = "Data Source=" & drv.Root & db
-            cn.Open()
-            Using cmd As Common.DbCommand = cn.CreateCommand()
-                cmd.CommandText = text
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
+        Return StartDriver.Sql(drv.Root & db, text)
     End Function
 
     Private Function TransCount() As Integer

@@ -56,14 +56,7 @@ Public Class DeviceMainTests
     End Sub
 
     Private Function Sql(ByVal db As String, ByVal text As String) As Object
-        Using cn As Common.DbConnection = Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
-            cn.ConnectionString = "Data Source=" & drv.Root & db
-            cn.Open()
-            Using cmd As Common.DbCommand = cn.CreateCommand()
-                cmd.CommandText = text
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
+        Return StartDriver.Sql(drv.Root & db, text)
     End Function
 
     Private Function Item(ByVal name As String) As ToolStripMenuItem

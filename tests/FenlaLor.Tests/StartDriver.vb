@@ -150,4 +150,22 @@ Public Class StartDriver
         End Try
     End Sub
 
+    ''' <summary>One statement on the SQLite file behind the Jet stand-in, values as parameters.</summary>
+    Public Shared Function Sql(ByVal file As String, ByVal text As String, ParamArray values() As Object) As Object
+        Using cn As Common.DbConnection = Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
+            cn.ConnectionString = "Data Source=" & file
+            cn.Open()
+            Using cmd As Common.DbCommand = cn.CreateCommand()
+                cmd.CommandText = text
+                For Each value As Object In values
+                    Dim parameter As Common.DbParameter = cmd.CreateParameter()
+                    parameter.ParameterName = "@p" & cmd.Parameters.Count
+                    parameter.Value = value
+                    cmd.Parameters.Add(parameter)
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
 End Class
