@@ -147,6 +147,8 @@ Public Class DriverHarness
         m_Timer.Start()
         Main.Show()
         WaitFor(Function() USBDriver.Connected_F AndAlso USBDriver.USBStarted_F, 10)
+        ' The terminal is ready for punches once the driver has identified it and sent it the time.
+        WaitFor(Function() Frames().Any(Function(f) f.Cmd = &H3), 15)
     End Sub
 
     ''' <summary>The program's USB driver object (module tpUSBDriverCommon).</summary>
