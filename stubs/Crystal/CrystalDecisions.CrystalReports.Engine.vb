@@ -65,26 +65,33 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         End Property
     End Class
 
-    ''' <summary>Fields found by name (any case) or by position.</summary>
-    Public Class FieldDefinitions
+    ''' <summary>Items found by name (any case) or by position.</summary>
+    Public MustInherit Class NamedItems(Of T)
         Implements IEnumerable
 
-        Private ReadOnly m_Items As New List(Of FieldDefinition)
+        Private ReadOnly m_Items As New List(Of T)
+        Private ReadOnly m_Kind As String
+        Private ReadOnly m_NameOf As Func(Of T, String)
 
-        Friend Sub Add(ByVal item As FieldDefinition)
+        Protected Sub New(ByVal kind As String, ByVal nameOfItem As Func(Of T, String))
+            m_Kind = kind
+            m_NameOf = nameOfItem
+        End Sub
+
+        Friend Sub Add(ByVal item As T)
             m_Items.Add(item)
         End Sub
 
-        Default Public ReadOnly Property Item(ByVal name As String) As FieldDefinition
+        Default Public ReadOnly Property Item(ByVal name As String) As T
             Get
-                For Each f As FieldDefinition In m_Items
-                    If String.Equals(f.Name, name, StringComparison.OrdinalIgnoreCase) Then Return f
+                For Each i As T In m_Items
+                    If String.Equals(m_NameOf(i), name, StringComparison.OrdinalIgnoreCase) Then Return i
                 Next
-                Throw New ArgumentException("Invalid field name: " & name)
+                Throw New ArgumentException("Invalid " & m_Kind & " name: " & name)
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As FieldDefinition
+        Default Public ReadOnly Property Item(ByVal index As Integer) As T
             Get
                 Return m_Items(index)
             End Get
@@ -101,39 +108,20 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         End Function
     End Class
 
-    Public Class FormulaFieldDefinitions
-        Implements IEnumerable
+    Public Class FieldDefinitions
+        Inherits NamedItems(Of FieldDefinition)
 
-        Private ReadOnly m_Items As New List(Of FormulaFieldDefinition)
-
-        Friend Sub Add(ByVal item As FormulaFieldDefinition)
-            m_Items.Add(item)
+        Public Sub New()
+            MyBase.New("field", Function(i) i.Name)
         End Sub
+    End Class
 
-        Default Public ReadOnly Property Item(ByVal name As String) As FormulaFieldDefinition
-            Get
-                For Each f As FormulaFieldDefinition In m_Items
-                    If String.Equals(f.Name, name, StringComparison.OrdinalIgnoreCase) Then Return f
-                Next
-                Throw New ArgumentException("Invalid formula name: " & name)
-            End Get
-        End Property
+    Public Class FormulaFieldDefinitions
+        Inherits NamedItems(Of FormulaFieldDefinition)
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As FormulaFieldDefinition
-            Get
-                Return m_Items(index)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return m_Items.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Items.GetEnumerator()
-        End Function
+        Public Sub New()
+            MyBase.New("formula", Function(i) i.Name)
+        End Sub
     End Class
 
     Public Class Table
@@ -158,38 +146,11 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class Tables
-        Implements IEnumerable
+        Inherits NamedItems(Of Table)
 
-        Private ReadOnly m_Items As New List(Of Table)
-
-        Friend Sub Add(ByVal item As Table)
-            m_Items.Add(item)
+        Public Sub New()
+            MyBase.New("table", Function(i) i.Name)
         End Sub
-
-        Default Public ReadOnly Property Item(ByVal name As String) As Table
-            Get
-                For Each t As Table In m_Items
-                    If String.Equals(t.Name, name, StringComparison.OrdinalIgnoreCase) Then Return t
-                Next
-                Throw New ArgumentException("Invalid table name: " & name)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As Table
-            Get
-                Return m_Items(index)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return m_Items.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Items.GetEnumerator()
-        End Function
     End Class
 
     Public Class Database
