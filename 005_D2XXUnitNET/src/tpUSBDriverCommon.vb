@@ -345,22 +345,13 @@ Module tpUSBDriverCommon
         For JJ = 9 To 12
             STR_Rcvd = STR_Rcvd & Chr(USBDriver.Packet(JJ))
         Next
-        ' The four ASCII characters in bytes 9-12 are compared with the stored Integer PIN. The
-        ' string side is converted to a number for the comparison, so "0123" matches 123. The
-        ' station is marked active whether or not the PIN matches.
+        ' The four ASCII characters in bytes 9-12 are compared with the profile's PIN as four
+        ' digits, so "0123" matches 123. The station is marked active whether or not the PIN
+        ' matches.
         If StnInfo.EmpRec.PIN_No = STR_Rcvd Then
             'Correct PIN
             Status = StnInfo.EmpRec.Status & StnInfo.EmpRec.Name 'LCD_Line1
-            LCD2 = StnInfo.EmpRec.LCD2
-            If tpStnOpt(0).Hours Then
-                ' Accumulated minutes pass through TPRoundAfter and are shown as hours with two
-                ' decimals, e.g. 450 minutes gives "7.50". An Exceptions flag of "*" replaces the
-                ' figure with dashes.
-                AR = tpGetAccumulatedHours(tpDataPath.Root & "\Trans\AccHours.Int", StnInfo.RN)
-                'display accumulated hours
-                StnInfo.EmpRec.LCD2 = AR.Exceptions & "Hours: " & Format(TPRoundAfter(AR.Acc_Mins) / 60, "Fixed") & "  "
-                If AR.Exceptions = "*" Then StnInfo.EmpRec.LCD2 = "  Hours: --.--  "
-            End If
+            ' The second line (hours, when shown) is the one the ID or badge packet worked out.
             LCD2 = StnInfo.EmpRec.LCD2.PadLeft(16)
             If tpStnOpt(0).Messaging Then
                 'Messaging routine
@@ -385,6 +376,8 @@ Module tpUSBDriverCommon
             Status = " Access Denied! "
             LCD2 = "                "
             Action = 3
+            ' The row the ID or badge packet prepared is dropped, so no IN or OUT follows.
+            tpASCIIFileMod.rowTrans = Nothing
             StnInfo.Active_F = True
             CheckSum = 4
         End If
@@ -393,6 +386,19 @@ Module tpUSBDriverCommon
         TX_Pkt = Status & LCD2 & Chr(TimeOut) & Chr(Action) & Chr(CheckSum) & Chr(DataLength)
         USBDriver.tpSendPacket(2800, 0, TP_txDISP_CMD, CStr(TX_Pkt))
     End Function
+
+    ''' <summary>
+    ''' With PIN on, the ID or badge reply shows only the name; the profile's PIN and the status and
+    ''' second line worked out for it wait in the station record for the PIN packet.
+    ''' </summary>
+    Private Sub tpHoldForPIN(ByRef StnInfo As Stn_Rec, ByRef Status As String, ByRef LCD2 As String)
+        StnInfo.EmpRec.PIN_No = Format(tpASCIIFileMod.rowProfile("PIN"), "0000")
+        StnInfo.EmpRec.Status = Left(Status, 1)
+        StnInfo.EmpRec.Name = Mid(Status, 2).PadRight(15)
+        StnInfo.EmpRec.LCD2 = LCD2
+        Status = " " & tpASCIIFileMod.rowProfile("NameDisplay")
+        LCD2 = "                "
+    End Sub
 
     ''' <summary>
     ''' Always twelve hex characters, with each byte zero padded, e.g. byte 10 gives "0A".
@@ -499,8 +505,6 @@ Module tpUSBDriverCommon
                 tpASCIIFileMod.dtTrans = dstpData.tblTransactions
                 Status = " " & tpASCIIFileMod.rowProfile.Item("NameDisplay")
 
-                If tpStnOpt(0).PIN Then
-                Else
                     Profile_Idx = tpASCIIFileMod.rowProfile.Item("idxProfile")
                     tpASCIIFileMod.taTrans.FillByLastRecord(dstpData.tblTransactions, Profile_Idx)
                     tpASCIIFileMod.dtTrans = dstpData.tblTransactions
@@ -592,7 +596,6 @@ Module tpUSBDriverCommon
                     End If
                     If tpStnOpt(0).Messaging Then
                     End If
-                End If
 
                 ' A new transaction row is prefilled but not added to the table. The IN or OUT key
                 ' handler that follows completes, adds and saves it, so a badge read on its own
@@ -606,6 +609,7 @@ Module tpUSBDriverCommon
                 StnInfo.Active_F = True
 
                 CheckSum = 3
+                If tpStnOpt(0).PIN Then tpHoldForPIN(StnInfo, Status, LCD2)
             Else
                 Status = "    INVALID     "
                 LCD2 = "     ENTRY!     "
@@ -864,10 +868,6 @@ Module tpUSBDriverCommon
                     StnInfo.Trans_Type = "01"
                     Status = " " & tpASCIIFileMod.rowProfile("NameDisplay")
 
-                    ' With PIN on, nothing is looked up or prepared here, and the reply shows the
-                    ' name over a blank line.
-                    If tpStnOpt(0).PIN Then
-                    Else
 
                         Profile_Idx = tpASCIIFileMod.rowProfile.Item("idxProfile")
                         tpASCIIFileMod.taTrans.FillByLastRecord(dstpData.tblTransactions, Profile_Idx)
@@ -958,7 +958,7 @@ Module tpUSBDriverCommon
 
                         StnInfo.Active_F = True
                         CheckSum = 3
-                    End If
+                        If tpStnOpt(0).PIN Then tpHoldForPIN(StnInfo, Status, LCD2)
                 Else
                     'Keycode Disabled
                     LCD2 = "Keycode Disabled"

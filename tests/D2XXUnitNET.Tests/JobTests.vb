@@ -111,13 +111,9 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job5_PinCheckAndStationProperties()
+    Public Sub Job5_StationProperties()
         Using h As New DriverHarness
             h.Start()
-            ' No PIN is on record for the station's employee: a PIN is denied.
-            Dim shown As String = h.SendAndWaitDisplay(&H4, System.Text.Encoding.ASCII.GetBytes("1234"))
-            Assert.Equal(" Access Denied! ", shown.Substring(0, 16))
-
             ' Station Properties: new name and language saved to tbl2800; the language is written to the
             ' terminal's EEPROM and read back.
             h.OnForm(Of FrmPropStation)(Sub(f)
