@@ -29,7 +29,7 @@ Public Class FrmDriverMain
     Private Sub FrmDriverMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
             Dim RegKey As Object
-            RegKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+            RegKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
             ' GetValue returns Nothing when the Run entry is absent, and Nothing compares equal to
             ' "" here, so a missing entry leaves the menu unchecked.
             If RegKey.GetValue("TP USB driver") <> "" Then
@@ -72,6 +72,30 @@ Public Class FrmDriverMain
         'but BEFORE ZalvaRex is re-opened, original database will be lost unless file is deleted.
         HandleLastUpdateFile()
 
+        tpOpenDataPath()
+        DoQuit = False
+
+        TxtDebug.Text = ""
+
+        ' The designer starts MenuDebugOn as checked, and this call toggles it. Load therefore
+        ' ends with debug off, the panel hidden and the form at 525 x 235.
+        MenuDebugOn_Click(Me, e)
+
+        TimerStartup.Enabled = True
+        TimerConnectionStatus.Enabled = True
+        ' TimerUSBStart sends nothing until this flag reads True. Until then it only keeps polling
+        ' every 250 ms. It is cleared before the receive thread starts, which sets it.
+        USBDriver.USBStarted_F = False
+        StartUSB()
+
+        TimerUSBStart.Interval = 250
+        TimerUSBStart.Enabled = True
+
+    End Sub
+    ''' <summary>
+    ''' Works on the database of tpDataPath: at the start and after File > Change Data Location.
+    ''' </summary>
+    Private Sub tpOpenDataPath()
         'Check for data access
         If tpCheckDataAccess() = False Then
             NI.Visible = False
@@ -91,6 +115,11 @@ Public Class FrmDriverMain
         My.Settings.Save()
         taProfile.Connection.ConnectionString = My.Settings("tpDataConnectionString")
         taSystem.Connection.ConnectionString = My.Settings("tpDataConnectionString")
+        ' The adapters the packets use keep the database they first opened, so a new path reaches them here.
+        tpASCIIFileMod.taProfile.Connection.ConnectionString = My.Settings("tpDataConnectionString")
+        tpASCIIFileMod.taTrans.Connection.ConnectionString = My.Settings("tpDataConnectionString")
+        tpASCIIFileMod.taShift.Connection.ConnectionString = My.Settings("tpDataConnectionString")
+        tpASCIIFileMod.taCompany.Connection.ConnectionString = My.Settings("tpDataConnectionString")
 
         ' The schema is upgraded before tpGetSystemInformation fills tblSystem, so the fill sees
         ' the columns the upgrade adds.
@@ -104,25 +133,7 @@ Public Class FrmDriverMain
         'Load transtype array
         TPLoadTransTypes()
 
-        DoQuit = False
         tpRead2800Settings()
-
-        TxtDebug.Text = ""
-
-        ' The designer starts MenuDebugOn as checked, and this call toggles it. Load therefore
-        ' ends with debug off, the panel hidden and the form at 525 x 235.
-        MenuDebugOn_Click(Me, e)
-
-        TimerStartup.Enabled = True
-        TimerConnectionStatus.Enabled = True
-        ' TimerUSBStart sends nothing until this flag reads True. Until then it only keeps polling
-        ' every 250 ms. It is cleared before the receive thread starts, which sets it.
-        USBDriver.USBStarted_F = False
-        StartUSB()
-
-        TimerUSBStart.Interval = 250
-        TimerUSBStart.Enabled = True
-
     End Sub
     Function ConnectToDatabase() As Boolean
 
@@ -733,13 +744,16 @@ Public Class FrmDriverMain
     End Sub
 
     Private Sub MenuChangeDataLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuChangeDataLocation.Click
+        Dim DlgDataLocation As New DataLocationOptions
+        DlgDataLocation.ShowDialog()
+        If DlgDataLocation.DialogResult = Windows.Forms.DialogResult.OK Then tpOpenDataPath()
     End Sub
 
     Private Sub MenuStartup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStartup.Click
 
         Dim RegKey As RegistryKey
         Try
-            RegKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+            RegKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
             Dim s As Object = RegKey.GetValue("TP USB driver")
             If MenuStartup.Checked Then
                 MenuStartup.Checked = False
