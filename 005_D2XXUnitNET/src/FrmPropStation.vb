@@ -104,8 +104,9 @@ Public Class FrmPropStation
     ' ------------------------------------------------------------------------------------
 
 
-    Private Sub FrmPropStation_Activated(ByVal Sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub FrmPropStation_Activated(ByVal Sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Shown
 
+        ' Shown fills the dialog when it opens (Mono raises no Activated for a modal dialog).
         ' Gives the terminal time to answer the request sent in Load. Activated runs each time the
         ' form regains focus, so it refills the controls from the driver and overwrites any
         ' unsaved edits.
