@@ -1642,7 +1642,7 @@ Public Module norviVexMod
             AppActivate(id)
         Else
             Try
-                Process.Start(TP_Central_Path & "\..\ZalvaRex Central\ZalvaRex Central.exe")
+                Process.Start(Path.GetFullPath(TP_Central_Path & "\..\ZalvaRex Central\ZalvaRex Central.exe"))
             Catch
                 MsgBox("Failed to launch ZalvaRex Central." & vbCrLf & vbCrLf & _
                 "Check to make sure that ZalvaRex Central is installed on this computer.", MsgBoxStyle.Exclamation)

@@ -490,7 +490,7 @@ Partial Public Class FrmMain
             End If
 
 
-            startinfo.FileName = strfileWiz
+            startinfo.FileName = Path.GetFullPath(strfileWiz)
 
             ' Check if Vetro Wizard is already running
             If Process.GetProcessesByName("VetroWizard").Length > 0 Then

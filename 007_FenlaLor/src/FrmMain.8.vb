@@ -170,7 +170,7 @@ Partial Public Class FrmMain
             DesignPath = System.IO.Path.GetDirectoryName(path)
 
             If File.Exists(DesignPath & "\ZalvaRex Clock Manager\ZalvaRex Clock Manager.exe") Then
-                processInfo.FileName = DesignPath & "\ZalvaRex Clock Manager\ZalvaRex Clock Manager.exe"
+                processInfo.FileName = System.IO.Path.GetFullPath(DesignPath & "\ZalvaRex Clock Manager\ZalvaRex Clock Manager.exe")
 
                 ' Process names are compared without the .exe extension. If a copy is already
                 ' running, it is brought forward instead of starting a second one.

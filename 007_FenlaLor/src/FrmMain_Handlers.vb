@@ -48,7 +48,7 @@ Partial Public Class FrmMain
         ' installed in is shown instead.
         Dim exportDir As String = Path.Combine(tpAppPath.Root, "Payroll Exports")
         Try
-            Process.Start(exportDir)
+            Process.Start("xdg-open", """" & exportDir.Replace("\", "/") & """")
         Catch
             MsgBox("No payroll export programs are installed on this computer." & vbCrLf & vbCrLf & exportDir, MsgBoxStyle.Information)
         End Try
@@ -256,7 +256,7 @@ Partial Public Class FrmMain
         End If
 
         Try
-            Process.Start(New ProcessStartInfo(fileName))
+            Process.Start(New ProcessStartInfo(Path.GetFullPath(fileName)))
         Catch ex As Exception
             MsgBox("Failed to launch " & title & "." & vbNewLine & vbNewLine & "Check to make sure that " & title & " is installed on this computer.", MsgBoxStyle.Exclamation)
         End Try
@@ -614,7 +614,7 @@ Partial Public Class FrmMain
         End If
 
         Try
-            System.Diagnostics.Process.Start(helpDir)
+            System.Diagnostics.Process.Start("xdg-open", """" & helpDir.Replace("\", "/") & """")
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & helpDir, MsgBoxStyle.Exclamation)
         End Try

@@ -383,7 +383,7 @@ Public Class GetiButton
             helpDir = tpAppPath.Root & "\Help-Retail\Vetro\Vetro-iButtons.htm"
         End If
         Try
-            Process.Start(helpDir)
+            Process.Start("xdg-open", """" & helpDir.Replace("\", "/") & """")
 
         Catch
             MsgBox("Error opening the file: " & vbNewLine & vbNewLine & helpDir, MsgBoxStyle.Exclamation)
@@ -507,7 +507,7 @@ Public Class GetiButton
         Dim appDir As String = Windows.Forms.Application.StartupPath
         Dim tapMgrDir As String = System.IO.Path.GetDirectoryName(appDir)
 
-        TapManStartinfo.FileName = tapMgrDir & "\ZalvaRex Tap\Tap Manager.exe"
+        TapManStartinfo.FileName = System.IO.Path.GetFullPath(tapMgrDir & "\ZalvaRex Tap\Tap Manager.exe")
 
         Dim listTapMgr() As System.Diagnostics.Process
         Dim TapMgr As System.Diagnostics.Process
