@@ -49,8 +49,8 @@ Partial Public Class AddOrEditOvertime
             helpFileName = tpAppPath.Root & "\Help-Retail\Definitions\overtime.htm"
         End If
         Try
-            ' Process.Start opens the page in whatever program is registered for .htm files.
-            Process.Start(helpFileName)
+            ' The desktop's opener opens the page in whatever program is registered for .htm files.
+            Process.Start("xdg-open", """" & helpFileName.Replace("\", "/") & """")
         Catch
             ' Any failure, such as a missing file or no registered program, only shows the path
             ' that was tried.

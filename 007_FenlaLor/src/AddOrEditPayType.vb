@@ -368,7 +368,7 @@ Public Class AddOrEditPayType
         End If
 
         Try
-            Process.Start(file)
+            Process.Start("xdg-open", """" & file.Replace("\", "/") & """")
         Catch
             MsgBox(("Error opening the file: " & vbCrLf & vbCrLf & file), MsgBoxStyle.Exclamation)
         End Try

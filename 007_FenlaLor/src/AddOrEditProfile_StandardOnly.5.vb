@@ -335,7 +335,7 @@ Partial Public Class AddOrEditProfile_StandardOnly
         ' If Process.Start cannot open the page, the path is shown in the message so the missing
         ' file can be found.
         Try
-            System.Diagnostics.Process.Start(sFilePath)
+            System.Diagnostics.Process.Start("xdg-open", """" & sFilePath.Replace("\", "/") & """")
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & Chr(13) & Chr(10) & Chr(13) & Chr(10) & sFilePath, MsgBoxStyle.Exclamation)
         End Try

@@ -115,7 +115,7 @@ Partial Public Class AddOrEditShift
         Dim FullFilePath As String = tpAppPath.Root & "\Help-Pro-Enterprise\Definitions\Shifts.htm"
         If tpSysInfo.Retail Then FullFilePath = tpAppPath.Root & "\Help-Retail\Definitions\Shifts.htm"
         Try
-            System.Diagnostics.Process.Start(FullFilePath)
+            System.Diagnostics.Process.Start("xdg-open", """" & FullFilePath.Replace("\", "/") & """")
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & FullFilePath, MsgBoxStyle.Exclamation)
         End Try

@@ -46,8 +46,8 @@ Public Class DiaEmailSupport
             subject = System.Web.HttpUtility.UrlEncode("ZalvaRex support Request")
             body = System.Web.HttpUtility.UrlEncode(txtBody.Text)
 
-            System.Diagnostics.Process.Start( _
-                "mailto:" & to_address & "?subject=" & subject & "&body=" & body)
+            System.Diagnostics.Process.Start("xdg-open", _
+                """mailto:" & to_address & "?subject=" & subject & "&body=" & body & """")
         Catch ex As System.Exception
             MsgBox("Couldn't start default email application" & vbCrLf & ex.Message)
             Throw New System.Exception( _

@@ -35,7 +35,7 @@ Public Class DiaVetroiButton
             vetroHelpPath = tpAppPath.Root & "\Help-Retail\Vetro\Vetro-iButtons.htm"
         End If
         Try
-            System.Diagnostics.Process.Start(vetroHelpPath)
+            System.Diagnostics.Process.Start("xdg-open", """" & vetroHelpPath.Replace("\", "/") & """")
         Catch
             MsgBox("Error opening the file: " & vbNewLine & vbNewLine & vetroHelpPath, MsgBoxStyle.Exclamation)
         End Try

@@ -102,7 +102,7 @@ Public Class WizHoliday
 
         'Ticket #49271: Launch the file using System.Diagnostics.Process.Start so that the OS decides which program will open it.
         Try
-            System.Diagnostics.Process.Start(sPath)
+            System.Diagnostics.Process.Start("xdg-open", """" & sPath.Replace("\", "/") & """")
         Catch
             MsgBox("Error opening the file: " + vbCrLf + vbCrLf + sPath, MsgBoxStyle.Exclamation)
         End Try

@@ -312,9 +312,9 @@ Public Class WizMonthly
         ' application's own folder.
         Dim h As String = tpAppPath.Root & "\Help\Definitions\Company.htm"
         Try
-            ' Process.Start on an .htm path opens it with the shell's default handler for that
+            ' The desktop's opener (xdg-open) opens the .htm path with the default handler for that
             ' file type.
-            Process.Start(h)
+            Process.Start("xdg-open", """" & h.Replace("\", "/") & """")
         Catch
             ' Any failure to start the handler, including a missing file, is shown along with the
             ' full path rather than thrown.

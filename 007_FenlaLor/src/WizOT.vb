@@ -168,7 +168,7 @@ Public Class WizOT
 
         ' If the help file cannot be opened, the path is shown so the user can locate it.
         Try
-            System.Diagnostics.Process.Start(HelpLoc)
+            System.Diagnostics.Process.Start("xdg-open", """" & HelpLoc.Replace("\", "/") & """")
         Catch
             MsgBox("Error opening the file: " & vbCrLf & vbCrLf & HelpLoc, MsgBoxStyle.Exclamation)
         End Try

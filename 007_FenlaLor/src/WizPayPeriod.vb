@@ -72,7 +72,7 @@ Public Class WizPayPeriod
 
         ' On failure the full path is shown.
         Try
-            System.Diagnostics.Process.Start(fStr)
+            System.Diagnostics.Process.Start("xdg-open", """" & fStr.Replace("\", "/") & """")
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & fStr, MsgBoxStyle.Exclamation)
         End Try

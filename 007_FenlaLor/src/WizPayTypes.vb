@@ -93,13 +93,13 @@ Public Class WizPayTypes
 
     Private Sub lblHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblHelp.LinkClicked
         'Just a link for now
-        Dim doc As String = tpAppPath.Root & "\Help-Pro-Enterprise\Definitions\Paytype.htm"
+        Dim doc As String = tpAppPath.Root & "\Help-Pro-Enterprise\Definitions\PayType.htm"
         ' Retail builds open the retail help folder.
         If tpSysInfo.Retail Then
-            doc = tpAppPath.Root & "\Help-Retail\Definitions\Paytype.htm"
+            doc = tpAppPath.Root & "\Help-Retail\Definitions\PayType.htm"
         End If
         Try
-            System.Diagnostics.Process.Start(doc)
+            System.Diagnostics.Process.Start("xdg-open", """" & doc.Replace("\", "/") & """")
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & doc, MsgBoxStyle.Exclamation)
         End Try

@@ -58,7 +58,7 @@ Public Class WizRounding
         If tpSysInfo.Retail Then HelpFile = tpAppPath.Root & "\Help-Retail\Definitions\rounding.htm"
 
         Try
-            System.Diagnostics.Process.Start(HelpFile)
+            System.Diagnostics.Process.Start("xdg-open", """" & HelpFile.Replace("\", "/") & """")
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & HelpFile, MsgBoxStyle.Exclamation)
         End Try

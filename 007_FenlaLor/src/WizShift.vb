@@ -153,7 +153,7 @@ Public Class WizShift
         End If
 
         Try
-            System.Diagnostics.Process.Start(FullFilePath)
+            System.Diagnostics.Process.Start("xdg-open", """" & FullFilePath.Replace("\", "/") & """")
 
         Catch
             MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & FullFilePath, MsgBoxStyle.Exclamation)

@@ -80,7 +80,7 @@ Public Class WizWeekDef
       Try
          ' A missing file or no handler for .htm files lands in the Catch, which shows the full
          ' path.
-         System.Diagnostics.Process.Start(strFile)
+         System.Diagnostics.Process.Start("xdg-open", """" & strFile.Replace("\", "/") & """")
       Catch
          MsgBox(ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & strFile, MsgBoxStyle.Exclamation)
       End Try

@@ -60,7 +60,7 @@ Public Class WizWeekly
 
         ' If the file cannot be opened, the user sees its path instead of an unhandled error.
         Try
-            System.Diagnostics.Process.Start(strFile)
+            System.Diagnostics.Process.Start("xdg-open", """" & strFile.Replace("\", "/") & """")
         Catch
             MsgBox(MLString.ml_string(951, "Error opening the file: ") & vbCrLf & vbCrLf & strFile, MsgBoxStyle.Exclamation)
         End Try

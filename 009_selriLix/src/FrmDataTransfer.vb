@@ -272,7 +272,7 @@ Public Class FrmDataTransfer
 
 
     Private Sub LLDropbox_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLDropbox.LinkClicked
-        System.Diagnostics.Process.Start("http://www.dropbox.com")
+        System.Diagnostics.Process.Start("xdg-open", """http://www.dropbox.com""")
     End Sub
 
     Sub FillPayPeriods()

@@ -118,15 +118,15 @@ Public Class FrmSupportCode
     End Sub
 
     Private Sub picWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picWeb.Click
-        System.Diagnostics.Process.Start("http://www.zalvarex.example/Products/Products-techsupport.htm")
+        System.Diagnostics.Process.Start("xdg-open", """http://www.zalvarex.example/Products/Products-techsupport.htm""")
     End Sub
 
     Private Sub lblOnlinetext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOnlinetext.Click
-        System.Diagnostics.Process.Start("http://www.zalvarex.example/Products/Products-techsupport.htm")
+        System.Diagnostics.Process.Start("xdg-open", """http://www.zalvarex.example/Products/Products-techsupport.htm""")
     End Sub
 
     Private Sub lblOnline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOnline.Click
-        System.Diagnostics.Process.Start("http://www.zalvarex.example/Products/Products-techsupport.htm")
+        System.Diagnostics.Process.Start("xdg-open", """http://www.zalvarex.example/Products/Products-techsupport.htm""")
     End Sub
 
     Private Sub lblClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblClose.Click
