@@ -50,10 +50,12 @@ Public Class HelpOpenerTests
         Dim opened() As String = OtherProgramStartTests.Started(bin & "/opened", 2 + 2 * HelpHandlers.Length)
         Directory.Delete(bin, True)
 
-        Assert.Equal("http://downloads.example/Enterprise/ZalvaRex Clock Manager.msi", opened(0))
-        Assert.StartsWith("mailto:support%40zalvarex.example?subject=ZalvaRex+support+Request", opened(1))
+        Assert.Contains("http://downloads.example/Enterprise/ZalvaRex Clock Manager.msi", opened)
+        Assert.Contains("mailto:support%40zalvarex.example?subject=ZalvaRex+support+Request&body=", opened)
         ' Each page by the very name the code opens, beside the program.
-        For Each page As String In opened.Skip(2)
+        Dim pages() As String = opened.Where(Function(l) l.StartsWith("/")).ToArray()
+        Assert.Equal(2 * HelpHandlers.Length, pages.Length)
+        For Each page As String In pages
             Assert.StartsWith(Path.Combine(StartDriver.AppFolder, "Help"), page)
             Assert.Contains(page, Directory.GetFileSystemEntries(Path.GetDirectoryName(page)))
         Next

@@ -19,7 +19,7 @@ Public Class OtherProgramStartTests
     ''' <summary>Waits for the given number of lines in the log.</summary>
     Public Shared Function Started(ByVal log As String, ByVal count As Integer) As String()
         Dim deadline As DateTime = DateTime.Now.AddSeconds(30)
-        Do While File.ReadAllLines(log).Length < count AndAlso DateTime.Now < deadline
+        Do While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length < count) AndAlso DateTime.Now < deadline
             Threading.Thread.Sleep(100)
         Loop
         Return File.ReadAllLines(log)
