@@ -607,7 +607,7 @@ Public Module norviVexMod
         ' The loop bounds are fixed when the loop starts. With sIndex at 4, the body runs six
         ' times and writes names 4 to 9. With all nine paths present, sIndex is 10 and nothing is
         ' blanked.
-        For x = sIndex To 9
+        For x = CInt(sIndex) To 9
             RegKey.SetValue(sIndex, "")
             sIndex += 1
         Next x
