@@ -161,14 +161,14 @@ Module tpModUtility
         Return tempstring
     End Function
     ''' <summary>
-    ''' Reads the whole file decoded as UTF-7. Any failure returns "": a failure to open is silent,
+    ''' Reads the whole file byte for byte (Latin-1). Any failure returns "": a failure to open is silent,
     ''' while a failure while reading shows a message. An empty file also returns "", so callers
     ''' cannot tell the cases apart.
     ''' </summary>
     Public Function tpReadFile(ByVal FileName As String) As String
         Dim StreamText As System.IO.StreamReader
         Try
-            StreamText = New System.IO.StreamReader(FileName, System.Text.Encoding.UTF7)
+            StreamText = New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding(28591))
             Try
                 tpReadFile = StreamText.ReadToEnd()
                 StreamText.Close()

@@ -15,8 +15,14 @@ Public Class ConversionRun
     Public ReadOnly Output As String
 
     Public Sub New()
+        Me.New("")
+    End Sub
+
+    ''' <summary>The same run with these lines added to the old Trans.trn.</summary>
+    Friend Sub New(ByVal moreTrans As String)
         Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
         CopyTree(Path.Combine(bin, "OldInstall"), OldDir)
+        File.AppendAllText(Path.Combine(OldDir, "TA", "Trans", "Trans.trn"), moreTrans)
         Directory.CreateDirectory(NewDir)
         Directory.CreateDirectory(Path.Combine(Root, "home"))
         Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(bin, "tpConvert2.Runner.exe") & """ """ & OldDir & """ """ & NewDir & """ ""pw1|pw2"" ""Secret9|Secret9""")
