@@ -152,7 +152,11 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ' The path in a Jet connection string is written the Windows way (\, any case); SQLite opens it natively.
+        ' A leading |DataDirectory| is the AppDomain's "DataDirectory", else the program's folder, as ADO.NET expands it.
         Friend Shared Function JetFilePath(ByVal source As String) As String
+            If source.StartsWith("|DataDirectory|", StringComparison.OrdinalIgnoreCase) Then
+                source = If(TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String), AppDomain.CurrentDomain.BaseDirectory).TrimEnd("\"c, "/"c) & "\" & source.Substring(15).TrimStart("\"c, "/"c)
+            End If
             If Path.DirectorySeparatorChar = "\"c Then Return source
             Dim p As String = source.Replace("\"c, "/"c)
             Do While p.Contains("//")
