@@ -26,7 +26,7 @@ Public Class FrmDataTransfer
             strDBPath = Path.GetDirectoryName(TPDataPath.Database)
             ' Only the last folder name is kept, e.g. C:\Data\Acme\tp.mdb gives Acme, which names
             ' the target folder in the sync folder.
-            Dim fldNames() As String = strDBPath.Split("\")
+            Dim fldNames() As String = strDBPath.Split("\"c, "/"c)
             strDBPath = fldNames(fldNames.GetUpperBound(0))
 
             CompanyDir = (DropBoxLoc & "\" & strDBPath)

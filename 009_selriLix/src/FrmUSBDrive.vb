@@ -13,6 +13,9 @@ Public Class FrmUSBDrive
                 cboxDrives.Items.Add(d.RootDirectory.FullName)
             End If
         Next
+        ' A folder named by ZALVAREX_USB_DRIVE plays a removable drive while it exists, as in ZalvaRex Central.
+        Dim folderDrive As String = Environment.GetEnvironmentVariable("ZALVAREX_USB_DRIVE")
+        If folderDrive <> "" AndAlso Directory.Exists(folderDrive) Then cboxDrives.Items.Add(folderDrive)
         If cboxDrives.Items.Count > 0 Then
             cboxDrives.SelectedIndex = 0
         End If

@@ -97,7 +97,7 @@ Public Class SelriLixTests
             Assert.Equal({"The current transaction data was transferred successfully.", "The selected past pay period data was transferred successfully."}, Ui.Messages)
             Assert.True(File.Exists(root & "tpInfo.txt"))
             Dim folder = Path.GetFileName(root.TrimEnd("/"c))
-            Dim copied = Directory.GetDirectories(support, folder, SearchOption.AllDirectories).Single()
+            Dim copied = Path.Combine(support, folder)
             Assert.True(File.Exists(Path.Combine(copied, "tpData.mdb")))
             Assert.Contains("Serial Number:", File.ReadAllText(Path.Combine(copied, "tpInfo.txt")))
             Assert.False(File.Exists(Path.Combine(copied, "archive.zip")))
@@ -133,17 +133,19 @@ Public Class SelriLixTests
     Public Sub InitializeUsbDrive_WritesStationSetupFile()
         Dim drive = Path.Combine(Path.GetTempPath, "zrxusb" & Guid.NewGuid.ToString("N").Substring(0, 8)) & "/"
         Directory.CreateDirectory(drive)
+        Environment.SetEnvironmentVariable("ZALVAREX_USB_DRIVE", drive)
         Try
             StartMain()
             Ui.OnDialog("FrmUSBDrive", Sub(f)
-                                           Ui.Click(f, "btnInitialize_Click")
                                            Dim drives = CType(Ui.Ctl(f, "cboxDrives"), ComboBox)
-                                           drives.Items.Add(drive)
-                                           drives.SelectedIndex = drives.Items.Count - 1
+                                           drives.SelectedIndex = -1
+                                           Ui.Click(f, "btnInitialize_Click")
+                                           drives.SelectedItem = drive
                                            Ui.Click(f, "btnInitialize_Click")
                                            Ui.Ctl(f, "txtStation").Text = "Front Door"
                                            Ui.Ctl(f, "txtCompany").Text = "Company"
                                            Ui.Click(f, "btnInitialize_Click")
+                                           f.Close() ' still open when no drive was taken
                                        End Sub)
             Ui.Click(main, "lblUSBDrive_Click")
             Assert.Equal({"Please insert a USB drive and select it.", "Please enter the station name and the company name.", "The USB drive was initialized successfully."}, Ui.Messages)
@@ -151,8 +153,10 @@ Public Class SelriLixTests
             Assert.Equal("24:Front Door       ", lines(0))
             Assert.Equal("25:Company          ", lines(1))
             Assert.Matches("^03:\d{10}       $", lines(2))
+            Assert.Equal("04:                 ", lines(3))
             Assert.Equal("99:Y                ", lines(4))
         Finally
+            Environment.SetEnvironmentVariable("ZALVAREX_USB_DRIVE", Nothing)
             Directory.Delete(drive, True)
         End Try
     End Sub
