@@ -5,7 +5,6 @@ Public Class DiaExtract
 
     Private Sub btnOK_Click(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) Handles btnOK.Click
-        Me.DialogResult = DialogResult.OK
 
         Dim strDateStart As String = Me.lblDateStart.Text
         Dim strTimeStart As String = " "
@@ -22,6 +21,7 @@ Public Class DiaExtract
             MessageBox.Show(ml_string(1077, "The start date must be before the end date."), ml_string(1078, "Abort"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
+        Me.DialogResult = DialogResult.OK
 
         'Warn the user if there are no trans within the date range and to confirm
         'that the other time data to be extracted is what the user would like to 
@@ -595,14 +595,14 @@ Public Class DiaExtract
         tpGetPastPayPeriodDates(dblCompany)
 
         Me.lblDateStart.Text = tpPayPeriodDates.DateBegin.ToShortDateString
-        Me.dtpTimeStart.Text = tpPayPeriodDates.DateBegin.ToShortTimeString
+        Me.dtpTimeStart.Value = tpPayPeriodDates.DateBegin
         Me.lblDOWStart.Text = tpPayPeriodDates.DateBegin.DayOfWeek.ToString
         ' This replaces the value set above with the last pay period's start. That value seeds the
         ' start calendar.
         Me.dateStart = tpPayPeriodDates.DateBegin
 
         Me.lblDateEnd.Text = tpPayPeriodDates.DateEnd.ToShortDateString
-        Me.dtpTimeEnd.Text = tpPayPeriodDates.DateEnd.ToShortTimeString
+        Me.dtpTimeEnd.Value = tpPayPeriodDates.DateEnd
         Me.lblDOWEnd.Text = tpPayPeriodDates.DateEnd.DayOfWeek.ToString
         Me.dateEnd = tpPayPeriodDates.DateEnd
     End Sub
@@ -670,11 +670,11 @@ Public Class DiaExtract
                 tpGetPastPayPeriodDates(dblCompany)
 
                 Me.lblDateStart.Text = tpPayPeriodDates.DateBegin.ToShortDateString
-                Me.dtpTimeStart.Text = tpPayPeriodDates.DateBegin.ToShortTimeString
+                Me.dtpTimeStart.Value = tpPayPeriodDates.DateBegin
                 Me.lblDOWStart.Text = tpPayPeriodDates.DateBegin.DayOfWeek.ToString
 
                 Me.lblDateEnd.Text = tpPayPeriodDates.DateEnd.ToShortDateString
-                Me.dtpTimeEnd.Text = tpPayPeriodDates.DateEnd.ToShortTimeString
+                Me.dtpTimeEnd.Value = tpPayPeriodDates.DateEnd
                 Me.lblDOWEnd.Text = tpPayPeriodDates.DateEnd.DayOfWeek.ToString
             End If
         Catch ex As Exception
