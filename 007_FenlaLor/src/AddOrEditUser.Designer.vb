@@ -166,7 +166,7 @@ Partial Class AddOrEditUser
         'colSelect
         '
         resources.ApplyResources(Me.colSelect, "colSelect")
-        Me.colSelect.Name = "colSelect"
+        Me.colSelect.Name = "ColSelect"
         Me.colSelect.ReadOnly = True
         '
         'colName
@@ -178,20 +178,20 @@ Partial Class AddOrEditUser
         'colEdit
         '
         resources.ApplyResources(Me.colEdit, "colEdit")
-        Me.colEdit.Name = "colEdit"
+        Me.colEdit.Name = "ColEdit"
         Me.colEdit.ReadOnly = True
         '
         'colView
         '
         Me.colView.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         resources.ApplyResources(Me.colView, "colView")
-        Me.colView.Name = "colView"
+        Me.colView.Name = "ColView"
         Me.colView.ReadOnly = True
         '
         'colIdx
         '
         resources.ApplyResources(Me.colIdx, "colIdx")
-        Me.colIdx.Name = "colIdx"
+        Me.colIdx.Name = "ColIdx"
         Me.colIdx.ReadOnly = True
         '
         'rbLocation

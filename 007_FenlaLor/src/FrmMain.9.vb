@@ -127,26 +127,26 @@ Partial Public Class FrmMain
         tpListAccess = New Access_Rec() {}
         TransMod.tpSysInfo.EditEnabled = True
 
-        If tpLogin.IdxUser = 1 Or (tpLogin.ByCompany And tpLogin.ByDepartment And tpLogin.ByLocation And tpLogin.ByShift) Then
+        If tpLogin.IdxUser = 1 Or Not (tpLogin.ByCompany Or tpLogin.ByDepartment Or tpLogin.ByLocation Or tpLogin.ByShift) Then
             tpAccessType = "Full"
             Exit Sub
         End If
 
-        If Not tpLogin.ByCompany Then
+        If tpLogin.ByCompany Then
             tpAccessType = "Company"
             Dim ta As New DSTransactionTableAdapters.tblAccessRightsCompanyTableAdapter
             ta.Connection.ConnectionString = My.Settings.Item("ZalvaRexConnectionString")
             ta.Fill(dsTransaction.tblAccessRightsCompany)
             rights = dsTransaction.tblAccessRightsCompany
             ptrColumn = "ptrCompany"
-        ElseIf Not tpLogin.ByDepartment Then
+        ElseIf tpLogin.ByDepartment Then
             tpAccessType = "Department"
             Dim ta As New DSTransactionTableAdapters.tblAccessRightsDepartmentTableAdapter
             ta.Connection.ConnectionString = My.Settings.Item("ZalvaRexConnectionString")
             ta.Fill(dsTransaction.tblAccessRightsDepartment)
             rights = dsTransaction.tblAccessRightsDepartment
             ptrColumn = "ptrDepartment"
-        ElseIf Not tpLogin.ByLocation Then
+        ElseIf tpLogin.ByLocation Then
             tpAccessType = "Location"
             Dim ta As New DSTransactionTableAdapters.tblAccessRightsLocationTableAdapter
             ta.Connection.ConnectionString = My.Settings.Item("ZalvaRexConnectionString")
@@ -186,6 +186,9 @@ Partial Public Class FrmMain
     Public Sub DisplayDGVTrans(ByVal currentPayPeriod As Boolean)
 
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        ' Times show as the AM/PM setting says ("1:00 PM" or "13:00"), as the Insert dialogs do.
+        ColCalcAsTime.DefaultCellStyle.Format = If(tpSysInfo.AMPM, "t", "H:mm")
+        ColTransDate.DefaultCellStyle.Format = If(tpSysInfo.AMPM, "g", Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " H:mm")
 
         bsTransactions.RemoveFilter()
         If TPViewAllProfile = "Profile" Then
