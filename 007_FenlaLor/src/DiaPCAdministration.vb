@@ -46,6 +46,6 @@ Public Class DiaPCAdministration
 
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Dim resp As MsgBoxResult = MsgBox(MLString.ml_string(1103, "Are you sure you want to remove this licence of ZalvaRex PC?"), MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        If resp = MsgBoxResult.Yes AndAlso dgvLicence.SelectedRows.Count > 0 Then dgvLicence.Rows.Remove(dgvLicence.SelectedRows(0))
+        If resp = MsgBoxResult.Yes AndAlso dgvLicence.SelectedRows.Count > 0 Then bs2700.Remove(dgvLicence.SelectedRows(0).DataBoundItem)
     End Sub
 End Class
