@@ -1,0 +1,173 @@
+Imports System.Globalization
+Imports System.IO
+Imports System.Threading
+Imports Microsoft.Win32
+Imports Xunit
+Imports FenlaLor
+
+''' <summary>
+''' Periods > Extract under a US region with its buffers, the AM/PM switch on the transaction grid,
+''' a Company-access read-only login and PC Administration's Remove, each from the program's start
+''' (FrmMain's Load: login, evaluation) on a data folder with two profiles and last week's punches.
+''' </summary>
+Public Class PeriodsAccessLicenceTests
+    Implements IDisposable
+
+    Private ReadOnly drv As New StartDriver
+    Private ReadOnly savedCulture As CultureInfo = Thread.CurrentThread.CurrentCulture
+    Private ReadOnly db As String
+    Private ReadOnly weekStart As Date = Today.AddDays(-7 - Today.DayOfWeek)
+    Private main As FrmMain
+
+    Public Sub New()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        drv.MakeDataFolder()
+        db = drv.Root & "tpData.mdb"
+        drv.UseDatabase(db)
+        StartDriver.Sql(db, "UPDATE tblAccessUsers SET Password = 'secret'")
+        StartDriver.Sql(db, "UPDATE tblSystem SET SerialNumber = 'Eval-3010', SuppressSalaryInsert = 1")
+        For p As Integer = 1 To 2
+            StartDriver.Sql(db, "INSERT INTO tblProfile (idxProfile, UserID, NameDisplay, NameLong, Active, ptrCompany, ptrShift, ptrDepartment, ptrPayType, ptrLocation, ptrHoliday, PayRate, Deleted, ptrPerson) " &
+                            "VALUES (@p0, @p0, @p1, @p1, 1, @p0, 1, 1, 1, 1, 1, 10, 0, @p0)", p, "Person " & p)
+        Next
+        ' Company 1: Monday 13:00 to 16:30, and Saturday 23:00 to Sunday 0:20 across the period's end.
+        Dim punches() As Date = {weekStart.AddDays(1).AddHours(13), weekStart.AddDays(1).AddHours(16.5), weekStart.AddDays(6).AddHours(23), weekStart.AddDays(7).AddMinutes(20)}
+        For i As Integer = 0 To punches.Length - 1
+            StartDriver.Sql(db, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, ptrCompany, Deleted, NotCurrent, StationName) " &
+                            "VALUES (@p0, 1, @p1, @p2, @p2, 1, 1, 0, 0, 'PC')", i + 1, 1 - i Mod 2, punches(i).ToString("yyyy-MM-dd HH:mm:ss"))
+        Next
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
+        key.SetValue("0", drv.Root)
+        key.Close()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If main IsNot Nothing Then main.Close() : main.Dispose()
+        Thread.CurrentThread.CurrentCulture = savedCulture
+        ' The next test starts with the full access a new process has.
+        GetType(FrmMain).Assembly.GetType("FenlaLor.TransMod").GetField("tpAccessType").SetValue(Nothing, "Full")
+        drv.Dispose()
+    End Sub
+
+    Private Sub Start(ByVal login As String, ByVal password As String)
+        drv.OnForm(Of renlaTia.FrmLogon)(Sub(f)
+                                             StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = login
+                                             StartDriver.Find(Of TextBox)(f, "txtPassword").Text = password
+                                             StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                         End Sub)
+        drv.OnForm(Of WizRegNumber)(Sub(f) StartDriver.Find(Of Button)(f, "btnEvaluation").PerformClick())
+        drv.Answer(DialogResult.OK)
+        drv.OnForm(Of DiaVersionSelection)(Sub(f)
+                                               StartDriver.Find(Of RadioButton)(f, "rbEnterprise").Checked = True
+                                               StartDriver.Find(Of Button)(f, "btnContinue").PerformClick()
+                                           End Sub)
+        main = New FrmMain
+        drv.Run(Sub() main.Show())
+    End Sub
+
+    Private Sub ClickMenu(ByVal name As String)
+        For Each top As ToolStripMenuItem In main.MainMenuStrip.Items
+            For Each item As ToolStripItem In top.DropDownItems.Find(name, True)
+                drv.Run(Sub() item.PerformClick())
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Extract_OpensOnLastWeekUnderUsRegionKeepsAReversedRangeAndTakesTheOutBuffer()
+        Start("Administrator", "secret")
+        drv.OnForm(Of ModifyDefaultPayPeriodBuffers)(Sub(f)
+                                                         StartDriver.Find(Of NumericUpDown)(f, "numUDOutBuffer").Value = 30
+                                                         StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                                     End Sub)
+        ClickMenu("mnuInOutBufferSetup")
+        Dim weekEnd As String = weekStart.AddDays(6).ToShortDateString
+        drv.OnForm(Of DiaExtract)(Sub(f)
+                                      Assert.Equal(weekStart.ToShortDateString, StartDriver.Find(Of Label)(f, "lblDateStart").Text)
+                                      Assert.Equal("11:59 PM", StartDriver.Find(Of DateTimePicker)(f, "dtpTimeEnd").Text)
+                                      StartDriver.Find(Of Label)(f, "lblDateEnd").Text = weekStart.AddDays(-1).ToShortDateString
+                                      StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                  End Sub)
+        drv.Answer(DialogResult.OK)
+        ' Still open after the warning: the corrected range is extracted without a backup.
+        drv.OnForm(Of DiaExtract)(Sub(f)
+                                      StartDriver.Find(Of Label)(f, "lblDateEnd").Text = weekEnd
+                                      StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                  End Sub)
+        drv.Answer(DialogResult.No)
+        ClickMenu("mnuExtract")
+        Assert.Contains("The start date must be before the end date.", drv.Messages)
+        Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        Assert.Equal(4L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblTransactions")))
+        Assert.StartsWith("Pay Period:", main.Text)
+
+        ' 24-hour time: the dialog opens as well.
+        ClickMenu("mnuAMPM")
+        drv.OnForm(Of DiaExtract)(Sub(f)
+                                      Assert.Equal("23:59", StartDriver.Find(Of DateTimePicker)(f, "dtpTimeEnd").Text)
+                                      f.DialogResult = DialogResult.Cancel
+                                  End Sub)
+        ClickMenu("mnuExtract")
+    End Sub
+
+    <Fact>
+    Public Sub AmPm_SwitchesTheGridTimes()
+        Start("Administrator", "secret")
+        Dim grid As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvTrans")
+        Assert.Equal("1:00 PM", grid("ColCalcAsTime", 0).FormattedValue)
+        ClickMenu("mnuAMPM")
+        Assert.Equal("13:00", grid("ColCalcAsTime", 0).FormattedValue)
+        Assert.Equal(weekStart.AddDays(1).ToShortDateString & " 13:00", grid("ColTransDate", 0).FormattedValue)
+    End Sub
+
+    <Fact>
+    Public Sub CompanyAccessReadOnlyUser_SeesOnlyThatCompanyReadOnly()
+        StartDriver.Sql(db, "INSERT INTO tblCompany SELECT 2, 'Branch', PayCycle, WeekDefinition, DayFirst, DayLast, TimePeriod, Address, Phone, Fax, TaxID, FedID, StateID, SICCode, InBuffer, OutBuffer, RoundingType, RoundingMinutes, SortPriority, Deleted FROM tblCompany")
+        Start("Administrator", "secret")
+        drv.OnForm(Of AddOrEditUser)(Sub(f)
+                                         StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = "clerk"
+                                         StartDriver.Find(Of TextBox)(f, "txtPassword").Text = "pw"
+                                         StartDriver.Find(Of RadioButton)(f, "rbCompany").Checked = True
+                                         Dim rights As DataGridView = StartDriver.Find(Of DataGridView)(f, "dgvRights")
+                                         Dim cellClick As Reflection.MethodInfo = GetType(AddOrEditUser).GetMethod("dgvRights_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                         For r As Integer = 0 To rights.Rows.Count - 1
+                                             If CInt(rights("ColIdx", r).Value) = 2 Then cellClick.Invoke(f, New Object() {rights, New DataGridViewCellEventArgs(0, r)})
+                                         Next
+                                         StartDriver.Find(Of CheckBox)(f, "cboxReadOnly").Checked = True
+                                         StartDriver.Find(Of Button)(f, "btnQuitSave").PerformClick()
+                                     End Sub)
+        drv.Run(Sub() Call New AddOrEditUser(0, New String() {"Administrator"}).ShowDialog())
+        Assert.True(CBool(StartDriver.Sql(db, "SELECT AccessCompany FROM tblAccessUsers WHERE LoginName = 'clerk'")))
+        Assert.Equal(1L, CLng(StartDriver.Sql(db, "SELECT COUNT(*) FROM tblAccessRightsCompany WHERE ptrCompany = 2 AND EditEnable = 0")))
+        main.Close()
+
+        Start("clerk", "pw")
+        Dim profiles As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvProfile")
+        Assert.Equal(1, profiles.Rows.Count)
+        Assert.Equal("Person 2", profiles("ColProfileName", 0).FormattedValue)
+        Assert.False(CBool(StartDriver.CallModule("TransMod", "tpSysInfo").EditEnabled))
+    End Sub
+
+    <Fact>
+    Public Sub PcAdministration_RemoveDeletesTheLicenceOnOkOnly()
+        Dim network As String = drv.Root & "tpNetwork.mdb"
+        For Each pc As String In New String() {"PC1", "PC2"}
+            StartDriver.Sql(network, "INSERT INTO tbl2700 (ComputerName, EnablePassword, Password) VALUES (@p0, 0, '')", pc)
+        Next
+        Start("Administrator", "secret")
+        For Each ok As Boolean In New Boolean() {False, True}
+            drv.OnForm(Of DiaPCAdministration)(Sub(f)
+                                                   Dim grid As DataGridView = StartDriver.Find(Of DataGridView)(f, "dgvLicence")
+                                                   grid.Rows(1).Selected = True
+                                                   StartDriver.Find(Of Button)(f, "btnRemove").PerformClick()
+                                               End Sub)
+            drv.Answer(DialogResult.Yes)
+            drv.OnForm(Of DiaPCAdministration)(Sub(f)
+                                                   If ok Then StartDriver.Find(Of Button)(f, "btnOK").PerformClick() Else f.Close()
+                                               End Sub)
+            ClickMenu("mnuPCAdministration")
+            Assert.Equal(If(ok, "PC1", "PC1,PC2"), CStr(StartDriver.Sql(network, "SELECT group_concat(ComputerName) FROM (SELECT ComputerName FROM tbl2700 ORDER BY 1)")))
+        Next
+    End Sub
+
+End Class
