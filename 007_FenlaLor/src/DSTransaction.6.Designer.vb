@@ -52,6 +52,9 @@ Partial Public Class DSTransaction
             Me.columnNameDepartment = MyBase.Columns("NameDepartment")
             Me.columnNamePayType = MyBase.Columns("NamePayType")
             Me.columnNameShift = MyBase.Columns("NameShift")
+            Me.columnHourly = MyBase.Columns("Hourly")
+            Me.columnSalaryFixed = MyBase.Columns("SalaryFixed")
+            Me.columnSalaryHours = MyBase.Columns("SalaryHours")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -147,6 +150,12 @@ Partial Public Class DSTransaction
             MyBase.Columns.Add(Me.columnNamePayType)
             Me.columnNameShift = New Global.System.Data.DataColumn("NameShift", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNameShift)
+            Me.columnHourly = New Global.System.Data.DataColumn("Hourly", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHourly)
+            Me.columnSalaryFixed = New Global.System.Data.DataColumn("SalaryFixed", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalaryFixed)
+            Me.columnSalaryHours = New Global.System.Data.DataColumn("SalaryHours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalaryHours)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidxProfile}, true))
             Me.columnidxProfile.AllowDBNull = false
             Me.columnidxProfile.Unique = true
