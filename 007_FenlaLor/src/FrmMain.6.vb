@@ -332,8 +332,6 @@ Partial Public Class FrmMain
         FrmTPOptions.ShowDialog()
         If FrmTPOptions.DialogResult = Windows.Forms.DialogResult.OK Then
 
-            Wizard()
-
             Dim frmLogin As New FrmLogon
             frmLogin.ConnectionString = TPChangeDatabaseDataSource(My.Settings.Item("ZalvaRexConnectionString"), TPDataPath.Database)
             frmLogin.ShowDialog()
@@ -346,6 +344,7 @@ Partial Public Class FrmMain
                 ' The connection strings are loaded first because every step below reads from the
                 ' new data location.
                 LoadMainConnectionStrings()
+                Wizard()
                 ' Here the upper bound covers every column. Example: 20 columns give 19, so 20
                 ' entries.
                 colUpperBoundVisibleDGVTrans = dgvTrans.ColumnCount - 1 'one large trans columns (total hre); -1 for profile column; -1 for index zero base fix

@@ -61,4 +61,87 @@ Public Class ProfilesStartAndDataLocationTests
         End Using
     End Sub
 
+    ''' <summary>Acts on whichever of the data location's dialogs is up, so a wrong order shows in the data, not as a hang.</summary>
+    Private Shared Sub DataLocationStep(ByVal f As Form, ByVal folder As String, ByVal password As String, ByVal newPassword As String)
+        Select Case f.GetType().Name
+            Case "DiaDataPath"
+                StartDriver.Find(Of Label)(f, "lblDefaultDataPath").Text = folder
+                Click(f, "btnOK")
+            Case "FrmLogon"
+                StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = "Administrator"
+                StartDriver.Find(Of TextBox)(f, "txtPassword").Text = password
+                Click(f, "btnOK")
+            Case "WizWelcome"
+                Click(f, "OK_Button")
+            Case "WizPassword"
+                StartDriver.Find(Of TextBox)(f, "txtPassword").Text = newPassword
+                StartDriver.Find(Of TextBox)(f, "txtPassword2").Text = newPassword
+                Click(f, "btnNext")
+            Case "WizPayPeriod"
+                StartDriver.Find(Of RadioButton)(f, "rbBiweekly").Checked = True
+                Click(f, "btnNext")
+            Case "WizRounding"
+                StartDriver.Find(Of RadioButton)(f, "rbRoundingYes").Checked = True
+                StartDriver.Find(Of ComboBox)(f, "cboxRoundingMinutes").Text = "15"
+                Click(f, "btnOK")
+            Case "WizOT"
+                For Each name As String In {"rb40Yes", "rb8No", "rbHolNo", "rbVacNo", "rbSickNo"}
+                    StartDriver.Find(Of RadioButton)(f, name).Checked = True
+                Next
+                Click(f, "btnNext")
+            Case "WizCongrats"
+                Click(f, "btnYes")
+            Case Else
+                Click(f, "btnNext")
+        End Select
+    End Sub
+
+    <Fact>
+    Public Sub DataLocation_NewDatabase_WizardAndLoginWorkOnIt_AndTheOldOneIsOpenedAgain()
+        Using drv As New StartDriver
+            drv.MakeDataFolder()
+            Dim a As String = drv.Root & "tpData.mdb"
+            Dim b As String = drv.Root & "B"
+            drv.UseDatabase(a)
+            StartDriver.Sql(a, "UPDATE tblAccessUsers SET Password = 'pw1' WHERE idxAccessUser = 1")
+            StartDriver.Sql(a, "UPDATE tblSystem SET SerialNumber = 'Eval-3010'")
+            Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
+            key.SetValue("0", drv.Root)
+            key.Close()
+            drv.OnForm(Of renlaTia.FrmLogon)(Sub(f) DataLocationStep(f, "", "pw1", ""))
+            drv.OnForm(Of WizRegNumber)(Sub(f) Click(f, "btnEvaluation"))
+            drv.Answer(DialogResult.OK)
+            drv.OnForm(Of DiaVersionSelection)(Sub(f) Click(f, "btnContinue"))
+            Dim main As New FrmMain
+            drv.Run(Sub() main.Show())
+            Dim menu As ToolStripItem = CType(main.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems.Find("mnuDataLocation", True)(0)
+            Try
+                ' A new database in folder B: login with the template's empty password, then the wizard.
+                drv.OnForm(Of DataLocationOptions)(Sub(f) Click(f, "btnCreateNew"))
+                For i As Integer = 1 To 12
+                    drv.OnForm(Of Form)(Sub(f) DataLocationStep(f, b, "", "pw2"))
+                Next
+                drv.Run(Sub() menu.PerformClick())
+                Dim answers As String = "SELECT (SELECT Password FROM tblAccessUsers WHERE idxAccessUser = 1) || ',' || PayCycle || ',' || RoundingType || ',' || RoundingMinutes FROM tblCompany WHERE idxCompany = 1"
+                Assert.Equal("pw2,Bi-Weekly,1,15", CStr(StartDriver.Sql(b & "/tpData.mdb", answers)))
+                Assert.Equal("pw1,Weekly,0,0", CStr(StartDriver.Sql(a, answers)))
+
+                ' Back to A from the list with its own password, then to B with its own.
+                For Each pick As String() In {New String() {"1", "pw1"}, New String() {"1", "pw2"}}
+                    drv.OnForm(Of DataLocationOptions)(Sub(f)
+                                                           StartDriver.Find(Of ListBox)(f, "lboxDataSets").SelectedIndex = CInt(pick(0))
+                                                           Click(f, "btnOpen")
+                                                       End Sub)
+                    drv.OnForm(Of renlaTia.FrmLogon)(Sub(f) DataLocationStep(f, "", pick(1), ""))
+                    drv.Run(Sub() menu.PerformClick())
+                Next
+                Assert.Equal(1, drv.Messages.Count)
+                Assert.Contains(b, StartDriver.Setting("ZalvaRexConnectionString"))
+            Finally
+                main.Close()
+                main.Dispose()
+            End Try
+        End Using
+    End Sub
+
 End Class
