@@ -124,7 +124,7 @@ Public Class ProfilesStartAndDataLocationTests
                 drv.Run(Sub() menu.PerformClick())
                 Dim answers As String = "SELECT (SELECT Password FROM tblAccessUsers WHERE idxAccessUser = 1) || ',' || PayCycle || ',' || RoundingType || ',' || RoundingMinutes FROM tblCompany WHERE idxCompany = 1"
                 Assert.Equal("pw2,Bi-Weekly,1,15", CStr(StartDriver.Sql(b & "/tpData.mdb", answers)))
-                Assert.Equal("pw1,Weekly,0,0", CStr(StartDriver.Sql(a, answers)))
+                Assert.Equal("pw1,Weekly,0,15", CStr(StartDriver.Sql(a, answers)))
 
                 ' Back to A from the list with its own password, then to B with its own.
                 For Each pick As String() In {New String() {"1", "pw1"}, New String() {"1", "pw2"}}
@@ -141,6 +141,41 @@ Public Class ProfilesStartAndDataLocationTests
                 main.Close()
                 main.Dispose()
             End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WizardRoundingDefaults_ThenPhoneImport_StoresTheRoundedPunches()
+        Using drv As New StartDriver
+            drv.MakeDataFolder()
+            Dim db As String = drv.Root & "tpData.mdb"
+            drv.UseDatabase(db)
+            Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
+            key.SetValue("0", drv.Root)
+            key.Close()
+            StartDriver.CallModule("TPRegistryMod", "TPGetDataPath")
+            renlaTia.ModRestore.tpLogin.IdxUser = 1
+            StartDriver.Setting("tpNetworkConnectionString") = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & drv.Root & "tpNetwork.mdb"
+            StartDriver.Sql(db, "INSERT INTO tblProfile (idxProfile, UserID, NameDisplay, NameLong, Active, IDEnable, SnapToEnable, OnTimeEnable, AutoLunch, ProfileType, Deleted, ptrCompany, ptrShift, ptrDepartment, ptrLocation, ptrPayType, ptrHoliday, ptrPerson, PayRate) " &
+                                "VALUES (9, 42, 'Pat', 'Smith, Pat', 1, 1, 0, 0, 0, 0, 0, 1, 1, 1, 1, 1, 1, 1, 10)")
+            ' The rounding page as the wizard shows it, OK without a choice.
+            drv.OnForm(Of WizRounding)(Sub(f) Click(f, "btnOK"))
+            drv.Run(Sub() Call New WizRounding().ShowDialog())
+
+            Dim phone As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Dropbox", "ZalvaRex-Phone")
+            Directory.CreateDirectory(phone)
+            Dim punches As String = Path.Combine(phone, "iP" & Guid.NewGuid().ToString("N") & ".csv")
+            Try
+                File.WriteAllLines(punches, {"IN,42,Pat,2026-12-14 08:07:00,0,iPhone Pat", "OUT,42,Pat,2026-12-14 16:53:00,0,iPhone Pat", ""})
+                drv.OnForm(Of DiaImportiPhone)(Sub(f) Click(f, "btnImport"))
+                drv.Answer(DialogResult.OK)
+                drv.OnForm(Of DiaImportiPhone)(Sub(f) Click(f, "btnClose"))
+                drv.Run(Sub() Call New DiaImportiPhone().ShowDialog())
+            Finally
+                File.Delete(punches)
+            End Try
+            Assert.Equal("2 transactions were imported successfully!", drv.Messages(0))
+            Assert.Equal("2026-12-14 08:00:00,2026-12-14 17:00:00", CStr(StartDriver.Sql(db, "SELECT GROUP_CONCAT(CalcAsTransDate) FROM (SELECT CalcAsTransDate FROM tblTransactions ORDER BY TransDate)")))
         End Using
     End Sub
 

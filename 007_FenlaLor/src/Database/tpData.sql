@@ -670,7 +670,7 @@ INSERT INTO [tblSystem] ([idxSystem], [DBVersion], [Job1Enable], [UserDefined1En
     VALUES (1, 4.75, 0, 0, 'Job', 4, 4, 360, '1899-12-30 00:00:00', '1899-12-30 00:00:00', 0, 0, NULL, NULL, '', '', '', '', '', '', '', '', '', '', '', '1899-12-30 00:00:00', 1, 0, 0, '', 0, 0, 0, 0, 0);
 
 INSERT INTO [tblCompany] ([idxCompany], [NameCompany], [PayCycle], [WeekDefinition], [DayFirst], [DayLast], [TimePeriod], [Address], [Phone], [Fax], [TaxID], [FedID], [StateID], [SICCode], [InBuffer], [OutBuffer], [RoundingType], [RoundingMinutes], [SortPriority], [Deleted])
-    VALUES (1, 'Company', 'Weekly', 0, 1, 15, '1899-12-30 00:00:00', '', '', '', '', '', '', 0, 0, 0, 0, 0, 1, 0);
+    VALUES (1, 'Company', 'Weekly', 0, 1, 15, '1899-12-30 00:00:00', '', '', '', '', '', '', 0, 0, 0, 0, 15, 1, 0);
 
 INSERT INTO [tblDepartment] ([idxDepartment], [NameDepartment], [SortPriority], [Deleted])
     VALUES (1, 'Department', 1, 0);
