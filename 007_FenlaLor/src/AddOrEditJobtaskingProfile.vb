@@ -187,6 +187,14 @@ Public Class AddOrEditJobtaskingProfile
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Closing this modal dialog checks no box, as on Windows: each box is checked when it is left.
+    ''' (Mono's Close checks every box, which kept the editor open after Save and on Cancel.)
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     Private Sub btnQuitCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitCancel.Click
 
         Me.Close()
@@ -315,7 +323,7 @@ Public Class AddOrEditJobtaskingProfile
 
         Else    ' add a new record
             ' The new row becomes Current, so the save writes into it.
-            bsTblProfile.AddNew()
+            bsTblProfile.Position = bsTblProfile.IndexOf(bsTblProfile.AddNew())
             txtNameLong.Select()
         End If
     End Sub

@@ -217,6 +217,14 @@ Public Class AddOrEditLockProfile
         Close()
     End Sub
 
+    ''' <summary>
+    ''' Closing this modal dialog checks no box, as on Windows: each box is checked when it is left.
+    ''' (Mono's Close checks every box, which kept the editor open after Save and on Cancel.)
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     Private Sub btnQuitCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitCancel.Click
         Close()
     End Sub
@@ -353,7 +361,7 @@ Public Class AddOrEditLockProfile
 
         Else
             ' The lock profile doesn't exist and will be added.  
-            bsTblProfile.AddNew()
+            bsTblProfile.Position = bsTblProfile.IndexOf(bsTblProfile.AddNew())
             txtNameLong.Select()
         End If
     End Sub

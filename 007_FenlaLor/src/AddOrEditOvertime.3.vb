@@ -222,7 +222,7 @@ Partial Public Class AddOrEditOvertime
 
         Else  'this is a new overtime name being created
             ' AddNew adds a new row for the policy and makes it current in the binding source.
-            bsTblOvertime.AddNew()
+            bsTblOvertime.Position = bsTblOvertime.IndexOf(bsTblOvertime.AddNew())
             txtOvertimeName.Select()
             txtOvertimeName.Text = ""
             ' These are the default multipliers for a new policy: 1.5x, 2x and 3x the base rate.

@@ -70,7 +70,7 @@ Public Class AddOrEditPayType
         ' Index 0 means a new row is added to the binding source; the rest of the method loads an
         ' existing row into the controls.
         If idx = 0 Then
-            bsTblPayType.AddNew()
+            bsTblPayType.Position = bsTblPayType.IndexOf(bsTblPayType.AddNew())
             Me.txtPayTypeName.Select()
             Me.txtPayTypeName.Text = ""
 
@@ -233,6 +233,14 @@ Public Class AddOrEditPayType
         End If
     End Sub
 
+    ''' <summary>
+    ''' Closing this modal dialog checks no box, as on Windows: each box is checked when it is left.
+    ''' (Mono's Close checks every box, which kept the editor open after Save and on Cancel.)
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     Private Sub btnQuitSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnQuitSave.Click
         Dim validatedPayTypeName As String
         validatedPayTypeName = txtPayTypeName.Text
@@ -285,6 +293,7 @@ Public Class AddOrEditPayType
                 bsTblPayType.Current.Item("SalaryFixed") = False
                 ' Hours are written only for hours-based salary; switching to shift-based leaves
                 ' any earlier SalaryHours value in the row.
+                If Not ValidateChildren(ValidationConstraints.Visible) Then Exit Sub
                 bsTblPayType.Current.Item("SalaryHours") = txtBasedOnHours.Text
             Else
                 'shift based

@@ -255,7 +255,7 @@ Partial Public Class AddOrEditPayrollProfile
         Else    'We are adding a new record--initialize all fields with defaults
             ' The new row is created at the start so the binding source has a Current record while
             ' the fields are edited.
-            Me.bsTblProfile.AddNew()
+            Me.bsTblProfile.Position = Me.bsTblProfile.IndexOf(Me.bsTblProfile.AddNew())
             Me.txtNameLong.Select()
         End If
 

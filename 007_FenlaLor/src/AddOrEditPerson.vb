@@ -9,6 +9,8 @@ Public Class AddOrEditPerson
     Private currNode As TreeNode
     Private taTblPerson As New DSSetupTableAdapters.tblPersonTableAdapter
     Private dtPerson As New DSSetup.tblPersonDataTable
+    ''' <summary>The long name as last filled from the first and last names.</summary>
+    Private followedName As String
 
     Public Sub New(ByVal inIdx As Double, ByRef t As TreeView, ByRef n As TreeNode)
         InitializeComponent()
@@ -40,7 +42,10 @@ Public Class AddOrEditPerson
     ''' </summary>
     Private Sub txtName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstName.Leave, txtLastName.Leave
         sender.Text = sender.Text.Trim
-        If txtNameLong.Text.Trim = "" Then txtNameLong.Text = (txtFirstName.Text & " " & txtLastName.Text).Trim
+        If txtNameLong.Text.Trim = "" OrElse txtNameLong.Text = followedName Then
+            followedName = (txtFirstName.Text & " " & txtLastName.Text).Trim
+            txtNameLong.Text = followedName
+        End If
     End Sub
 
     Private Sub btnQuitSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitSave.Click

@@ -313,8 +313,8 @@ Partial Public Class AddOrEditProfile_StandardOnly
         Else            'for adding a new employee profile, set focus to name long
             ' Both binding sources get a new current row when adding, since no existing profile or
             ' person is loaded.
-            Me.bsTblProfile.AddNew()
-            Me.bsTblPerson.AddNew()
+            Me.bsTblProfile.Position = Me.bsTblProfile.IndexOf(Me.bsTblProfile.AddNew())
+            Me.bsTblPerson.Position = Me.bsTblPerson.IndexOf(Me.bsTblPerson.AddNew())
             txtNameLong.Select() 'new one so set focus to name long
         End If
 

@@ -193,6 +193,14 @@ Partial Public Class AddOrEditProfile_StandardOnly
         End If
     End Sub
 
+    ''' <summary>
+    ''' Closing this modal dialog checks no box, as on Windows: each box is checked when it is left.
+    ''' (Mono's Close checks every box, which kept the editor open after Save and on Cancel.)
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub

@@ -50,7 +50,7 @@ Partial Public Class AddOrEditShift
         If idx = 0 Then
             'add
 
-            bsTblShift.AddNew()
+            bsTblShift.Position = bsTblShift.IndexOf(bsTblShift.AddNew())
             txtShiftName.Select()
             txtShiftName.Text = ""
             enableLunches = True
@@ -353,6 +353,8 @@ Partial Public Class AddOrEditShift
         End If
 
         doneLoading = True
+        AddHandler nudBreaktime.ValueChanged, AddressOf nudBreaktimeOrDeduction_ValueChanged
+        AddHandler nudDeduction.ValueChanged, AddressOf nudBreaktimeOrDeduction_ValueChanged
 
     End Sub
 

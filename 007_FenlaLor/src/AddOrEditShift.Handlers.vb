@@ -71,6 +71,19 @@ Partial Public Class AddOrEditShift
         nudDeduction.Enabled = chkDeduction.Checked
     End Sub
 
+    ''' <summary>
+    ''' Keeps the shift's BreakTime and ExcessTime (break plus deduction) in step with the two boxes;
+    ''' joined at the end of Load, so the boxes set from the row don't write back into it.
+    ''' </summary>
+    Private Sub nudBreaktimeOrDeduction_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        bsTblShift.Current.Item("BreakTime") = CInt(nudBreaktime.Value)
+        bsTblShift.Current.Item("ExcessTime") = CInt(nudBreaktime.Value + nudDeduction.Value)
+    End Sub
+
+    Private Sub lblMon1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblMon1.Click
+
+    End Sub
+
     Private Sub cbSnap_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbBeforeShiftInSnap.CheckedChanged, cbAfterShiftInSnap.CheckedChanged, cbBeforeShiftOutSnap.CheckedChanged, cbAfterShiftOutSnap.CheckedChanged, cbBeforeLunchInSnap.CheckedChanged, cbAfterLunchInSnap.CheckedChanged, cbBeforeLunchOutSnap.CheckedChanged, cbAfterLunchOutSnap.CheckedChanged
         numUDSnapBeforeShiftIn.Enabled = cbBeforeShiftInSnap.Checked
         numUDSnapAfterShiftIn.Enabled = cbAfterShiftInSnap.Checked

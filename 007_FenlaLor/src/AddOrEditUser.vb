@@ -126,7 +126,7 @@ Public Class AddOrEditUser
             End If
             gbSelectAccess.Select()
         Else
-            bsTblAccessUsers.AddNew()
+            bsTblAccessUsers.Position = bsTblAccessUsers.IndexOf(bsTblAccessUsers.AddNew())
             txtLoginName.Select()
         End If
     End Sub
@@ -240,7 +240,7 @@ Public Class AddOrEditUser
                 taTblAccessRightsCompany.Fill(dsSetup.tblAccessRightsCompany)
                 For i = 0 To dgvRights.Rows.Count - 1
                     If dgvRights.Item("ColSelect", i).Value = True Then
-                        bsTblAccessRightsCompany.AddNew()
+                        bsTblAccessRightsCompany.Position = bsTblAccessRightsCompany.IndexOf(bsTblAccessRightsCompany.AddNew())
                         bsTblAccessRightsCompany.Current.item("idxAccessCompany") = TPGENPRIMARYKEY()
                         bsTblAccessRightsCompany.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsCompany.Current.item("ptrCompany") = dgvRights.Item("ColIdx", i).Value
@@ -260,7 +260,7 @@ Public Class AddOrEditUser
                 taTblAccessRightsDepartment.Fill(dsSetup.tblAccessRightsDepartment)
                 For i = 0 To dgvRights.Rows.Count - 1
                     If dgvRights.Item("ColSelect", i).Value = True Then
-                        bsTblAccessRightsDepartment.AddNew()
+                        bsTblAccessRightsDepartment.Position = bsTblAccessRightsDepartment.IndexOf(bsTblAccessRightsDepartment.AddNew())
                         bsTblAccessRightsDepartment.Current.item("idxAccessDepartment") = TPGENPRIMARYKEY()
                         bsTblAccessRightsDepartment.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsDepartment.Current.item("ptrDepartment") = dgvRights.Item("ColIdx", i).Value
@@ -280,7 +280,7 @@ Public Class AddOrEditUser
                 taTblAccessRightsShift.Fill(dsSetup.tblAccessRightsShift)
                 For i = 0 To dgvRights.Rows.Count - 1
                     If dgvRights.Item("ColSelect", i).Value = True Then
-                        bsTblAccessRightsShift.AddNew()
+                        bsTblAccessRightsShift.Position = bsTblAccessRightsShift.IndexOf(bsTblAccessRightsShift.AddNew())
                         bsTblAccessRightsShift.Current.item("idxAccessShift") = TPGENPRIMARYKEY()
                         bsTblAccessRightsShift.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsShift.Current.item("ptrShift") = dgvRights.Item("ColIdx", i).Value
@@ -300,7 +300,7 @@ Public Class AddOrEditUser
                 taTblAccessRightsLocation.Fill(dsSetup.tblAccessRightsLocation)
                 For i = 0 To dgvRights.Rows.Count - 1
                     If dgvRights.Item("ColSelect", i).Value = True Then
-                        bsTblAccessRightsLocation.AddNew()
+                        bsTblAccessRightsLocation.Position = bsTblAccessRightsLocation.IndexOf(bsTblAccessRightsLocation.AddNew())
                         bsTblAccessRightsLocation.Current.item("idxAccessLocation") = TPGENPRIMARYKEY()
                         bsTblAccessRightsLocation.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsLocation.Current.item("ptrLocation") = dgvRights.Item("ColIdx", i).Value
