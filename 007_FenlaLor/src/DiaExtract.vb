@@ -578,8 +578,10 @@ Public Class DiaExtract
         Me.dateEnd = System.DateTime.Now.ToShortDateString & " " & dtpTimeEnd.Value.TimeOfDay.ToString
 
         ' Must run before FillByName below, because the combo takes its text from this fill. With
-        ' no companies, Rows(0) below throws, and Load has no handler.
+        ' no companies, Rows(0) below throws, and Load has no handler. Mono's bound combo drops its
+        ' selection when a second row arrives, so it is put back on the binding's position.
         Me.taCompany.Fill(dsProfile.tblCompany)
+        Me.cboxCompany.SelectedIndex = Me.bsCompany.Position
 
         'Initialize start date and end date
         Me.lblDateStart.Text = System.DateTime.Now.ToShortDateString
