@@ -26,6 +26,7 @@ Partial Class SelectDateFromCalendar
         '
         'calDate
         '
+        Me.calDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
         Me.calDate.Location = New System.Drawing.Point(9, 9)
         Me.calDate.MaxSelectionCount = 1
         Me.calDate.Name = "calDate"
@@ -34,7 +35,7 @@ Partial Class SelectDateFromCalendar
         'btnOK
         '
         Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.btnOK.Location = New System.Drawing.Point(60, 180)
+        Me.btnOK.Location = New System.Drawing.Point(93, 214)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(75, 23)
         Me.btnOK.TabIndex = 1
@@ -44,7 +45,7 @@ Partial Class SelectDateFromCalendar
         'btnCancel
         '
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnCancel.Location = New System.Drawing.Point(141, 180)
+        Me.btnCancel.Location = New System.Drawing.Point(174, 214)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(75, 23)
         Me.btnCancel.TabIndex = 2
@@ -55,7 +56,7 @@ Partial Class SelectDateFromCalendar
         '
         Me.AcceptButton = Me.btnOK
         Me.CancelButton = Me.btnCancel
-        Me.ClientSize = New System.Drawing.Size(240, 212)
+        Me.ClientSize = New System.Drawing.Size(265, 246)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.calDate)
