@@ -43,28 +43,9 @@ Public Class ExtractTwoCompaniesTests
         drv.Dispose()
     End Sub
 
-    Private Sub ClickMenu(ByVal name As String)
-        For Each top As ToolStripMenuItem In main.MainMenuStrip.Items
-            For Each item As ToolStripItem In top.DropDownItems.Find(name, True)
-                drv.Run(Sub() item.PerformClick())
-            Next
-        Next
-    End Sub
-
     <Fact>
     Public Sub Extract_WithTwoCompaniesOpensOnTheFirstAndExtractsTheChosenOne()
-        drv.OnForm(Of renlaTia.FrmLogon)(Sub(f)
-                                             StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = "Administrator"
-                                             StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
-                                         End Sub)
-        drv.OnForm(Of WizRegNumber)(Sub(f) StartDriver.Find(Of Button)(f, "btnEvaluation").PerformClick())
-        drv.Answer(DialogResult.OK)
-        drv.OnForm(Of DiaVersionSelection)(Sub(f)
-                                               StartDriver.Find(Of RadioButton)(f, "rbEnterprise").Checked = True
-                                               StartDriver.Find(Of Button)(f, "btnContinue").PerformClick()
-                                           End Sub)
-        main = New FrmMain
-        drv.Run(Sub() main.Show())
+        main = drv.StartMain("Administrator", "")
 
         drv.OnForm(Of DiaExtract)(Sub(f)
                                       Assert.Equal("Company", StartDriver.Find(Of ComboBox)(f, "cboxCompany").Text)
@@ -73,7 +54,7 @@ Public Class ExtractTwoCompaniesTests
                                       StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
                                   End Sub)
         drv.Answer(DialogResult.No)
-        ClickMenu("mnuExtract")
+        drv.ClickMenu(main, "mnuExtract")
         Dim periodDb As String = Path.Combine(drv.Root, "Branch", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
         Assert.Equal(2L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblTransactions WHERE ptrProfile = 2")))
         Assert.Equal(2L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblTransactions")))

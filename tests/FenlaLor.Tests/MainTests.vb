@@ -141,16 +141,6 @@ Public Class MainTests
         Return main
     End Function
 
-    Private Shared Sub ClickMenu(ByVal drv As StartDriver, ByVal main As FrmMain, ByVal name As String)
-        Dim item As ToolStripMenuItem = Nothing
-        For Each top As ToolStripMenuItem In main.MainMenuStrip.Items
-            For Each found As ToolStripItem In top.DropDownItems.Find(name, True)
-                item = CType(found, ToolStripMenuItem)
-            Next
-        Next
-        drv.Run(Sub() item.PerformClick())
-    End Sub
-
     <Fact>
     Public Sub MainWindowMenus_ViewColumnsAboutAndDataLocation()
         Using drv As New StartDriver
@@ -159,10 +149,10 @@ Public Class MainTests
                 Dim dgvTrans As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvTrans")
                 Dim dgvProfileList As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvProfileList")
 
-                ClickMenu(drv, main, "mnuViewProfileList")
+                drv.ClickMenu(main, "mnuViewProfileList")
                 Assert.True(dgvProfileList.Visible)
                 Assert.False(dgvTrans.Visible)
-                ClickMenu(drv, main, "mnuViewTrans")
+                drv.ClickMenu(main, "mnuViewTrans")
                 Assert.True(dgvTrans.Visible)
                 Assert.False(dgvProfileList.Visible)
 
@@ -172,13 +162,13 @@ Public Class MainTests
                                                    list.SetItemChecked(list.Items.IndexOf("Day"), False)
                                                    Click(f, "BtnOK")
                                                End Sub)
-                ClickMenu(drv, main, "mnuProfileColSelect")
+                drv.ClickMenu(main, "mnuProfileColSelect")
                 Dim stored As Object = Registry.CurrentUser.OpenSubKey(StartDriver.SettingsKey & "\View Column Profile").GetValue("ColDay")
                 Assert.False(CBool(stored))
                 Assert.False(dgvTrans.Columns("ColDay").Visible)
 
                 drv.OnForm(Of RaldeRel.DiaAbout)(Sub(f) Click(f, "OKButton"))
-                ClickMenu(drv, main, "mnuAbout")
+                drv.ClickMenu(main, "mnuAbout")
 
                 ' Data location: the listed folder opened again, then the login.
                 drv.OnForm(Of DataLocationOptions)(Sub(f)
@@ -187,7 +177,7 @@ Public Class MainTests
                                                    End Sub)
                 LogOn(drv, "secret")
                 Dim messagesBefore As Integer = drv.Messages.Count
-                ClickMenu(drv, main, "mnuDataLocation")
+                drv.ClickMenu(main, "mnuDataLocation")
                 Assert.Equal("Current Transactions", main.Text)
                 Assert.Equal(messagesBefore, drv.Messages.Count)
                 Assert.True(main.Visible)

@@ -49,38 +49,14 @@ Public Class PeriodsAccessLicenceTests
         drv.Dispose()
     End Sub
 
-    Private Sub Start(ByVal login As String, ByVal password As String)
-        drv.OnForm(Of renlaTia.FrmLogon)(Sub(f)
-                                             StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = login
-                                             StartDriver.Find(Of TextBox)(f, "txtPassword").Text = password
-                                             StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
-                                         End Sub)
-        drv.OnForm(Of WizRegNumber)(Sub(f) StartDriver.Find(Of Button)(f, "btnEvaluation").PerformClick())
-        drv.Answer(DialogResult.OK)
-        drv.OnForm(Of DiaVersionSelection)(Sub(f)
-                                               StartDriver.Find(Of RadioButton)(f, "rbEnterprise").Checked = True
-                                               StartDriver.Find(Of Button)(f, "btnContinue").PerformClick()
-                                           End Sub)
-        main = New FrmMain
-        drv.Run(Sub() main.Show())
-    End Sub
-
-    Private Sub ClickMenu(ByVal name As String)
-        For Each top As ToolStripMenuItem In main.MainMenuStrip.Items
-            For Each item As ToolStripItem In top.DropDownItems.Find(name, True)
-                drv.Run(Sub() item.PerformClick())
-            Next
-        Next
-    End Sub
-
     <Fact>
     Public Sub Extract_OpensOnLastWeekUnderUsRegionKeepsAReversedRangeAndTakesTheOutBuffer()
-        Start("Administrator", "secret")
+        main = drv.StartMain("Administrator", "secret")
         drv.OnForm(Of ModifyDefaultPayPeriodBuffers)(Sub(f)
                                                          StartDriver.Find(Of NumericUpDown)(f, "numUDOutBuffer").Value = 30
                                                          StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
                                                      End Sub)
-        ClickMenu("mnuInOutBufferSetup")
+        drv.ClickMenu(main, "mnuInOutBufferSetup")
         Dim weekEnd As String = weekStart.AddDays(6).ToShortDateString
         drv.OnForm(Of DiaExtract)(Sub(f)
                                       Assert.Equal(weekStart.ToShortDateString, StartDriver.Find(Of Label)(f, "lblDateStart").Text)
@@ -95,27 +71,27 @@ Public Class PeriodsAccessLicenceTests
                                       StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
                                   End Sub)
         drv.Answer(DialogResult.No)
-        ClickMenu("mnuExtract")
+        drv.ClickMenu(main, "mnuExtract")
         Assert.Contains("The start date must be before the end date.", drv.Messages)
         Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
         Assert.Equal(4L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblTransactions")))
         Assert.StartsWith("Pay Period:", main.Text)
 
         ' 24-hour time: the dialog opens as well.
-        ClickMenu("mnuAMPM")
+        drv.ClickMenu(main, "mnuAMPM")
         drv.OnForm(Of DiaExtract)(Sub(f)
                                       Assert.Equal("23:59", StartDriver.Find(Of DateTimePicker)(f, "dtpTimeEnd").Text)
                                       f.DialogResult = DialogResult.Cancel
                                   End Sub)
-        ClickMenu("mnuExtract")
+        drv.ClickMenu(main, "mnuExtract")
     End Sub
 
     <Fact>
     Public Sub AmPm_SwitchesTheGridTimes()
-        Start("Administrator", "secret")
+        main = drv.StartMain("Administrator", "secret")
         Dim grid As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvTrans")
         Assert.Equal("1:00 PM", grid("ColCalcAsTime", 0).FormattedValue)
-        ClickMenu("mnuAMPM")
+        drv.ClickMenu(main, "mnuAMPM")
         Assert.Equal("13:00", grid("ColCalcAsTime", 0).FormattedValue)
         Assert.Equal(weekStart.AddDays(1).ToShortDateString & " 13:00", grid("ColTransDate", 0).FormattedValue)
     End Sub
@@ -123,7 +99,7 @@ Public Class PeriodsAccessLicenceTests
     <Fact>
     Public Sub CompanyAccessReadOnlyUser_SeesOnlyThatCompanyReadOnly()
         StartDriver.Sql(db, "INSERT INTO tblCompany SELECT 2, 'Branch', PayCycle, WeekDefinition, DayFirst, DayLast, TimePeriod, Address, Phone, Fax, TaxID, FedID, StateID, SICCode, InBuffer, OutBuffer, RoundingType, RoundingMinutes, SortPriority, Deleted FROM tblCompany")
-        Start("Administrator", "secret")
+        main = drv.StartMain("Administrator", "secret")
         drv.OnForm(Of AddOrEditUser)(Sub(f)
                                          StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = "clerk"
                                          StartDriver.Find(Of TextBox)(f, "txtPassword").Text = "pw"
@@ -141,7 +117,7 @@ Public Class PeriodsAccessLicenceTests
         Assert.Equal(1L, CLng(StartDriver.Sql(db, "SELECT COUNT(*) FROM tblAccessRightsCompany WHERE ptrCompany = 2 AND EditEnable = 0")))
         main.Close()
 
-        Start("clerk", "pw")
+        main = drv.StartMain("clerk", "pw")
         Dim profiles As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvProfile")
         Assert.Equal(1, profiles.Rows.Count)
         Assert.Equal("Person 2", profiles("ColProfileName", 0).FormattedValue)
@@ -154,7 +130,7 @@ Public Class PeriodsAccessLicenceTests
         For Each pc As String In New String() {"PC1", "PC2"}
             StartDriver.Sql(network, "INSERT INTO tbl2700 (ComputerName, EnablePassword, Password) VALUES (@p0, 0, '')", pc)
         Next
-        Start("Administrator", "secret")
+        main = drv.StartMain("Administrator", "secret")
         For Each ok As Boolean In New Boolean() {False, True}
             drv.OnForm(Of DiaPCAdministration)(Sub(f)
                                                    Dim grid As DataGridView = StartDriver.Find(Of DataGridView)(f, "dgvLicence")
@@ -165,7 +141,7 @@ Public Class PeriodsAccessLicenceTests
             drv.OnForm(Of DiaPCAdministration)(Sub(f)
                                                    If ok Then StartDriver.Find(Of Button)(f, "btnOK").PerformClick() Else f.Close()
                                                End Sub)
-            ClickMenu("mnuPCAdministration")
+            drv.ClickMenu(main, "mnuPCAdministration")
             Assert.Equal(If(ok, "PC1", "PC1,PC2"), CStr(StartDriver.Sql(network, "SELECT group_concat(ComputerName) FROM (SELECT ComputerName FROM tbl2700 ORDER BY 1)")))
         Next
     End Sub

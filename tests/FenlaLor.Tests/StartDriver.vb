@@ -134,6 +134,33 @@ Public Class StartDriver
         End If
     End Sub
 
+    ''' <summary>The main window as the program opens it on a registered data folder: login, evaluation, Enterprise.</summary>
+    Public Function StartMain(ByVal login As String, ByVal password As String) As FenlaLor.FrmMain
+        OnForm(Of renlaTia.FrmLogon)(Sub(f)
+                                         Find(Of TextBox)(f, "txtLoginName").Text = login
+                                         Find(Of TextBox)(f, "txtPassword").Text = password
+                                         Find(Of Button)(f, "btnOK").PerformClick()
+                                     End Sub)
+        OnForm(Of FenlaLor.WizRegNumber)(Sub(f) Find(Of Button)(f, "btnEvaluation").PerformClick())
+        Answer(DialogResult.OK)
+        OnForm(Of FenlaLor.DiaVersionSelection)(Sub(f)
+                                                    Find(Of RadioButton)(f, "rbEnterprise").Checked = True
+                                                    Find(Of Button)(f, "btnContinue").PerformClick()
+                                                End Sub)
+        Dim main As New FenlaLor.FrmMain
+        Run(Sub() main.Show())
+        Return main
+    End Function
+
+    ''' <summary>Clicks the main window's menu item of that name, with the timer acting on what it opens.</summary>
+    Public Sub ClickMenu(ByVal main As FenlaLor.FrmMain, ByVal name As String)
+        For Each top As ToolStripMenuItem In main.MainMenuStrip.Items
+            For Each item As ToolStripItem In top.DropDownItems.Find(name, True)
+                Run(Sub() item.PerformClick())
+            Next
+        Next
+    End Sub
+
     Public Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True)(0), T)
     End Function
