@@ -1,7 +1,6 @@
 Imports System.Globalization
 Imports System.IO
 Imports System.Threading
-Imports Microsoft.Win32
 Imports Xunit
 Imports FenlaLor
 
@@ -32,9 +31,7 @@ Public Class ExtractTwoCompaniesTests
                                 "VALUES (@p0, @p1, @p2, @p3, @p3, 1, @p1, 0, 0, 'PC')", p * 2 + i, p, 1 - i, weekStart.AddDays(p).AddHours(9 + i * 4).ToString("yyyy-MM-dd HH:mm:ss"))
             Next
         Next
-        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
-        key.SetValue("0", drv.Root)
-        key.Close()
+        drv.RegisterDataFolder()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

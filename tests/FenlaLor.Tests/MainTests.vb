@@ -130,9 +130,7 @@ Public Class MainTests
         taUsers.SetAdminPassword("secret")
         Dim taSystem As New DSTransactionTableAdapters.tblSystemTableAdapter
         taSystem.SetSerialNumber("Eval-3010")
-        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
-        key.SetValue("0", drv.Root)
-        key.Close()
+        drv.RegisterDataFolder()
 
         LogOn(drv, "secret")
         ChooseEvaluation(drv)

@@ -1,7 +1,6 @@
 Imports System.Globalization
 Imports System.IO
 Imports System.Threading
-Imports Microsoft.Win32
 Imports Xunit
 Imports FenlaLor
 
@@ -36,9 +35,7 @@ Public Class PeriodsAccessLicenceTests
             StartDriver.Sql(db, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, ptrCompany, Deleted, NotCurrent, StationName) " &
                             "VALUES (@p0, 1, @p1, @p2, @p2, 1, 1, 0, 0, 'PC')", i + 1, 1 - i Mod 2, punches(i).ToString("yyyy-MM-dd HH:mm:ss"))
         Next
-        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
-        key.SetValue("0", drv.Root)
-        key.Close()
+        drv.RegisterDataFolder()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

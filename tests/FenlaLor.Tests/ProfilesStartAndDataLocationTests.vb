@@ -17,9 +17,7 @@ Public Class ProfilesStartAndDataLocationTests
         Using drv As New StartDriver
             drv.MakeDataFolder()
             Dim db As String = drv.Root & "tpData.mdb"
-            Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
-            key.SetValue("0", drv.Root)
-            key.Close()
+            drv.RegisterDataFolder()
             StartDriver.Sql(db, "UPDATE tblSystem SET SerialNumber = 'Eval-3010'")
             StartDriver.Sql(db, "INSERT INTO tblPayType (idxPayType, NamePayType, OTQualify, ptrOvertime, SickQualify, VacQualify, HolQualify, PTOQualify, JuryQualify, BereavementQualify, Hourly, SalaryFixed, SalaryHours, SortPriority) VALUES (2, 'Salary', 0, 1, 0, 0, 1, 0, 0, 0, 0, 0, 40, 2)")
             StartDriver.Sql(db, "UPDATE tblHolidays SET Date1 = @p0, Date1Hours = 480", Now.Date.AddDays(-1))
@@ -105,9 +103,7 @@ Public Class ProfilesStartAndDataLocationTests
             drv.UseDatabase(a)
             StartDriver.Sql(a, "UPDATE tblAccessUsers SET Password = 'pw1' WHERE idxAccessUser = 1")
             StartDriver.Sql(a, "UPDATE tblSystem SET SerialNumber = 'Eval-3010'")
-            Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
-            key.SetValue("0", drv.Root)
-            key.Close()
+            drv.RegisterDataFolder()
             drv.OnForm(Of renlaTia.FrmLogon)(Sub(f) DataLocationStep(f, "", "pw1", ""))
             drv.OnForm(Of WizRegNumber)(Sub(f) Click(f, "btnEvaluation"))
             drv.Answer(DialogResult.OK)
@@ -150,9 +146,7 @@ Public Class ProfilesStartAndDataLocationTests
             drv.MakeDataFolder()
             Dim db As String = drv.Root & "tpData.mdb"
             drv.UseDatabase(db)
-            Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(StartDriver.SettingsKey & "\DataPath")
-            key.SetValue("0", drv.Root)
-            key.Close()
+            drv.RegisterDataFolder()
             StartDriver.CallModule("TPRegistryMod", "TPGetDataPath")
             renlaTia.ModRestore.tpLogin.IdxUser = 1
             StartDriver.Setting("tpNetworkConnectionString") = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & drv.Root & "tpNetwork.mdb"

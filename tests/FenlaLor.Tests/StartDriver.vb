@@ -42,6 +42,13 @@ Public Class StartDriver
         File.Copy(Path.Combine(AppFolder, "Database", "tpNetwork.mdb"), Root & "tpNetwork.mdb")
     End Sub
 
+    ''' <summary>Registers the data folder as DataPath "0", as the first start's data location dialog does.</summary>
+    Public Sub RegisterDataFolder()
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey(SettingsKey & "\DataPath")
+        key.SetValue("0", Root)
+        key.Close()
+    End Sub
+
     ''' <summary>The program's My.Settings value (the settings class is Friend).</summary>
     Public Shared Property Setting(ByVal name As String) As String
         Get
