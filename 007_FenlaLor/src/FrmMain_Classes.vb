@@ -461,6 +461,7 @@ Partial Public Class FrmMain
             Directory.Delete(pastPeriodPath, True)
         End If
         'point again to the tpdata.mdb in directory wits new name...
+        TPDataPath.Database = pathToRename & "\tpData.mdb"
         My.Settings("ZalvaRexConnectionString") = TPChangeDatabaseDataSource(My.Settings("ZalvaRexConnectionString"), pathToRename & "\tpData.mdb")
         My.Settings.Save()
         UpdateTableAtapters()

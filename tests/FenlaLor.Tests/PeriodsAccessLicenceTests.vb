@@ -84,6 +84,27 @@ Public Class PeriodsAccessLicenceTests
     End Sub
 
     <Fact>
+    Public Sub ChangePastPeriodDates_ThenReverseExtraction_MovesTheRenamedPeriodBack()
+        main = drv.StartMain("Administrator", "secret")
+        drv.OnForm(Of DiaExtract)(Sub(f)
+                                      StartDriver.Find(Of Label)(f, "lblDateEnd").Text = weekStart.AddDays(6).ToShortDateString
+                                      StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                  End Sub)
+        drv.Answer(DialogResult.No)
+        drv.ClickMenu(main, "mnuExtract")
+        drv.OnForm(Of DiaOpenPayPeriod)(Sub(f) StartDriver.Find(Of Button)(f, "btnOK").PerformClick())
+        drv.OnForm(Of SelectStartAndEndDates)(Sub(f)
+                                                  StartDriver.Find(Of DateTimePicker)(f, "dtpEnd").Value = weekStart.AddDays(7)
+                                                  StartDriver.Find(Of Button)(f, "OK_Button").PerformClick()
+                                              End Sub)
+        drv.ClickMenu(main, "mnuChangePastPeriodDates")
+        drv.Answer(DialogResult.Yes)
+        drv.ClickMenu(main, "mnuReverseExtraction")
+        Assert.Equal(4L, CLng(StartDriver.Sql(db, "SELECT COUNT(*) FROM tblTransactions")))
+        Assert.Empty(Directory.GetDirectories(Path.Combine(drv.Root, "Company")))
+    End Sub
+
+    <Fact>
     Public Sub AmPm_SwitchesTheGridTimes()
         main = drv.StartMain("Administrator", "secret")
         Dim grid As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvTrans")
