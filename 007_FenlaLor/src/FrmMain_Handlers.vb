@@ -48,6 +48,7 @@ Partial Public Class FrmMain
         ' installed in is shown instead.
         Dim exportDir As String = Path.Combine(tpAppPath.Root, "Payroll Exports")
         Try
+            If Not Directory.Exists(exportDir) Then Throw New DirectoryNotFoundException(exportDir)
             Process.Start("xdg-open", """" & exportDir.Replace("\", "/") & """")
         Catch
             MsgBox("No payroll export programs are installed on this computer." & vbCrLf & vbCrLf & exportDir, MsgBoxStyle.Information)

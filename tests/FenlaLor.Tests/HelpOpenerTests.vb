@@ -61,4 +61,16 @@ Public Class HelpOpenerTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub PayrollDownload_WithoutTheFolder_SaysNoExportProgramsAreInstalled()
+        Using drv As New StartDriver
+            renlaTia.ModRestore.tpAppPath.Root = StartDriver.AppFolder.TrimEnd("/"c)
+            Dim frm As Object = FormatterServices.GetUninitializedObject(GetType(FrmMain))
+            GC.SuppressFinalize(frm)
+            drv.Answer(DialogResult.OK)
+            drv.Run(Sub() GetType(FrmMain).GetMethod("mnuPayrollDownload_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {Nothing, Nothing}))
+            Assert.StartsWith("No payroll export programs are installed on this computer.", drv.Messages(0))
+        End Using
+    End Sub
+
 End Class
