@@ -26,7 +26,8 @@ Public Class FrmDriverMain
 
     End Sub
 
-    Private Sub FrmDriverMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub FrmDriverMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
+        ' Shown reads the key and lays out the form when it opens (Mono raises no Activated for this form).
         Try
             Dim RegKey As Object
             RegKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
@@ -757,9 +758,9 @@ Public Class FrmDriverMain
             Dim s As Object = RegKey.GetValue("TP USB driver")
             If MenuStartup.Checked Then
                 MenuStartup.Checked = False
-                ' The check is flipped before the registry write. If DeleteValue throws, for
-                ' example because the entry is already gone, the menu stays out of step until the
-                ' next Activated event reads the key again.
+                ' The check is flipped before the registry write. If DeleteValue throws while the
+                ' entry is still there, the menu stays out of step until the next Activated event or
+                ' the next start reads the key again.
                 RegKey.DeleteValue("TP USB driver")
             Else
                 MenuStartup.Checked = True

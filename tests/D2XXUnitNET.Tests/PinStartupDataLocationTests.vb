@@ -35,13 +35,17 @@ Public Class PinStartupDataLocationTests
     End Sub
 
     <Fact>
-    Public Sub StartupWritesTheRunValueOnAFreshUserAndRemovesIt()
+    Public Sub StartupWritesTheRunValueOnAFreshUserAndTheNextStartRemovesIt()
         Const run As String = "Software\Microsoft\Windows\CurrentVersion\Run"
         Registry.CurrentUser.DeleteSubKeyTree(run, False)
         Using h As New DriverHarness
             h.Start()
             h.Click("MenuStartup")
             Assert.Equal(Application.ExecutablePath, CStr(Registry.CurrentUser.OpenSubKey(run).GetValue("TP USB driver")))
+        End Using
+        Using h As New DriverHarness
+            h.Start()
+            Assert.True(h.Control(Of MenuItem)("MenuStartup").Checked)
             h.Click("MenuStartup")
             Assert.Null(Registry.CurrentUser.OpenSubKey(run).GetValue("TP USB driver"))
         End Using
