@@ -48,7 +48,9 @@ Public Class DiaImportPrompt
         My.Settings("TPDataConnectionString") = TPChangeDatabaseDataSource(My.Settings("TPDataConnectionString"), tpDataPath.Database)
         My.Settings("TPDataConnectionString2") = TPChangeDatabaseDataSource(My.Settings("TPDataConnectionString2"), tpDataPath.Database)
         ' Connection strings are pointed at the current database path and saved before every
-        ' import, so all adapters below use the same store.
+        ' import, so all adapters below use the same store. The AE lookup's string is assigned
+        ' as it is, so that Save keeps it (Mono saves a setting never assigned as empty).
+        My.Settings("AEConnectionString") = My.Settings("AEConnectionString")
         My.Settings.Save()
 
         Me.taTrans.Connection.ConnectionString = My.Settings("TPDataConnectionString")

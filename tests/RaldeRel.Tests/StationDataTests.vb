@@ -95,7 +95,8 @@ Public Class StationDataTests
         File.Copy(TestData.Root & "Network.mdb", TestData.Root & "AE.mdb")
         TestData.Execute("AE.mdb", "CREATE TABLE tblLookUp (iButton TEXT(16), TaskID TEXT(10), AEId INTEGER, Transfer YESNO)")
         TestData.Execute("AE.mdb", "INSERT INTO tblLookUp (iButton, TaskID, AEId, Transfer) VALUES (?, ?, ?, ?)", "0000012345AB", "T7", 5, True)
-        Global.RaldeRel.My.MySettings.Default("AEConnectionString") = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & TestData.Root & "AE.mdb"
+        'The shipped AEConnectionString names AE.mdb in the current folder.
+        Directory.SetCurrentDirectory(TestData.Root)
         Directory.CreateDirectory(norviVexMod.tpSettings.FileStorePath)
         norviVexMod.AE_F = True
         Dim dataFile As String = TestData.Usb & "X0000101.DAT"
@@ -113,6 +114,8 @@ Public Class StationDataTests
         Assert.Equal("5,0,""01/15/15"",""08:30"",101,0,Front Door,T7", csv(1))
         Assert.Equal(2, csv.Length)
         Assert.Equal(1, norviVexMod.tpOrphanTransCount)
+        'A later start reads the shipped string back from user.config.
+        Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=AE.mdb", (New Global.RaldeRel.My.MySettings).Item("AEConnectionString"))
     End Sub
 
     <Fact>
