@@ -308,9 +308,10 @@ Public Class DeviceImportTests
                                  End Sub)
         server.IsBackground = True
         server.Start()
-        StartDriver.Setting("SupportMailServer") = "127.0.0.1"
         Dim settingsType As Type = GetType(DSSetup).Assembly.GetType("FenlaLor.My.MySettings")
-        CType(settingsType.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)("SupportMailPort") = CType(listener.LocalEndpoint, IPEndPoint).Port
+        Dim settings As System.Configuration.ApplicationSettingsBase = CType(settingsType.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        settings.Save() ' as each start does, before the shipped server is read
+        settings("SupportMailPort") = CType(listener.LocalEndpoint, IPEndPoint).Port
         Try
             drv.OnForm(Of DiaEmailSupport)(Sub(f)
                                                StartDriver.Find(Of TextBox)(f, "txtFrom").Text = "office@example.com"

@@ -4,9 +4,10 @@ Namespace My
 
         ''' <summary>
         ''' The SMTP server DiaEmailSupport sends the support request through: a local server unless
-        ''' user.config names another.
+        ''' the program's .config names another. Application settings, as nothing assigns them: Mono's
+        ''' Save writes a user setting that was never assigned as empty.
         ''' </summary>
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")> _
         Public Property SupportMailServer() As String
             Get
@@ -17,7 +18,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("25")> _
         Public Property SupportMailPort() As Integer
             Get
