@@ -581,8 +581,11 @@ Public Class AddOrEditJobtaskingProfile
         ' The 15-character limit matches the "(15 Char Max)" hint. This only warns and does not
         ' cancel validation.
         If txtNameDisplay.Text.Length > 15 Then
+            Dim clicked As Control = ActiveControl
             MessageBox.Show("Name Display has a limit of 15 characters.", "Exceeded MAximum Length", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             txtNameDisplay.Select()
+            ' A control clicked to leave the box keeps the mouse under Mono (the box took its button-up): let it go.
+            BeginInvoke(New MethodInvoker(Sub() clicked.Capture = False))
             Exit Sub
         End If
     End Sub

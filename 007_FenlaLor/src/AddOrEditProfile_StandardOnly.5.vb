@@ -53,8 +53,11 @@ Partial Public Class AddOrEditProfile_StandardOnly
         txtNameDisplay.Text = txtNameDisplay.Text.Trim
 
         If txtNameDisplay.Text.Length > 15 Then
+            Dim clicked As Control = ActiveControl
             MessageBox.Show(ml_string(981, "Name Display has a limit of 15 characters."), ml_string(1009, "Exceeded MAximum Length"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtNameDisplay.Select()
+            ' A control clicked to leave the box keeps the mouse under Mono (the box took its button-up): let it go.
+            BeginInvoke(New MethodInvoker(Sub() clicked.Capture = False))
             Exit Sub
         End If
 

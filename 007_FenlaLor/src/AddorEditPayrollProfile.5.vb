@@ -280,8 +280,11 @@ Partial Public Class AddOrEditPayrollProfile
         'Warns the user if a name is longer than 15 chars. Limit = 15
         txtNameDisplay.Text = txtNameDisplay.Text.Trim
         If txtNameDisplay.Text.Length > 15 Then
+            Dim clicked As Control = ActiveControl
             MessageBox.Show("Name Display has a limit of 15 characters.", "Exceeded MAximum Length", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtNameDisplay.Select()
+            ' A control clicked to leave the box keeps the mouse under Mono (the box took its button-up): let it go.
+            BeginInvoke(New MethodInvoker(Sub() clicked.Capture = False))
             Exit Sub
         End If
     End Sub

@@ -168,6 +168,29 @@ Public Class StartDriver
         Next
     End Sub
 
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(ByVal name As String) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XSync(ByVal display As IntPtr, ByVal discard As Boolean) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")> Private Shared Function XCloseDisplay(ByVal display As IntPtr) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libXtst.so.6")> Private Shared Function XTestFakeMotionEvent(ByVal display As IntPtr, ByVal screen As Integer, ByVal x As Integer, ByVal y As Integer, ByVal delay As ULong) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libXtst.so.6")> Private Shared Function XTestFakeButtonEvent(ByVal display As IntPtr, ByVal button As UInteger, ByVal isPress As Boolean, ByVal delay As ULong) As Integer
+    End Function
+
+    ''' <summary>A user's mouse click on the middle of the control, through the X server's test extension, handled before this returns.</summary>
+    Public Shared Sub Click(ByVal c As Control)
+        Dim p As Drawing.Point = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2))
+        Dim display As IntPtr = XOpenDisplay(Nothing)
+        XTestFakeMotionEvent(display, -1, p.X, p.Y, 0)
+        XTestFakeButtonEvent(display, 1, True, 0)
+        XTestFakeButtonEvent(display, 1, False, 0)
+        XSync(display, False)
+        XCloseDisplay(display)
+        Application.DoEvents()
+    End Sub
+
     Public Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True)(0), T)
     End Function
