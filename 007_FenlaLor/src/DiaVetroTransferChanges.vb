@@ -103,6 +103,7 @@ Public Class DiaVetroTransferChanges
                         'Call the write the setup file function for my one clock
                         If tpWriteEmployeeSetupFile(FileName) Then
                             DiaUSBAllTransfer.ShowDialog()               'Open up the transfer qor...
+                            DiaUSBAllTransfer.Dispose()
                             Me.Close()
                         Else
                             MsgBox("Creating the setup file was unsuccessful!", _
@@ -138,6 +139,7 @@ Public Class DiaVetroTransferChanges
                         ' Reached after every clock's file has been attempted, one file per clock
                         ' row.
                         DiaUSBAllTransfer.ShowDialog()               'Open up the transfer qor...
+                        DiaUSBAllTransfer.Dispose()
                         Me.Close()
                     End If
 

@@ -77,6 +77,7 @@ Partial Public Class FrmMain
             If WizRegNumber.DialogResult = Windows.Forms.DialogResult.Cancel Then
                 End
             End If
+            WizRegNumber.Dispose()
 
         End If
 

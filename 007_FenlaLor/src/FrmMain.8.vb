@@ -233,6 +233,7 @@ Partial Public Class FrmMain
                     End If
                     Dim dia As New DiaUSBDataImport
                     dia.ShowDialog()
+                    dia.Dispose()
                     If tpRefreshDisplay_F Then
                         ' The transaction grid is reset to show all profiles before it is redrawn
                         ' for the pay period that is currently loaded.

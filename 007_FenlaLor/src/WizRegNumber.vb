@@ -96,6 +96,7 @@ Public Class WizRegNumber
         'Open the diaVersionSelection
         Dim myDia As New DiaVersionSelection
         myDia.ShowDialog()
+        myDia.Dispose()
 
         ' The button's DialogResult property is Retry, which is how the caller tells evaluation
         ' apart from OK and Cancel.

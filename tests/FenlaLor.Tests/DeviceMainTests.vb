@@ -63,8 +63,8 @@ Public Class DeviceMainTests
         Return CType(GetType(FrmMain).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(frm), ToolStripMenuItem)
     End Function
 
-    <Fact>
-    Public Sub UsbScan_NoticesTheVetroDriveAndImportsItsPunchFile()
+    ''' <summary>A Vetro station, and its clock's files on the folder playing the USB drive, plugged in.</summary>
+    Private Function PlugInVetroDrive() As String
         Dim usb As String = Path.Combine(drv.Root, "USB")
         Directory.CreateDirectory(usb)
         Sql("tpNetwork.mdb", "CREATE TABLE tbl4520 ([PKey] INTEGER PRIMARY KEY, [LogicalName] TEXT, [SerialNumber] TEXT, [CompanyName] TEXT, [MfgDateTime] TEXT, [FirmwareVersion] TEXT, [LastImportDateTime] TEXT, " &
@@ -74,7 +74,12 @@ Public Class DeviceMainTests
         File.WriteAllText(Path.Combine(usb, "V123456A.TPD"), "1,42,2026-12-14,08:00:00" & vbCrLf)
         ' The drive is plugged in.
         Environment.SetEnvironmentVariable("ZALVAREX_USB_DRIVE", usb)
+        Return usb
+    End Function
 
+    <Fact>
+    Public Sub UsbScan_NoticesTheVetroDriveAndImportsItsPunchFile()
+        Dim usb As String = PlugInVetroDrive()
         frm.Activate()
         Application.DoEvents()
         drv.Answer(DialogResult.OK)
@@ -87,6 +92,22 @@ Public Class DeviceMainTests
         ' The same drive is not read again until it has been taken out.
         drv.Run(Sub() tick.Invoke(frm, {Nothing, EventArgs.Empty}))
         Assert.Equal(1, drv.Messages.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UsbScan_ImportDialogDisposedOnceClosed_NoOwnedFormLeftToTheFinalizer()
+        PlugInVetroDrive()
+        Dim ui As Integer = Thread.CurrentThread.ManagedThreadId
+        Dim leftOn As Integer = 0
+        ' Mono makes the import dialog the owner of the message box it shows; the box leaves its
+        ' owner when the dialog is disposed, or else on the finalizer thread.
+        drv.OnForm(Of Form)(Sub(f) AddHandler If(f.Owner, f).ControlRemoved, Sub() leftOn = Thread.CurrentThread.ManagedThreadId)
+        drv.Answer(DialogResult.OK)
+        Dim tick As MethodInfo = GetType(FrmMain).GetMethod("tmrUSBScan_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        drv.Run(Sub() tick.Invoke(frm, {Nothing, EventArgs.Empty}))
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Assert.Equal(ui, leftOn)
     End Sub
 
     <Fact>
