@@ -440,6 +440,9 @@ Partial Public Class FrmMain
 
         'change the dates in tpsys
         If frmNewStartAndEndDates.DialogResult = System.Windows.Forms.DialogResult.Cancel Then
+            My.Settings("ZalvaRexConnectionString") = defaultConnectString
+            My.Settings.Save()
+            UpdateTableAtapters()
             Exit Sub
         End If
 

@@ -105,6 +105,30 @@ Public Class PeriodsAccessLicenceTests
     End Sub
 
     <Fact>
+    Public Sub ChangePastPeriodDates_CancelOnTheDates_KeepsTheDataThatWasOpen()
+        main = drv.StartMain("Administrator", "secret")
+        drv.OnForm(Of DiaExtract)(Sub(f)
+                                      StartDriver.Find(Of Label)(f, "lblDateEnd").Text = weekStart.AddDays(6).ToShortDateString
+                                      StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                  End Sub)
+        drv.Answer(DialogResult.No)
+        drv.ClickMenu(main, "mnuExtract")
+        Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        ' Cancelled once with the past period open, once with the current data open; an IN punch follows each.
+        For Each current As Boolean In New Boolean() {False, True}
+            If current Then drv.ClickMenu(main, "mnuOpenCurrent")
+            drv.OnForm(Of DiaOpenPayPeriod)(Sub(f) StartDriver.Find(Of Button)(f, "btnOK").PerformClick())
+            drv.OnForm(Of SelectStartAndEndDates)(Sub(f) f.DialogResult = DialogResult.Cancel)
+            drv.ClickMenu(main, "mnuChangePastPeriodDates")
+            drv.OnForm(Of InsertPunchTransaction)(Sub(f) StartDriver.Find(Of Button)(f, "btnQuitSave").PerformClick())
+            drv.ClickMenu(main, "mnuInsertInTransaction")
+        Next
+        ' Three punches were extracted; Sunday's 0:20 OUT stayed in the current data.
+        Assert.Equal(4L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblTransactions")))
+        Assert.Equal(2L, CLng(StartDriver.Sql(db, "SELECT COUNT(*) FROM tblTransactions")))
+    End Sub
+
+    <Fact>
     Public Sub AmPm_SwitchesTheGridTimes()
         main = drv.StartMain("Administrator", "secret")
         Dim grid As DataGridView = StartDriver.Find(Of DataGridView)(main, "dgvTrans")
