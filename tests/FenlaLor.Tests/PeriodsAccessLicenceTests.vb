@@ -83,8 +83,8 @@ Public Class PeriodsAccessLicenceTests
         drv.ClickMenu(main, "mnuExtract")
     End Sub
 
-    <Fact>
-    Public Sub ChangePastPeriodDates_ThenReverseExtraction_MovesTheRenamedPeriodBack()
+    ''' <summary>Starts the program and extracts last week, which opens that period.</summary>
+    Private Sub StartAndExtractLastWeek()
         main = drv.StartMain("Administrator", "secret")
         drv.OnForm(Of DiaExtract)(Sub(f)
                                       StartDriver.Find(Of Label)(f, "lblDateEnd").Text = weekStart.AddDays(6).ToShortDateString
@@ -92,6 +92,11 @@ Public Class PeriodsAccessLicenceTests
                                   End Sub)
         drv.Answer(DialogResult.No)
         drv.ClickMenu(main, "mnuExtract")
+    End Sub
+
+    <Fact>
+    Public Sub ChangePastPeriodDates_ThenReverseExtraction_MovesTheRenamedPeriodBack()
+        StartAndExtractLastWeek()
         drv.OnForm(Of DiaOpenPayPeriod)(Sub(f) StartDriver.Find(Of Button)(f, "btnOK").PerformClick())
         drv.OnForm(Of SelectStartAndEndDates)(Sub(f)
                                                   StartDriver.Find(Of DateTimePicker)(f, "dtpEnd").Value = weekStart.AddDays(7)
@@ -106,13 +111,7 @@ Public Class PeriodsAccessLicenceTests
 
     <Fact>
     Public Sub ChangePastPeriodDates_CancelOnTheDates_KeepsTheDataThatWasOpen()
-        main = drv.StartMain("Administrator", "secret")
-        drv.OnForm(Of DiaExtract)(Sub(f)
-                                      StartDriver.Find(Of Label)(f, "lblDateEnd").Text = weekStart.AddDays(6).ToShortDateString
-                                      StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
-                                  End Sub)
-        drv.Answer(DialogResult.No)
-        drv.ClickMenu(main, "mnuExtract")
+        StartAndExtractLastWeek()
         Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
         ' Cancelled once with the past period open, once with the current data open; an IN punch follows each.
         For Each current As Boolean In New Boolean() {False, True}
