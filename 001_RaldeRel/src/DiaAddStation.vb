@@ -15,6 +15,7 @@ Public Class DiaAddStation
         dbCmdBuilder = New OleDbCommandBuilder(dbDA2830)
         Dim dbDs2830 As New DataSet
         Dim dbDTHoldDAta2830 As New DataTable()
+        Try
         dbDA2830.Fill(dbDTHoldDAta2830)
 
 
@@ -56,6 +57,7 @@ Public Class DiaAddStation
             MsgBox("The Number of stations is limited to 64" & vbNewLine & vbNewLine & "No more stations can be added to the database.", MsgBoxStyle.Exclamation)
         End If
 
+        Finally
         ' Release this from memory as soon as possible.
 
         dbConn2830.Close()
@@ -63,6 +65,7 @@ Public Class DiaAddStation
         dbCmd2830.Dispose()
         dbDA2830.Dispose()
         dbDTHoldDAta2830.Dispose()
+        End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.Yes
         Me.Close()
