@@ -43,6 +43,8 @@ Public Class DiaFileStats
         tp2830New.SerialNumber = " "
         tp2830New.ResetDateTime = " "
         tp2830New.LastImportDateTime = " "
+        tp2830New.HeadValue = 0
+        tp2830New.TailValue = 0
 
         For i = 0 To TranRecs.GetUpperBound(0) - 1
             recLine = Trim_CRLF(TranRecs(i))
