@@ -215,11 +215,11 @@ Partial Class DiaImportPrompt
         '
         'DiaImportPrompt
         '
-        Me.AcceptButton = Me.BtnCancel
+        Me.AcceptButton = Me.BtnImport
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = My.Resources.Resources.watermark3
-        Me.CancelButton = Me.BtnImport
+        Me.CancelButton = Me.BtnCancel
         Me.ClientSize = New System.Drawing.Size(598, 425)
         Me.Controls.Add(Me.pnlProgress)
         Me.Controls.Add(Me.LblTitle)
