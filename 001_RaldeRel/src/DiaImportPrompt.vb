@@ -112,15 +112,20 @@ Public Class DiaImportPrompt
                             "Do you want to continue importing records from this file?", _
                             MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation)
 
-                            ' Yes moves to the next record. No leaves at once, so this file is not
-                            ' archived, no CSV is written and no profile is recalculated.
+                            ' Yes moves to the next record. No stops reading this file, and the run
+                            ' goes on with the next file.
                             If tpX = MsgBoxResult.Yes Then Continue For
 
-                            Exit Sub
+                            Exit For
 
                         End Try
 
                         ' Characters 10 to 21 are the badge key; the first ten are YYMMDDhhmi.
+                        If tpName.Length < 22 Then
+                            M = M + 1
+                            tpMsg2 = tpMsg2 & TranRecs(X) & vbCrLf
+                            Continue For
+                        End If
                         iB = tpName.Substring(10, 12)
 
                         If AE_F = False Then
@@ -135,6 +140,7 @@ Public Class DiaImportPrompt
                                     Continue For
                                 Else
                                     'Write this rec to a special directory for manual entry.
+                                    M = M + 1
                                     tpMsg2 = tpMsg2 & TranRecs(X) & vbCrLf
                                 End If
 
@@ -173,7 +179,7 @@ Public Class DiaImportPrompt
 
                                         If tpX = MsgBoxResult.Yes Then Continue For
 
-                                        Exit Sub
+                                        Exit For
 
                                     End Try
 
@@ -294,7 +300,9 @@ Public Class DiaImportPrompt
 
                                         End If
                                     Catch ex As Exception
-                                        'Do nothing and skip this transaction as it is a duplicate of an existing trans...
+                                        'Skip this transaction and drop its unsaved row so later saves still work...
+                                        dtTrans.RejectChanges()
+                                        MsgBox("Unable to save a record from file " & tpFileName & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
                                     End Try
 
                                 End With
@@ -305,7 +313,7 @@ Public Class DiaImportPrompt
                         Else
 
                             ' Any failure in this branch, such as an impossible date or a lookup
-                            ' error, drops the record silently with no prompt and no orphan count.
+                            ' error, drops the record after a prompt, with no orphan count.
                             Try
 
                                 YY = CType(tpName.Substring(0, 2), Integer)
@@ -356,6 +364,14 @@ Public Class DiaImportPrompt
 
                             Catch
 
+                                tpX = MsgBox("Unable to export a record from file " & tpFileName & vbCrLf & vbCrLf & _
+                                  "Do you want to continue importing records from this file?", _
+                                  MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation)
+
+                                If tpX = MsgBoxResult.Yes Then Continue For
+
+                                Exit For
+
                             End Try
 
                         End If
@@ -368,10 +384,9 @@ Public Class DiaImportPrompt
 
                 Next X
 
-                ' The orphan count covers every file in this run. Once one file had an orphan,
-                ' each later file also gets an orphan file, possibly holding only colon lines or
-                ' nothing.
-                If tpSettings.DiscardOrphans = False And tpOrphanTransCount > 0 Then
+                ' M counts this file's records kept for manual entry; only a file with one
+                ' gets an orphan file, which also holds its colon lines.
+                If tpSettings.DiscardOrphans = False And M > 0 Then
 
                     'Save off orphan transaction to a special directory outside application...
                     tpFolderLoc = tpDataPath.Root & "Extreme\Orphan Transactions\"
