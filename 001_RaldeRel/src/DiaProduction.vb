@@ -7,16 +7,26 @@ Public Class DiaProduction
         SNIndex = SNIndex.PadLeft(5, "0")
 
 
+        If Not IsDate(TxtMfgDate.Text) Then
+            MsgBox("Please enter a valid manufacture date.", vbExclamation)
+            Exit Sub
+        End If
+        If TxtStationName.Text.Contains("+") OrElse TxtCompanyName.Text.Contains("+") Then
+            MsgBox("Station and company names cannot contain the '+' character.", vbExclamation)
+            Exit Sub
+        End If
+
         Dim ModifiedRFC As String
         ' Each record is a two-digit code, a colon, a value padded to 17 characters, then a '+'
         ' separator.
         ModifiedRFC = "21:" & SNIndex.PadRight(17, " ") & "+"
-        ' CDate throws if the date box text cannot be parsed.
+        ' The date box text passed IsDate above, so CDate does not throw here.
         ModifiedRFC = ModifiedRFC & "22:" & Format(CDate(TxtMfgDate.Text), "yyMMddHHmm").PadRight(17, " ") & "+"
         ModifiedRFC = ModifiedRFC & "24:" & TxtStationName.Text.PadRight(17, " ") & "+"
         ModifiedRFC = ModifiedRFC & "25:" & TxtCompanyName.Text.PadRight(17, " ") & "+"
 
-        Dim ModifiedDate As String = Format(Now, "yy") & Format(Now, "MM") & Format(Now, "dd") & Format(Now, "HH") & Format(Now, "mm")
+        Dim StampNow As Date = Now
+        Dim ModifiedDate As String = Format(StampNow, "yy") & Format(StampNow, "MM") & Format(StampNow, "dd") & Format(StampNow, "HH") & Format(StampNow, "mm")
         ModifiedRFC = ModifiedRFC & "03:" & ModifiedDate.PadRight(17, " ") & "+"
 
         ModifiedRFC = ModifiedRFC & "99:Y                +"
