@@ -13,6 +13,7 @@ Public Class DiaSecretAddStation
         Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(DBAdpt)
         Dim DBDS As New DataSet
         Dim DBDT As New DataTable
+        Try
         DBAdpt.Fill(DBDT)
         Dim NewRow As DataRow = DBDT.NewRow
         Dim OKtoAdd = True
@@ -39,11 +40,13 @@ Public Class DiaSecretAddStation
             ' Shown only after Update has written the row, while the connection is still open.
             DiaNewStation.ShowDialog()
         End If
+        Finally
         DBConn.Close()
         DBConn.Dispose()
         SelectCommand.Dispose()
         DBAdpt.Dispose()
         DBDT.Dispose()
+        End Try
         ' Closes with OK whether or not a row was added.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -58,11 +61,11 @@ Public Class DiaSecretAddStation
         TxtStationName.Text = "Station Name"
         TxtSerialNumber.Text = "2830-00001"
         TxtCompanyName.Text = "Company Name"
-        ' The hh in this format is a 12-hour clock, so 15:05 and 03:05 both write hour 03.
-        TxtMfgDate.Text = Format(Now, "yyMMddhhmm")
+        ' The HH in this format is a 24-hour clock, so 15:05 writes hour 15 and 03:05 writes hour 03.
+        TxtMfgDate.Text = Format(Now, "yyMMddHHmm")
         TxtFirmwareVersion.Text = "V00.00"
-        TxtResetDate.Text = Format(Now, "yyMMddhhmm")
-        TxtLastImportDate.Text = Format(Now, "yyMMddhhmm")
+        TxtResetDate.Text = Format(Now, "yyMMddHHmm")
+        TxtLastImportDate.Text = Format(Now, "yyMMddHHmm")
 
     End Sub
 End Class
