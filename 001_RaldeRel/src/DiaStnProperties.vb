@@ -63,7 +63,8 @@ Public Class DiaStnProperties
     End Sub
 
     Private Sub BtnAdvanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAdvanced.Click
-        Dim dia As New DiaAdvanced
-        dia.ShowDialog()
+        Using dia As New DiaAdvanced
+            dia.ShowDialog()
+        End Using
     End Sub
 End Class
