@@ -12,9 +12,9 @@ Public Class DiaTestDayLight
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim DaDate As String
-        ' DTDate gives only the date part and DTTime only the time part. hh is the 12-hour clock
-        ' with no AM/PM, e.g. "March 09, 2025 02:30".
-        DaDate = Format(DTDate.Value, "MMMM dd, yyyy") & " " & Format(DTTime.Value, "hh:mm")
+        ' DTDate gives only the date part and DTTime only the time part. HH is the 24-hour clock,
+        ' e.g. "March 09, 2025 02:30".
+        DaDate = Format(DTDate.Value, "MMMM dd, yyyy") & " " & Format(DTTime.Value, "HH:mm")
         norviVexMod.tpAdjustforDayLightSavings(DaDate, 1)
     End Sub
 
