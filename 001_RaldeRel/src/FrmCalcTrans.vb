@@ -1328,6 +1328,7 @@ Public Class FrmCalcTrans
                             WeekLog(i2) = False
                         Next
                     End If
+                    transStatus = row.Item("Status")
                     If transStatus = 0 Or transStatus = 2 Or transStatus = 3 Then
                         If row.Item("DailyTotal") > 0 Then ' Looking for only the transactions made at shift is completed - clocked out or plustime or minustime are ready to be scrutinized.
 
