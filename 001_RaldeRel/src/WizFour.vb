@@ -172,6 +172,7 @@ Public Class WizFour
 
         ' Walks disk to partitions to logical disks and joins every letter with commas. A disk
         ' with no mounted partition gives an empty result.
+        GetDriveLetterFromDisk = ""
         For Each disk In diskSearcher.Get
             query = New ObjectQuery("ASSOCIATORS OF {Win32_DiskPartition.DeviceID=""" & disk("DeviceID") & """} WHERE AssocClass = Win32_LogicalDiskToPartition")
             search = New ManagementObjectSearcher(query)
