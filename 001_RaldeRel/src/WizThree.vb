@@ -48,9 +48,9 @@ Public Class WizThree
             CBoxDrives.Items.Add(PresentDrive)
         Next
 
-        ' Defaults to the second entry; the loop below overrides it when an item exactly equals
+        ' Defaults to the second entry when there is one; the loop below overrides it when an item exactly equals
         ' ImportPath, and the last match wins.
-        CBoxDrives.SelectedIndex = 1
+        CBoxDrives.SelectedIndex = Math.Min(1, CBoxDrives.Items.Count - 1)
 
         For I = 0 To CBoxDrives.Items.Count - 1
             If CBoxDrives.Items(I) = norviVexMod.tpSettings.ImportPath Then
@@ -77,7 +77,7 @@ Public Class WizThree
             For Each PresentDrive In PresentDrives
                 CBoxDrives.Items.Add(PresentDrive)
             Next
-            CBoxDrives.SelectedIndex = 1
+            CBoxDrives.SelectedIndex = Math.Min(1, CBoxDrives.Items.Count - 1)
         End If
     End Sub
 
