@@ -72,6 +72,6 @@ Public Class WizTwo
     End Sub
 
     Private Sub TimerCurrent_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCurrent.Tick
-        LblNow.Text = Format(Now(), "MMM d, yyyy h:mm:ss")
+        LblNow.Text = Format(Now(), "MMM d, yyyy h:mm:ss tt")
     End Sub
 End Class
