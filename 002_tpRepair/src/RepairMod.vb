@@ -77,6 +77,9 @@ ByRef cbRemoteName As Integer) As Integer
             TPDataPath.Root = ""
             TPDataPath.UNC = ""
 
+            'CLOSE THE KEY
+            k.Close()
+
             'EXIT
             Return True
         End If
@@ -97,6 +100,8 @@ ByRef cbRemoteName As Integer) As Integer
 
         'TRIM BUFFER
         dsn = Trim$(dsn)
+        Dim nulPos As Integer = dsn.IndexOf(Chr(0))
+        If nulPos >= 0 Then dsn = dsn.Substring(0, nulPos)
         dsn = TPTrimNull(dsn)
 
         TPDataPath.UNC = dsn
@@ -144,6 +149,7 @@ ByRef cbRemoteName As Integer) As Integer
                     If path <> "Software" Then
 
                         'if the first key doesn't exist!
+                        If r IsNot Nothing Then r.Close()
                         r = Registry.CurrentUser.OpenSubKey(path, True)
 
                         If r Is Nothing Then
@@ -152,7 +158,8 @@ ByRef cbRemoteName As Integer) As Integer
                             r = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(rootpath, True)
 
                             'create the current subkey
-                            r.CreateSubKey(arrPath(i))
+                            Dim c As RegistryKey = r.CreateSubKey(arrPath(i))
+                            If c IsNot Nothing Then c.Close()
 
                         End If
 
