@@ -207,13 +207,14 @@ ButtonStep:
             ' These are the changes we made for this version.
             Try
                 Dim Create4520tbl As String
-                Dim conn As New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
+                Using conn As New OleDb.OleDbConnection(My.Settings.tpNetworkConnectionString)
                 conn.Open()
                 Create4520tbl = "CREATE TABLE tbl4520 ([PKey] COUNTER PRIMARY KEY UNIQUE, [LogicalName] TEXT(30), [SerialNumber] TEXT(12), [CompanyName] TEXT(30), [MfgDateTime] TEXT(30), [FirmwareVersion] TEXT(6),  [LastImportDateTime] TEXT(30), [IPAddress] Text(15), [SubnetMask] Text(15), [MACaddress] Text(50), [Password] Text(6))"
                 cmd = New OleDb.OleDbCommand(Create4520tbl, conn)
                 cmd.ExecuteNonQuery()
                 conn.Close()
                 conn.Dispose()
+                End Using
                 tblSys.SetDBVersion("4.1")
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -251,6 +252,7 @@ ButtonStep:
             TPDataPath.Drive = ""
             TPDataPath.Root = ""
             TPDataPath.UNC = ""
+            regDataPath.Close()
             Return True
         End If
 
@@ -294,10 +296,11 @@ ButtonStep:
                 If path(i) <> "" Then
                     key = key & path(i)
                     If key <> "Software" Then
+                        If zalvarexReg IsNot Nothing Then zalvarexReg.Close()
                         zalvarexReg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(key, True)
                         If zalvarexReg Is Nothing Then
                             zalvarexReg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(lastkey, True)
-                            zalvarexReg.CreateSubKey(path(i))
+                            zalvarexReg.CreateSubKey(path(i)).Close()
                         End If
                     End If
                     lastkey = key
