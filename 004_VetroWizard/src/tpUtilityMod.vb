@@ -22,20 +22,23 @@ Public Module tpUtilityMod
             Next
             sw.Close()
         Catch ex As Exception
-
+            MsgBox("Error Writing: " + FileName, MsgBoxStyle.Critical)
+        Finally
+            sw.Dispose()
         End Try
     End Function
 
     Function tpReadFile(ByVal FileName As String) As String
 
         Try
-            Dim sr As New IO.StreamReader(FileName, System.Text.Encoding.UTF7)
+            Dim sr As New IO.StreamReader(FileName, System.Text.Encoding.Default)
             Try
                 tpReadFile = sr.ReadToEnd()
-                sr.Close()
             Catch ex As Exception
                 MsgBox("Error Reading: " + FileName, MsgBoxStyle.Critical)
                 tpReadFile = ""
+            Finally
+                sr.Close()
             End Try
 
         Catch ex As Exception
