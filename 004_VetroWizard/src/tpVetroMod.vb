@@ -105,6 +105,13 @@ Module tpVetroMod
                 TxGetTrans_F = True
             End If
 
+        Catch ex As System.Net.Sockets.SocketException
+            ' Keep listening after a receive error
+            Try
+                Dim state As VetroWizard.tpVetroMod.UDPState = ar.AsyncState
+                state.UDPClient.BeginReceive(AddressOf ReceiveCallBack, state)
+            Catch
+            End Try
         Catch
         End Try
     End Function
