@@ -24,7 +24,7 @@ Public Class FrmAboutZalvaRex
             ' Get the Version Number.
             LblVersionNumber.Text = _
               "Version: " & .Version.Major & "." & _
-              .Version.Minor & .Version.Revision & _
+              .Version.Minor & "." & .Version.Revision & _
               "  Build: " & .Version.Build
         End With
 
@@ -38,6 +38,7 @@ Public Class FrmAboutZalvaRex
         Regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Subkey, False)
 
         If Not Regkey Is Nothing Then
+          Try
             FirstName = Regkey.GetValue("First Name", "")
             LastName = Regkey.GetValue("Last Name", "")
             Company = Regkey.GetValue("Company", "")
@@ -47,7 +48,9 @@ Public Class FrmAboutZalvaRex
             LblCompany.Text = Company
             LblSerial.Text = "Serial No:      " & SerialNumber.Substring(0, 4) & "-" & SerialNumber.Substring(5, 5)
 
+          Finally
             Regkey.Close()
+          End Try
         End If
 
     End Sub
