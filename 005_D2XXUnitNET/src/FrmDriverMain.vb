@@ -291,6 +291,7 @@ Public Class FrmDriverMain
                 PicUSBError.Visible = False
                 PicStationError.Visible = False
                 USBDriver.Connected_F = True
+                RemoveHandler USBDriver.RxUSBData, AddressOf GotUSBData
                 AddHandler USBDriver.RxUSBData, AddressOf GotUSBData
                 USBDriver.USBStart()
                 MenuStartUSB.Enabled = False
@@ -816,8 +817,9 @@ Public Class FrmDriverMain
 
                 OleDbConn.Close()
             Catch
+                If OleDbConn IsNot Nothing Then OleDbConn.Close()
             End Try
-            ' The version is raised even when the ALTER fails, because the Catch is empty. A
+            ' The version is raised even when the ALTER fails, because the Catch ignores it. A
             ' column that already exists therefore does not block the upgrade.
             taSystem.SetDBVersion(4.1)
         End If
@@ -834,6 +836,7 @@ Public Class FrmDriverMain
 
                 OleDbConn.Close()
             Catch ex As Exception
+                If OleDbConn IsNot Nothing Then OleDbConn.Close()
             End Try
             taSystem.SetDBVersion(4.2)
         End If
@@ -850,6 +853,7 @@ Public Class FrmDriverMain
 
                 OleDbConn.Close()
             Catch ex As Exception
+                If OleDbConn IsNot Nothing Then OleDbConn.Close()
             End Try
             taSystem.SetDBVersion(4.3)
         End If
