@@ -1,6 +1,7 @@
 Public Class FrmPropStation
 
 #Region " Data Declarations "
+    Private StationFilled As Boolean
 
 #End Region
 
@@ -108,8 +109,11 @@ Public Class FrmPropStation
 
         ' Shown fills the dialog when it opens (Mono raises no Activated for a modal dialog).
         ' Gives the terminal time to answer the request sent in Load. Activated runs each time the
-        ' form regains focus, so it refills the controls from the driver and overwrites any
-        ' unsaved edits.
+        ' form regains focus, so once the controls have been filled from the driver they are left
+        ' alone to keep any unsaved edits.
+        If StationFilled Then
+            Exit Sub
+        End If
         Sleep(500)
 
         ' Load cleared the serial number, so empty here means no reply has arrived yet. The "?"
@@ -136,6 +140,7 @@ Public Class FrmPropStation
             TxtLogicalName.Text = tpStnOpt(0).LogicalName
 
         End With
+        StationFilled = True
 
     End Sub
 
