@@ -30,10 +30,10 @@ Public Class USBDriverClass
 
     Public Quit_F As Boolean
     ''' <summary>
-    ''' Indices 0 to 50; RxUSBPacket stores each frame byte at its offset from the 0xAA sync at
+    ''' Indices 0 to 58; RxUSBPacket stores each frame byte at its offset from the 0xAA sync at
     ''' index 0.
     ''' </summary>
-    Public Packet(50) As Integer
+    Public Packet(58) As Integer
     Public DebugOn As Boolean
     Public Packet_F As Boolean
     Public RxPacketCount As Integer
@@ -54,15 +54,26 @@ Public Class USBDriverClass
     Sub DisplayDebug(ByVal T As String)
 
         If DebugOn Then
+            If TxtUSBDebug.InvokeRequired Then
+                TxtUSBDebug.BeginInvoke(New Action(Of String)(AddressOf DisplayDebug), T)
+                Exit Sub
+            End If
             ' Clears on every call while the received count is a nonzero multiple of 100, never at
             ' zero, so the box is emptied about once per hundred packets.
             If USBDriver.RxPacketCount Mod 100 = 0 AndAlso USBDriver.RxPacketCount Then TxtUSBDebug.Text = ""
-            ' This runs on the receive thread; turning the check off for all controls stops the
-            ' write from throwing InvalidOperationException under the debugger.
+            ' Calls from the receive thread are passed to the UI thread above; turning the check off
+            ' for all controls stops the write from throwing InvalidOperationException under the debugger.
             System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
             TxtUSBDebug.Text += T
         End If
 
+    End Sub
+    Private Sub SetBoxText(ByVal Box As System.Windows.Forms.TextBox, ByVal T As String)
+        If Box.InvokeRequired Then
+            Box.BeginInvoke(New Action(Of System.Windows.Forms.TextBox, String)(AddressOf SetBoxText), Box, T)
+        Else
+            Box.Text = T
+        End If
     End Sub
     Public Function InitializeUSB() As Boolean
 
@@ -73,8 +84,8 @@ Public Class USBDriverClass
             RxPacketCount = 0
             RxWaitTimedOutCount = 0
 
-            ' Set before any call, so only a failed FT call returns False; an exception still
-            ' returns True once its message box closes.
+            ' Set before any call, so a failed FT call returns False; an exception also
+            ' returns False once its message box closes.
             InitializeUSB = True
             FT_Status = FT_GetNumberOfDevices(DeviceCount, vbNullChar, &H80000000)
 
@@ -115,6 +126,7 @@ Public Class USBDriverClass
 
             If FT_Status <> FT_OK Then
                 DisplayDebug("Failed Setting Baud Rate!" + vbCrLf)
+                FT_Close(FT_Handle)
                 InitializeUSB = False
                 Exit Function
             End If
@@ -123,6 +135,7 @@ Public Class USBDriverClass
 
             If FT_Status <> FT_OK Then
                 DisplayDebug("Failed Setting Data Characteristics!" + vbCrLf)
+                FT_Close(FT_Handle)
                 InitializeUSB = False
                 Exit Function
             End If
@@ -131,6 +144,7 @@ Public Class USBDriverClass
 
             If FT_Status <> FT_OK Then
                 DisplayDebug("Failed Setting Flow Control!" + vbCrLf)
+                FT_Close(FT_Handle)
                 InitializeUSB = False
                 Exit Function
             End If
@@ -140,6 +154,7 @@ Public Class USBDriverClass
             Connected_F = True
         Catch ex As Exception
             MsgBox(ex.Message)
+            InitializeUSB = False
         End Try
     End Function
     Public Sub RxUSBWait()
@@ -195,7 +210,7 @@ Public Class USBDriverClass
                             DisplayDebug("Wait Timed Out" + vbCrLf)
                             RxWaitTimedOutCount = RxWaitTimedOutCount + 1
                             System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
-                            TxtWaitTimedOut.Text = RxWaitTimedOutCount
+                            SetBoxText(TxtWaitTimedOut, RxWaitTimedOutCount.ToString)
                             FT_Status = FT_GetQueueStatus(FT_Handle, RxBytes)        ' Check the receive buffer
                             RxBuf = Space(RxBytes + 1)
                             FT_Status = FT_Read_String(FT_Handle, RxBuf, RxBytes, RxFail)
@@ -348,7 +363,7 @@ Public Class USBDriverClass
                 If Pos > 0 Then
                     NewStr = Left(NewStr, Pos - 1) + vbCrLf + "  RX:" + vbTab + vbTab + Mid(NewStr, Pos)
                     System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
-                    TxtPacketCount.Text = RxPacketCount
+                    SetBoxText(TxtPacketCount, RxPacketCount.ToString)
                 End If
 
                 DisplayDebug(NewStr)
@@ -448,6 +463,7 @@ Public Class USBDriverClass
             FT_Status = FT_Write_String(FT_Handle, CheckString, Len(CheckString), BytesWritten)
 
             If FT_Status <> FT_OK Then Exit Function
+            tpSendPacket = True
 
             If DebugOn Then
                 ' Written directly rather than through DisplayDebug, so the 100-packet clear does
