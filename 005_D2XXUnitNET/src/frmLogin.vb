@@ -7,14 +7,6 @@ Public Class FrmLogin
 
     Private Sub BtnLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLogin.Click
 
-        Dim intMasterPW As Object = 2634 + (Format(Now(), "dd"))
-        If IsNumeric(TxtUserName.Text) AndAlso (Trim(TxtUserName.Text) = intMasterPW) Then
-            tpUserName = "TP Admin"
-            Me.DialogResult = Windows.Forms.DialogResult.OK
-            Me.Close()
-            Exit Sub
-        End If
-
         Dim I As Object = -1
         Do
             I = I + 1
@@ -42,7 +34,7 @@ Public Class FrmLogin
 
         Dim strPath As String = AppDomain.CurrentDomain.BaseDirectory & "TPTest.csv"
         Dim objStreamReader As StreamReader
-        objStreamReader = New StreamReader(strPath, System.Text.Encoding.UTF7)
+        objStreamReader = New StreamReader(strPath, System.Text.Encoding.UTF8)
 
         Dim stringPath As String = objStreamReader.ReadToEnd
         objStreamReader.Close()
@@ -50,12 +42,15 @@ Public Class FrmLogin
         Dim testArray() As String = stringPath.Split(Chr(13))
         Dim dummyArray() As String
         Dim I As Integer
-        For I = 0 To testArray.GetUpperBound(0) - 1
+        Dim N As Integer = 0
+        For I = 0 To testArray.GetUpperBound(0)
             dummyArray = testArray(I).Split(Chr(44))
-            UserNames(I) = Trim(dummyArray(0))
-            UserNames(I) = UserNames(I).Replace(Chr(10), "")
-            Passwords(I) = Trim(dummyArray(1))
+            If dummyArray.Length < 2 Then Continue For
+            UserNames(N) = Trim(dummyArray(0))
+            UserNames(N) = UserNames(N).Replace(Chr(10), "")
+            Passwords(N) = Trim(dummyArray(1))
+            N = N + 1
         Next
-        UserNames(I) = "xxx"
+        UserNames(N) = "xxx"
     End Sub
 End Class
