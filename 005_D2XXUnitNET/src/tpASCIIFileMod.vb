@@ -54,7 +54,7 @@ Public Module tpASCIIFileMod
             Records = Split(oRec, vbCrLf)
             ' RN indexes file lines, header lines included.
             Records(RN) = tpCreateEmpIntRec(ER)
-            tpWriteFile(FileName, Records)
+            If Not tpWriteFile(FileName, Records) Then tpPutEmpRec = False
         Catch
             tpPutEmpRec = False
         End Try
@@ -205,13 +205,14 @@ Public Module tpASCIIFileMod
         Try
             ' A file that cannot be opened yields "" silently; a failed read shows a message and
             ' also yields "".
-            ts = New StreamReader(FileName, System.Text.Encoding.UTF7)
+            ts = New StreamReader(FileName, System.Text.Encoding.Default, True)
             Try
                 ReadFile = ts.ReadToEnd()
-                ts.Close()
             Catch
                 MsgBox("Error Reading: " & FileName, MsgBoxStyle.Critical)
                 Return ""
+            Finally
+                ts.Close()
             End Try
         Catch
             ReadFile = ""
@@ -226,6 +227,7 @@ Public Module tpASCIIFileMod
 
         aw = New System.IO.StreamWriter(FileName)
         aw.NewLine = vbCrLf
+        tpWriteFile = True
         Try
             ' Stops before the last element, which after a Split on vbCrLf is the empty text after
             ' the final line break; a file not ending in vbCrLf loses its last record here.
@@ -234,6 +236,11 @@ Public Module tpASCIIFileMod
             Next
             aw.Close()
         Catch er
+            tpWriteFile = False
+            Try
+                aw.Close()
+            Catch
+            End Try
         End Try
 
     End Function
@@ -255,6 +262,8 @@ Public Module tpASCIIFileMod
                     If BRdr.PeekChar <> -1 Then
                         k = BRdr.ReadByte
                         BCount += 1
+                    Else
+                        Exit While
                     End If
                 End While
             Catch
@@ -302,6 +311,7 @@ Public Module tpASCIIFileMod
 
 
         FS = New FileStream(FileName, FileMode.Open, FileAccess.ReadWrite)
+        Try
         'seek to RN in Acc_Mins.int file
         FS.Position = (RN - 2) * 14
         ' Date1 needs at least 6 characters and Time at least 4, or the copy loops index past the
@@ -325,7 +335,9 @@ Public Module tpASCIIFileMod
         ' Writes only the 14 record bytes of the 16-byte buffer, overwriting one slot in place;
         ' the file must already exist.
         FS.Write(buff, 0, 14)
-        FS.Close()
+        Finally
+            FS.Close()
+        End Try
     End Sub
 
     Sub tpReadShifts(ByVal FileName As String)
@@ -472,9 +484,10 @@ Public Module tpASCIIFileMod
         End With
         aw = New StreamWriter(FileName, False, System.Text.Encoding.Default)
         For i = 0 To Recs.GetUpperBound(0)
-            aw.WriteLine(Recs(i))
+            If i < Recs.GetUpperBound(0) Or Recs(i) <> "" Then aw.WriteLine(Recs(i))
         Next i
         aw.Close()
+        tpPutTrans = True
     End Function
 
 
