@@ -556,6 +556,7 @@ Public Module tpCommonMod
 			tpDataPath.Drive = ""
 			tpDataPath.Root = ""
 			tpDataPath.UNC = ""
+			reg.Close()
 			Return True
 
 		End If
@@ -620,6 +621,7 @@ Public Module tpCommonMod
 		Dim KeyPath As String
 		KeyPath = "Software\ZalvaRex Corporation\"
 		Dim reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(KeyPath)
+		If Not (reg Is Nothing) Then reg.Close()
 
 		KeyPath = "Software\ZalvaRex Corporation\Time and Attendance\"
 		reg = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(KeyPath)
@@ -638,6 +640,7 @@ Public Module tpCommonMod
 		End If
 
 		reg.Close()
+		tpSetDataPath = True
 
 	End Function
 
@@ -679,7 +682,7 @@ Public Module tpCommonMod
 
 		Dim an As System.Reflection.AssemblyName = a.GetName()
 
-		ret = an.Version.Major & "." & an.Version.Minor & an.Version.Revision
+		ret = an.Version.Major & "." & an.Version.Minor & "." & an.Version.Revision
 
 		Return ret
 
