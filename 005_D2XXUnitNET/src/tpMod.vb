@@ -133,6 +133,8 @@ Public Module tpMod
         Else
             Return False
         End If
+
+        Return True
     End Function
 
     ''' <summary>
@@ -230,11 +232,19 @@ Public Module tpMod
                     regTot += dtTrans.Rows(ctr).Item("RegularTime")
                 End If
 
-                ' Rows with a positive WeekTotal close a week: the sums gathered since the last
-                ' such row are written there and restarted. Every other row gets zeros, replacing
-                ' any OT1Total to OT3Total the day rules wrote. A week whose WeekTotal is not
-                ' positive does not flush, so its sums roll into the next week-end row.
-                If dtTrans.Rows(ctr).Item("WeekTotal") > 0 Then
+                ' OT1Total to OT3Total written by the holiday, Saturday and Sunday rules are
+                ' taken into the sums before those columns are rewritten below.
+                i += dtTrans.Rows(ctr).Item("OT1Total")
+                o += dtTrans.Rows(ctr).Item("OT2Total")
+                s += dtTrans.Rows(ctr).Item("OT3Total")
+                dr("OT1") += dtTrans.Rows(ctr).Item("OT1Total")
+                dr("OT2") += dtTrans.Rows(ctr).Item("OT2Total")
+                dr("OT3") += dtTrans.Rows(ctr).Item("OT3Total")
+
+                ' Rows with a positive or exception WeekTotal close a week: the sums gathered
+                ' since the last such row are written there and restarted. Every other row gets
+                ' zeros.
+                If dtTrans.Rows(ctr).Item("WeekTotal") > 0 OrElse dtTrans.Rows(ctr).Item("WeekTotal") = -1000001 Then
                     dtTrans.Rows(ctr).Item("OT1Total") = i
                     i = 0
                     dtTrans.Rows(ctr).Item("OT2Total") = o
@@ -771,8 +781,8 @@ Public Module tpMod
             'Adjust the regular time and OT1 time to the correct levels of OT
 
             If (RegTotal + RegTime) > OT1Hours Then ' add hours to OT1 total
-                ' When the running total already reaches OT2Hours, all of RegTime goes to OT1 here
-                ' and the next block moves it on to OT2.
+                ' When the running total already reaches OT2Hours, the minutes above OT1Hours go
+                ' to OT1 here and the next block moves the part above OT2Hours on to OT2.
                 If (RegTotal + RegTime) < OT2Hours Then
                     tempOT1 = PosResult(((RegTotal + RegTime) - OT1Hours))
                     If tempOT1 < RegTime Then
@@ -783,8 +793,13 @@ Public Module tpMod
                         RegTime = 0
                     End If
                 Else
-                    tempOT1 = RegTime
-                    RegTime = 0
+                    tempOT1 = PosResult(((RegTotal + RegTime) - OT1Hours))
+                    If tempOT1 < RegTime Then
+                        RegTime -= tempOT1
+                    Else
+                        tempOT1 = RegTime
+                        RegTime = 0
+                    End If
                 End If
             End If
 
@@ -920,8 +935,11 @@ Public Module tpMod
                         Next
 
                         If allWorked = True Then
-                            ' Tiers are cut from the top of the day's total, and the results
-                            ' replace rather than add to whatever tpCalcOTDaily left in this row.
+                            ' Tiers are cut from the top of the day's total. The row's OT1 to OT3
+                            ' left by tpCalcOTDaily are cleared first, so the day is counted once.
+                            row1.Item("OT1") = 0
+                            row1.Item("OT2") = 0
+                            row1.Item("OT3") = 0
                             regtot = row1.Item("DailyTotal")
                             If regtot > OT36Hrs Then '3
                                 row1.Item("OT3") = regtot - OT36Hrs
@@ -1007,7 +1025,21 @@ Public Module tpMod
                 'Add the last week overtime according to hours worked and regular hours
                 If nStatus = 0 Or nStatus = 2 Or nStatus = 3 Then
                     ' The last week never reaches a following boundary, so it is evaluated here.
-                    ' Here the 0-to-5 check is made only when the 1-to-6 check also passed.
+                    OT16Hrs = 7 * 24 * 60
+                    If rowOT.Item("Rate16thDayEnable") Then
+                        OT16Hrs = rowOT.Item("Rate16thDayHours")
+                    End If
+
+                    OT26Hrs = 7 * 24 * 60
+                    If rowOT.Item("Rate26thDayEnable") Then
+                        OT26Hrs = rowOT.Item("Rate26thDayHours")
+                    End If
+
+                    OT36Hrs = 7 * 24 * 60
+                    If rowOT.Item("Rate36thDayEnable") Then
+                        OT36Hrs = rowOT.Item("Rate36thDayHours")
+                    End If
+
                     allWorked = True
                     For dayX = 1 To 6
                         If DayIsWorked(dayX) = False Then
@@ -1017,21 +1049,6 @@ Public Module tpMod
 
                     If allWorked = True Then
                         regtot = row1.Item("DailyTotal")
-
-                        OT16Hrs = 7 * 24 * 60
-                        If rowOT.Item("Rate16thDayEnable") Then
-                            OT16Hrs = rowOT.Item("Rate16thDayHours")
-                        End If
-
-                        OT26Hrs = 7 * 24 * 60
-                        If rowOT.Item("Rate26thDayEnable") Then
-                            OT26Hrs = rowOT.Item("Rate26thDayHours")
-                        End If
-
-                        OT36Hrs = 7 * 24 * 60
-                        If rowOT.Item("Rate36thDayEnable") Then
-                            OT36Hrs = rowOT.Item("Rate36thDayHours")
-                        End If
 
                         'Calculate the OT
                         If regtot > OT36Hrs Then  '3
@@ -1050,34 +1067,34 @@ Public Module tpMod
                         End If
 
                         row1.Item("RegularTime") = regtot
+                    End If
 
-                        allWorked = True
-                        For dayX = 0 To 5
-                            If DayIsWorked(dayX) = False Then
-                                allWorked = False
-                            End If
-                        Next
-
-                        If allWorked = True Then
-                            regtot = row2.Item("DailyTotal")
-
-                            If regtot > OT36Hrs Then
-                                row2.Item("OT3") = regtot - OT36Hrs
-                                regtot = OT36Hrs
-                            End If
-
-                            If regtot > OT26Hrs Then
-                                row2.Item("OT2") = regtot - OT26Hrs
-                                regtot = OT26Hrs
-                            End If
-
-                            If regtot > OT16Hrs Then
-                                row2.Item("OT1") = regtot - OT16Hrs
-                                regtot = OT16Hrs
-                            End If
-
-                            row2.Item("RegularTime") = regtot
+                    allWorked = True
+                    For dayX = 0 To 5
+                        If DayIsWorked(dayX) = False Then
+                            allWorked = False
                         End If
+                    Next
+
+                    If allWorked = True Then
+                        regtot = row2.Item("DailyTotal")
+
+                        If regtot > OT36Hrs Then
+                            row2.Item("OT3") = regtot - OT36Hrs
+                            regtot = OT36Hrs
+                        End If
+
+                        If regtot > OT26Hrs Then
+                            row2.Item("OT2") = regtot - OT26Hrs
+                            regtot = OT26Hrs
+                        End If
+
+                        If regtot > OT16Hrs Then
+                            row2.Item("OT1") = regtot - OT16Hrs
+                            regtot = OT16Hrs
+                        End If
+
+                        row2.Item("RegularTime") = regtot
                     End If
                 End If
             End If
@@ -1150,6 +1167,9 @@ Public Module tpMod
 
                         If allWorked = True Then
                             regtot = row1.Item("DailyTotal")
+                            row1.Item("OT1") = 0
+                            row1.Item("OT2") = 0
+                            row1.Item("OT3") = 0
 
                             OT17Hrs = 7 * 24 * 60
                             If rowOT.Item("Rate17thDayEnable") Then
@@ -1504,6 +1524,9 @@ Public Module tpMod
                     .Item("OT1") = 0
                     .Item("OT2") = 0
                     .Item("OT3") = 0
+                    .Item("OT1Total") = 0
+                    .Item("OT2Total") = 0
+                    .Item("OT3Total") = 0
                 End With
             Next
         End If
@@ -2281,9 +2304,8 @@ Public Module tpMod
 
     ''' <summary>
     ''' Classifies a punch against the shift as OnTime, early, late or Unscheduled, together with
-    ''' the minutes early or late. It tries the punch's day and then the day before. A disabled day
-    ''' ends the search as Unscheduled at once, while a clock-in outside the current day's window
-    ''' goes on to try the previous day.
+    ''' the minutes early or late. It tries the punch's day and then the day before. A disabled day,
+    ''' or a clock-in outside the current day's window, goes on to try the previous day.
     ''' </summary>
     Public Function TPResolveOnTime2(ByVal TransStatus As Integer, ByVal TDate As Date, ByVal rowShift As DataRow) As tpOnTime_Record
         Dim dTemp, cTime, TPBegin, BeginIn, BeginBreak, EndO, beginSnapIn, beginSnapOut, beginSnapLunchOut, endSnapOut As Date
@@ -2497,7 +2519,7 @@ Public Module tpMod
                 'time is unscheduled, out of schedule.
                 r.OnTime_Value = TPOnTime("UnScheduled")
                 r.OnTime_Amount = 0
-                Exit For
+                Continue For
             End If
         Next j
         Return r
