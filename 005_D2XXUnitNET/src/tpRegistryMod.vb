@@ -29,11 +29,12 @@ Module tpRegistryMod
                     ' A first segment of exactly "Software" is never opened or created. The
                     ' comparison is case-sensitive.
                     If stAccumulativeKey <> "Software" Then
+                        regKey.Close()
                         regKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(stAccumulativeKey, True)
                         If regKey Is Nothing Then
                             ' Key Doesn't Exist---So, Create It!
                             regKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(stPrevAccumulativeKey, True)
-                            regKey.CreateSubKey(stBPList(ii))
+                            regKey.CreateSubKey(stBPList(ii)).Close()
                         End If
                     End If
                     stPrevAccumulativeKey = stAccumulativeKey
@@ -43,6 +44,7 @@ Module tpRegistryMod
             regKey.Close()
             Return True
         End If
+        regKey.Close()
 
     End Function
 
@@ -162,6 +164,7 @@ Module tpRegistryMod
         Next ii
 
         regkey.Close()
+        Return True
 
     End Function
 End Module
