@@ -5,7 +5,7 @@ Module tpRemoteTimeMod
 
 Private Declare Unicode Function NetRemoteTOD Lib "netapi32" (ByVal ServerName As String, ByRef BufferPtr As IntPtr) As Int32
 Private Declare Function NetApiBufferFree Lib "netapi32" (ByVal Buffer As IntPtr) As Int32
-Private Declare Function GetTimeZoneInformation Lib "kernel32" (ByRef lpTimeZoneInformation As TIME_ZONE_INFORMATION) As Long
+Private Declare Function GetTimeZoneInformation Lib "kernel32" (ByRef lpTimeZoneInformation As TIME_ZONE_INFORMATION) As Int32
 Private Declare Sub SystemTimeToTzSpecificLocalTime Lib "kernel32.dll" (ByRef lpTimeZone As TIME_ZONE_INFORMATION, ByRef lpUniversalTime As SYSTEMTIME, ByRef lpLocalTime As SYSTEMTIME)
 
     Private Const TIME_ZONE_ID_INVALID As Integer = &HFFFFFFFF
@@ -71,7 +71,7 @@ End Structure
         If ret <> -1 Then
             Select Case ret
                 Case TIME_ZONE_ID_UNKNOWN
-                    MsgBox("Unknown Time Zone", MsgBoxStyle.OkOnly, "Error!") '// get user to check vb6jadhelp.chm topic GetTimeZoneInformation()!
+                    diff = tz.Bias
                 Case TIME_ZONE_ID_STANDARD
                     ' Bias is in minutes, and UTC is local time plus the bias. Bias 300 with
                     ' DaylightBias -60 gives 240, so 08:00 becomes 12:00.
@@ -79,7 +79,7 @@ End Structure
                 Case TIME_ZONE_ID_DAYLIGHT
                     diff = tz.Bias + tz.DaylightBias
             End Select
-            ' For an unknown zone diff stays 0, so the time comes back unchanged.
+            ' For a zone without daylight saving only Bias applies.
             convertToGmt = CStr(DateAdd("n", diff, st))
         End If
     End Function
