@@ -246,7 +246,8 @@ Public Module tpTransMod
         ' This builds a 15-digit number: 12 digits of date and time, then the milliseconds padded
         ' to 3 digits (7 ms becomes "007"). The static counter grows on every call, so two calls
         ' in the same millisecond still get different values.
-        Return CLng(Val(Format(Now, "yyMMddhhmmss") & Now.Millisecond.ToString().PadLeft(3, "0"c)) + counter)
+        Dim stamp As Date = Now
+        Return CLng(Val(Format(stamp, "yyMMddHHmmss") & stamp.Millisecond.ToString().PadLeft(3, "0"c)) + counter)
     End Function
 #End Region
 
