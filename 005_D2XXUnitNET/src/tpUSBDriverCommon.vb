@@ -383,7 +383,7 @@ Module tpUSBDriverCommon
         End If
         TimeOut = 5
         DataLength = 4
-        TX_Pkt = Status & LCD2 & Chr(TimeOut) & Chr(Action) & Chr(CheckSum) & Chr(DataLength)
+        TX_Pkt = Status & LCD2 & Chr(Action) & Chr(TimeOut) & Chr(CheckSum) & Chr(DataLength)
         USBDriver.tpSendPacket(2800, 0, TP_txDISP_CMD, CStr(TX_Pkt))
     End Function
 
@@ -679,8 +679,8 @@ Module tpUSBDriverCommon
                         NetTime = NetTime & TimeDay
                     Else
                         TimeDay = Format(CurrentTime, "Hmm")
-                        If TimeDay > 1200 Then
-                            If TimeDay > 1300 Then
+                        If TimeDay >= 1200 Then
+                            If TimeDay >= 1300 Then
                                 TimeDay = (TimeDay - 1200) & "p"
                             Else
                                 TimeDay = TimeDay & "p"
@@ -1214,7 +1214,7 @@ Module tpUSBDriverCommon
                             Case TPStatus.ClockOut 'User is Clocking out. Calc the time wworked, then calc the time from current time to the time from the shift.
                                 ' After a clock-out the newest row is this OUT. When the row
                                 ' before it is a clock-in, the shift's minutes run from that IN to
-                                ' now, snapped and rounded with the clock-in type. They are added
+                                ' now, snapped and rounded with the clock-out type. They are added
                                 ' to the third row's running total only when exactly three rows
                                 ' came back. Example: in at 13:00, now 17:00, earlier total 240
                                 ' gives 480, shown as "Hours: 8.00". Any other row shape shows
@@ -1234,12 +1234,12 @@ Module tpUSBDriverCommon
                                         tpASCIIFileMod.rowShift = tpASCIIFileMod.dtShift.Rows(0)
 
                                         If tpASCIIFileMod.taProfile.GetSnapToEnable(Profile_Idx) Then
-                                            NetRemoteTime = tpMod.TPResolveSnapTo2(CInt(TPStatus.ClockIn), NetRemoteTime, snap, tpASCIIFileMod.rowShift)
+                                            NetRemoteTime = tpMod.TPResolveSnapTo2(CInt(TPStatus.ClockOut), NetRemoteTime, snap, tpASCIIFileMod.rowShift)
                                         End If
                                         Company_Idx = tpASCIIFileMod.rowProfile.Item("PtrCompany")
                                         SnapType = tpASCIIFileMod.taCompany.GetRoundingType(Company_Idx)
                                         RoundingMin = tpASCIIFileMod.taCompany.GetRoundingMinutes(Company_Idx)
-                                        NetRemoteTime = tpCommonMod.TPRound(NetRemoteTime, CType(CType(TPStatus.ClockIn, Integer), String), SnapType, RoundingMin)
+                                        NetRemoteTime = tpCommonMod.TPRound(NetRemoteTime, CType(CType(TPStatus.ClockOut, Integer), String), SnapType, RoundingMin)
                                         CalcTime = DateDiff(DateInterval.Minute, LastTransDate, NetRemoteTime, Microsoft.VisualBasic.FirstDayOfWeek.Sunday _
                                                              , Microsoft.VisualBasic.FirstWeekOfYear.Jan1)
                                         Mins = 0
@@ -1457,10 +1457,11 @@ Module tpUSBDriverCommon
         GetAutoLunchTime = 0
         If ERec.AutoLunch Then
             Dim I = 0
-            While (Not CBool(ShiftDayEnable(CurShift * 7 + I)))
+            While (I < 7 AndAlso Not CBool(ShiftDayEnable(CurShift * 7 + I)))
                 I += 1
             End While
-            x = DateDiff("n", ShiftLunchIN(CurShift * 7 + I), ShiftLunchOUT(CurShift * 7 + I))
+            If I < 7 Then x = DateDiff("n", ShiftLunchIN(CurShift * 7 + I), ShiftLunchOUT(CurShift * 7 + I))
+            GetAutoLunchTime = x
         End If
     End Function
 
@@ -1583,14 +1584,18 @@ Module tpUSBDriverCommon
 
         Dim Key As Microsoft.Win32.RegistryKey
         Dim SubKey As String = tpCommonMod.tpRegPath & "Hardware Manager\"
-        Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(SubKey, True)
+        Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(SubKey, False)
         If Not Key Is Nothing Then
-            'Read the Registry Key
-            If CStr(Key.GetValue("Debug", "")) = "True" Then
-                Return True
-            Else
-                Return False
-            End If
+            Try
+                'Read the Registry Key
+                If CStr(Key.GetValue("Debug", "")) = "True" Then
+                    Return True
+                Else
+                    Return False
+                End If
+            Finally
+                Key.Close()
+            End Try
         End If
         Return Nothing
     End Function
