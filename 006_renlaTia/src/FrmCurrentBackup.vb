@@ -20,6 +20,7 @@ Public Class FrmCurrentBackup
         ' The chosen folder is saved only when the dialog is closed with this button.
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(registrySubkey, True)
         key.SetValue("Backup Location", Me.lblDatapath.Text)
+        key.Close()
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
@@ -93,6 +94,7 @@ Public Class FrmCurrentBackup
             registrySubkey = "Software\ZalvaRex Corporation\Time and Attendance IV\"
             key = My.Computer.Registry.CurrentUser.OpenSubKey(registrySubkey, True)
             registryValue = key.GetValue("Backup Location", "")
+            key.Close()
             ' An empty or absent registry value falls back to the default folder, which is created
             ' when missing.
             If registryValue <> "" Then
