@@ -16,11 +16,12 @@ Public Class FrmCurrentRestore
         Dim BackupLocKey As RegistryKey
         Dim BackupLocSubKey As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
 
-        BackupLocKey = Registry.CurrentUser.OpenSubKey(BackupLocSubKey, True)
+        BackupLocKey = Registry.CurrentUser.CreateSubKey(BackupLocSubKey)
 
         ' The location is saved only through this button, not when the window is closed another
         ' way.
         BackupLocKey.SetValue("Backup Location", Me.lblBackupLoc.Text)
+        BackupLocKey.Close()
 
         Me.DialogResult = DialogResult.Cancel
 
@@ -103,11 +104,10 @@ Public Class FrmCurrentRestore
 
         Me.lstBackups.Items.Clear()
 
-        ' This call sits outside the Try below, so an exception for a missing or unreadable folder
-        ' reaches the caller.
-        BackupFiles = Directory.GetFiles(Me.lblBackupLoc.Text, "Current*.BAK")
-
         Try
+            ' An exception for a missing or unreadable folder leaves the list empty.
+            BackupFiles = Directory.GetFiles(Me.lblBackupLoc.Text, "Current*.BAK")
+
             ' With no matches the list stays empty and lblBackupDate keeps its previous text.
             If BackupFiles.Count > 0 Then
                 Me.lstBackups.Visible = True
@@ -143,7 +143,7 @@ Public Class FrmCurrentRestore
     End Function
 
     ''' <summary>
-    ''' The date label is refreshed only here and when the list is filled.
+    ''' The date label is refreshed here, when the selection changes and when the list is filled.
     ''' </summary>
     Private Sub lstBackups_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstBackups.MouseDown
 
@@ -189,9 +189,13 @@ Public Class FrmCurrentRestore
                 If Answer = MsgBoxResult.Yes Then
 
                     ' Perform the restore
-                    System.IO.File.Copy(FileLoc, DBToBackup, True)
+                    Try
+                        System.IO.File.Copy(FileLoc, DBToBackup, True)
 
-                    MsgBox("The database has been restored successfully!", vbExclamation)
+                        MsgBox("The database has been restored successfully!", vbExclamation)
+                    Catch ex As IOException
+                        MsgBox("The database could not be restored:" & ControlChars.NewLine & ControlChars.NewLine & ex.Message, vbExclamation)
+                    End Try
 
                 End If
 
@@ -208,6 +212,16 @@ Public Class FrmCurrentRestore
     End Sub
 
     Private Sub lstBackups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstBackups.SelectedIndexChanged
+
+        Dim FileName As String
+
+        If Me.lstBackups.SelectedIndex < 0 Then Exit Sub
+
+        ' Get the file name of the selected index
+        FileName = System.IO.Path.Combine(Me.lblBackupLoc.Text, Me.lstBackups.Text)
+
+        ' diplay the file date
+        Me.lblBackupDate.Text = System.IO.File.GetCreationTime(FileName).ToLongDateString & "  -  " & System.IO.File.GetCreationTime(FileName).ToShortTimeString
 
     End Sub
 End Class
