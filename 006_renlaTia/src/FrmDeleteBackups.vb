@@ -30,10 +30,9 @@ Public Class FrmDeleteBackups
 
         ' Only names matching *.BAK are listed. Other files in the folder are never shown or
         ' deleted here.
-        strBackupFiles = System.IO.Directory.GetFiles(lblBackupLoc.Text, "*.BAK")
-
-
         Try
+            strBackupFiles = System.IO.Directory.GetFiles(lblBackupLoc.Text, "*.BAK")
+
             If strBackupFiles.Count > 0 Then
                 lstBackups.Visible = True
 
@@ -78,6 +77,7 @@ Public Class FrmDeleteBackups
         BackupRegistryKey = CurrentUser.OpenSubKey(strKey, True)
 
         BackupRegistryKey.SetValue("Backup Location", lblBackupLoc.Text)
+        BackupRegistryKey.Close()
 
         DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
