@@ -68,6 +68,7 @@ Module TPRegistryMod
       RegKey = My.Computer.Registry.CurrentUser.OpenSubKey(RegistryPath, False)
       ' A missing key makes OpenSubKey return Nothing; the catch turns that into "".
       strBackupLocation = CStr(RegKey.GetValue("Backup Location", ""))
+      RegKey.Close()
     Catch
       strBackupLocation = ""
     End Try
@@ -101,7 +102,7 @@ Module TPRegistryMod
       RegistryPaths = RegPath.Split("\"c)
       Dim CheckPath As String = ""
       Dim PrevCheckPath As String = ""
-      Dim RegKey As Microsoft.Win32.RegistryKey
+      Dim RegKey As Microsoft.Win32.RegistryKey = Nothing
       ' Each segment is opened and, if missing, created under the previous one, so parents exist
       ' before children; the empty segment from the trailing backslash is skipped.
       For i As Integer = 0 To RegistryPaths.GetUpperBound(0)
@@ -109,10 +110,11 @@ Module TPRegistryMod
           CheckPath &= RegistryPaths(i)
           ' The Software key itself is never created; creation starts below it.
           If CheckPath <> "Software" Then
+            If RegKey IsNot Nothing Then RegKey.Close()
             RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(CheckPath, True)
             If RegKey Is Nothing Then
               RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(PrevCheckPath, True)
-              RegKey.CreateSubKey(RegistryPaths(i))
+              RegKey.CreateSubKey(RegistryPaths(i)).Close()
             End If
           End If
           PrevCheckPath = CheckPath
@@ -203,6 +205,7 @@ Module TPRegistryMod
       TPDataPath.Drive = ""
       TPDataPath.Root = ""
       TPDataPath.UNC = ""
+      RegKey.Close()
       Return True
     End If
     RegKey.Close()
@@ -290,7 +293,7 @@ Module TPRegistryMod
 
     RegKey.Close()
 
-    Return False
+    Return True
   End Function
 
 #End Region
