@@ -25,7 +25,7 @@ Public Class FrmDeletePast
         strCompanyDirectories = System.IO.Directory.GetDirectories(TPDataPath.Root)
         cboxCompanies.Items.Clear()
 
-        If Not strCompanyDirectories.GetUpperBound(0) = 0 Then
+        If strCompanyDirectories.GetUpperBound(0) >= 0 Then
 
             For i = 0 To strCompanyDirectories.GetUpperBound(0)
                 strCompanyDirectory = System.IO.Path.GetFileName(strCompanyDirectories(i))
