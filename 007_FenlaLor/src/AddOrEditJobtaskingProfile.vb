@@ -528,7 +528,7 @@ Public Class AddOrEditJobtaskingProfile
         ' search for a legal place to start
         While allUserIDs(loopS) = -1
             loopS += 1
-            If loopS = upperBoundAllProfileNames Then
+            If loopS > upperBoundAllProfileNames Then
                 Return 0
             End If
         End While
@@ -536,8 +536,7 @@ Public Class AddOrEditJobtaskingProfile
             If allUserIDs(loopS) = genId Then
                 loopS += 1
                 genId += 1
-                If loopS = upperBoundAllProfileNames Then
-                    genId += 1
+                If loopS > upperBoundAllProfileNames Then
                     Exit While
                 End If
             Else
@@ -612,6 +611,7 @@ Public Class AddOrEditJobtaskingProfile
             listCurrDate(idx) = infrmDate
             listBtnDelete(idx).Visible = True
         End If
+        dateDialog.Dispose()
 
     End Sub
 
