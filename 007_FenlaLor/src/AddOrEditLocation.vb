@@ -111,6 +111,15 @@ Public Class AddOrEditLocation
                                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             txtLocationName.Select()
             Exit Sub
+        ElseIf txtLocationName.Text.Trim.IndexOfAny(System.IO.Path.GetInvalidFileNameChars()) >= 0 _
+                Or txtLocationName.Text.Trim.IndexOfAny("\/:".ToCharArray()) >= 0 _
+                Or txtLocationName.Text.Trim = "." Or txtLocationName.Text.Trim = ".." Then
+            MessageBox.Show( _
+                "The name of a Location may not contain folder or drive characters.", _
+                                    ml_string(938, "Illegal character"), _
+                                    MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            txtLocationName.Select()
+            Exit Sub
         End If
         'Check for duplicate name
         Dim count As Integer = taLocation.GetNameCount(txtLocationName.Text.Trim)
