@@ -94,6 +94,7 @@ Partial Public Class AddOrEditOvertime
             ' null.
             bsTblOvertime.Current("ptrDayPart1") = DPIdx
         End If
+        DiaDayPart.Dispose()
 
     End Sub
 
@@ -183,6 +184,7 @@ Partial Public Class AddOrEditOvertime
             End If
             bsTblOvertime.Current("ptrDayPart2") = DPIdx
         End If
+        DiaDayPart.Dispose()
 
     End Sub
 
@@ -210,6 +212,7 @@ Partial Public Class AddOrEditOvertime
             End If
             bsTblOvertime.Current("ptrDayPart3") = DPIdx
         End If
+        DiaDayPart.Dispose()
     End Sub
 
     ''' <summary>
@@ -233,6 +236,7 @@ Partial Public Class AddOrEditOvertime
             End If
             bsTblOvertime.Current("ptrDayPart4") = DPIdx
         End If
+        DiaDayPart.Dispose()
     End Sub
 
     Private Sub btnPR5DayParts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPR5DayParts.Click
@@ -253,6 +257,7 @@ Partial Public Class AddOrEditOvertime
             End If
             bsTblOvertime.Current("ptrDayPart5") = DPIdx
         End If
+        DiaDayPart.Dispose()
 
     End Sub
 
@@ -274,6 +279,7 @@ Partial Public Class AddOrEditOvertime
             End If
             bsTblOvertime.Current("ptrDayPart6") = DPIdx
         End If
+        DiaDayPart.Dispose()
 
     End Sub
 
