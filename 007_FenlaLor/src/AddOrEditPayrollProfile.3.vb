@@ -142,7 +142,7 @@ Partial Public Class AddOrEditPayrollProfile
                 End If
                 Me.originalUserId = Me.txtUserId.Text
             Else
-                Me.cbUserIDEnable.Checked = True
+                Me.cbUserIDEnable.Checked = False
                 If Not IsDBNull(Me.bsTblProfile.Current.Item("UserID")) Then
                     Me.txtUserId.Text = Me.bsTblProfile.Current.Item("UserID")
                     Me.txtUserId.Text = Me.txtUserId.Text.PadLeft(tpSysInfo.UserIDLength, "0")
@@ -284,6 +284,8 @@ Partial Public Class AddOrEditPayrollProfile
         If Me.cbUserIDEnable.Checked Then
             Me.txtUserId.Enabled = True
             Me.txtUserId.Select()
+        Else
+            Me.txtUserId.Enabled = False
         End If
     End Sub
 
