@@ -241,9 +241,9 @@ Partial Public Class AddOrEditProfile_StandardOnly
         End If
 
         'Save the new Person data
-        If txtFirstName.Text <> "" Then bsTblPerson.Current("NameFirst") = txtFirstName.Text
-        If txtLastName.Text <> "" Then bsTblPerson.Current("NameLast") = txtLastName.Text
-        If txtMiddleName.Text <> "" Then bsTblPerson.Current("NameMiddle") = txtMiddleName.Text
+        If txtFirstName.Text <> "" OrElse idx <> 0 Then bsTblPerson.Current("NameFirst") = txtFirstName.Text
+        If txtLastName.Text <> "" OrElse idx <> 0 Then bsTblPerson.Current("NameLast") = txtLastName.Text
+        If txtMiddleName.Text <> "" OrElse idx <> 0 Then bsTblPerson.Current("NameMiddle") = txtMiddleName.Text
         ' Text equal to the placeholder word counts as not entered.
         If txtAddress.Text <> "Address" Then bsTblPerson.Current("Address") = txtAddress.Text
         If txtPhone.Text <> "Phone" Then bsTblPerson.Current("Phone") = txtPhone.Text
