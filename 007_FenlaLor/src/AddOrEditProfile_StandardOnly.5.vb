@@ -104,6 +104,7 @@ Partial Public Class AddOrEditProfile_StandardOnly
 
             listBtnDelete(indexValue).Visible = True
         End If
+        tmpSelectDate.Dispose()
 
     End Sub
 
@@ -175,6 +176,7 @@ Partial Public Class AddOrEditProfile_StandardOnly
             End Select
 
         End If
+        tmpiButton.Dispose()
 
     End Sub
 #End Region
