@@ -245,7 +245,7 @@ Public Class AddOrEditUser
                         bsTblAccessRightsCompany.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsCompany.Current.item("ptrCompany") = dgvRights.Item("ColIdx", i).Value
                         bsTblAccessRightsCompany.Current.item("editEnable") = True
-                        If cboxReadOnly.Checked = True Then
+                        If dgvRights.Item("ColEdit", i).Value <> True Or cboxReadOnly.Checked = True Then
                             bsTblAccessRightsCompany.Current.item("editEnable") = False
                         End If
                         Me.Validate()
@@ -265,7 +265,7 @@ Public Class AddOrEditUser
                         bsTblAccessRightsDepartment.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsDepartment.Current.item("ptrDepartment") = dgvRights.Item("ColIdx", i).Value
                         bsTblAccessRightsDepartment.Current.item("editEnable") = True
-                        If cboxReadOnly.Checked = True Then
+                        If dgvRights.Item("ColEdit", i).Value <> True Or cboxReadOnly.Checked = True Then
                             bsTblAccessRightsDepartment.Current.item("editEnable") = False
                         End If
                         Me.Validate()
@@ -285,7 +285,7 @@ Public Class AddOrEditUser
                         bsTblAccessRightsShift.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsShift.Current.item("ptrShift") = dgvRights.Item("ColIdx", i).Value
                         bsTblAccessRightsShift.Current.item("editEnable") = True
-                        If cboxReadOnly.Checked = True Then
+                        If dgvRights.Item("ColEdit", i).Value <> True Or cboxReadOnly.Checked = True Then
                             bsTblAccessRightsShift.Current.item("editEnable") = False
                         End If
                         Me.Validate()
@@ -305,7 +305,7 @@ Public Class AddOrEditUser
                         bsTblAccessRightsLocation.Current.item("ptrAccessUser") = idx
                         bsTblAccessRightsLocation.Current.item("ptrLocation") = dgvRights.Item("ColIdx", i).Value
                         bsTblAccessRightsLocation.Current.item("editEnable") = True
-                        If cboxReadOnly.Checked = True Then
+                        If dgvRights.Item("ColEdit", i).Value <> True Or cboxReadOnly.Checked = True Then
                             bsTblAccessRightsLocation.Current.item("editEnable") = False
                         End If
                         Me.Validate()
@@ -316,6 +316,9 @@ Public Class AddOrEditUser
                     End If
                 Next i
             End If
+            Me.Validate()
+            bsTblAccessUsers.EndEdit()
+            taTblAccessUsers.Update(Me.dsSetup.tblAccessUsers)
         Else
             Me.Validate()
             bsTblAccessUsers.EndEdit()
