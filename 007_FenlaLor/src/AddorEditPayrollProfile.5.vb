@@ -322,6 +322,7 @@ Partial Public Class AddOrEditPayrollProfile
             listBtnDelete(objectTag).Visible = True
 
         End If
+        calendarForm.Dispose()
     End Sub
 
 #End Region
@@ -368,6 +369,7 @@ Partial Public Class AddOrEditPayrollProfile
                     PicGray.Visible = True
             End Select
         End If
+        getiButtonForm.Dispose()
 
     End Sub
     Private Sub txtIButton_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIButton.TextChanged
