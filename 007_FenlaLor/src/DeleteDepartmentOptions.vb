@@ -21,6 +21,9 @@ Public Class DeleteDepartmentOptions
             taTblProfile.UpdateDepartment(1, row.Item("idxProfile"))
         Next
 
+        'ALWAYS DELETE AUTHORITY FOR EVERYONE WITH THIS Department
+        taTblAccessRightsDepartment.DeleteByDepartment(idx)
+
         'See if none of the transactions (if the records in the tblTransactions match the schedule of the employee) have this Department as the default 
         Dim reccount As Integer = 0
         ' A zero count means no transaction refers to this department, so the row can be removed.
@@ -36,9 +39,6 @@ Public Class DeleteDepartmentOptions
             taTblDepartment.SetDeletedStatus(idx)
             'Also add a star
             taTblDepartment.AppendStarToName(idx)
-
-            'ALWAYS DELETE AUTHORITY FOR EVERYONE WITH THIS Department
-            taTblAccessRightsDepartment.DeleteByDepartment(idx)
 
         End If
 
