@@ -65,6 +65,7 @@ Public Class DiaBackup
             Key = My.Computer.Registry.CurrentUser.OpenSubKey(bkLocationKey, True)
             ' An absent value comes back as "", which selects the default folder.
             bkLocation = Key.GetValue("Backup Location", "")
+            Key.Close()
 
             'if the registry value is empty, set the location to tpDataPath\Backup\
             If bkLocation <> "" Then
@@ -126,7 +127,7 @@ Public Class DiaBackup
             autoFilename = Format(Now, "yyyy-MM-dd")
 
             'set the auto filename
-            autoFilename = "tpAccess " & autoFilename & " (" & appendNumber & ")" & ".mdb"
+            autoFilename = "Current " & autoFilename & " (" & appendNumber & ")" & ".BAK"
 
             'to set the full path of the file to be backuped
             NewFileName = Path.Combine(lblDatapath.Text, autoFilename)
@@ -163,11 +164,13 @@ Public Class DiaBackup
             ' OpenSubKey does not create the key, so it must already exist here.
             Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(bkLocationKey, True)
             Key.SetValue("Backup Location", lblDatapath.Text)
+            Key.Close()
 
             Me.Close()
 
         Else
             MsgBox(MLString.ml_string(1069, "Backup directory does not exist or is inaccessible."), MsgBoxStyle.Exclamation)
+            Exit Sub
 
         End If
 
