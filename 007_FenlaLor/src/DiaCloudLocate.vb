@@ -32,7 +32,13 @@ Public Class DiaCloudLocate
 	''' folder, so edits to the path take effect within half a second.
 	''' </summary>
 	Private Sub tmrtpCloud_Tick(sender As Object, e As EventArgs) Handles tmrtpCloud.Tick
-		Dim CPath As String = IO.Path.Combine(Me.txtCloudPath.Text, "ZalvaRex.Cloud")
+		Dim CPath As String
+		Try
+			CPath = IO.Path.Combine(Me.txtCloudPath.Text, "ZalvaRex.Cloud")
+		Catch ex As ArgumentException
+			Me.btnContinue.Enabled = False
+			Exit Sub
+		End Try
 		If IO.File.Exists(CPath) Then
 			Me.btnContinue.Enabled = True
 		Else
