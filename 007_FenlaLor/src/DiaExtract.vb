@@ -19,6 +19,7 @@ Public Class DiaExtract
         ' ensure that dateStart is earlier than dateEnd
         If dateStart >= dateEnd Then
             MessageBox.Show(ml_string(1077, "The start date must be before the end date."), ml_string(1078, "Abort"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Me.DialogResult = DialogResult.None
             Exit Sub
         End If
         Me.DialogResult = DialogResult.OK
@@ -79,9 +80,9 @@ Public Class DiaExtract
 
                 Dim regKeyString As String = "Software\ZalvaRex Corporation\Time and Attendance IV\"
                 Dim regKey As Microsoft.Win32.RegistryKey
-                ' OpenSubKey returns Nothing when the key does not exist. SetValue then throws
-                ' into the Catch below, even though the file copy above has already finished.
-                regKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(regKeyString, True)
+                ' CreateSubKey opens the key for writing, or creates it when it does not exist yet,
+                ' so SetValue below has a key to write to.
+                regKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(regKeyString)
 
                 regKey.SetValue("Backup Location", BackupDirectory)
 
@@ -175,7 +176,7 @@ Public Class DiaExtract
         taExtAuShift.Fill(dsExtract.tblAccessRightsShift)
         lblpBar.Text = "Transferring User Shift Rights.."
         ExtractRows(dsOriginal.tblAccessRightsShift, dsExtract.tblAccessRightsShift)
-        taExtAccessUsers.Update(dsExtract)
+        taExtAuShift.Update(dsExtract)
 
         Dim taOrigAuLocation As New DSOriginalTableAdapters.tblAccessRightsLocationTableAdapter
         Dim taExtAuLocation As New DSExtractTableAdapters.tblAccessRightsLocationTableAdapter
@@ -185,7 +186,7 @@ Public Class DiaExtract
         taExtAuLocation.Fill(dsExtract.tblAccessRightsLocation)
         lblpBar.Text = "Transferring User Location Rights.."
         ExtractRows(dsOriginal.tblAccessRightsLocation, dsExtract.tblAccessRightsLocation)
-        taExtAccessUsers.Update(dsExtract)
+        taExtAuLocation.Update(dsExtract)
 
         Dim taOrigAuDepartment As New DSOriginalTableAdapters.tblAccessRightsDepartmentTableAdapter
         Dim taExtAuDepartment As New DSExtractTableAdapters.tblAccessRightsDepartmentTableAdapter
@@ -195,7 +196,7 @@ Public Class DiaExtract
         taExtAuDepartment.Fill(dsExtract.tblAccessRightsDepartment)
         lblpBar.Text = "Transferring User Department Rights.."
         ExtractRows(dsOriginal.tblAccessRightsDepartment, dsExtract.tblAccessRightsDepartment)
-        taExtAccessUsers.Update(dsExtract)
+        taExtAuDepartment.Update(dsExtract)
 
         Dim taOrigAuCompany As New DSOriginalTableAdapters.tblAccessRightsCompanyTableAdapter
         Dim taExtAuCompany As New DSExtractTableAdapters.tblAccessRightsCompanyTableAdapter
@@ -205,7 +206,7 @@ Public Class DiaExtract
         taExtAuCompany.Fill(dsExtract.tblAccessRightsCompany)
         lblpBar.Text = "Transferring User Company Rights.."
         ExtractRows(dsOriginal.tblAccessRightsCompany, dsExtract.tblAccessRightsCompany)
-        taExtAccessUsers.Update(dsExtract)
+        taExtAuCompany.Update(dsExtract)
 
 
         'Continue with setup data.
