@@ -41,6 +41,7 @@ Public Class DiaHolidayProgress
         Dim dtSys As DataTable
 
         Dim tmUpdate As Boolean = False
+        Dim holidayFailed As Boolean = False
 
         '---[Get last holiday inserted date]---
         taSys.Fill(dsTransCalc.tblSystem)
@@ -109,6 +110,7 @@ Public Class DiaHolidayProgress
                 'Test to see if the holiday date is valid
                 If IsDate(dtPerson.Rows(0).Item("DateBirth")) Then
                     hdate = CDate(dtPerson.Rows(0).Item("DateBirth"))
+                    hdate = DateSerial(dtNow.Year, hdate.Month, hdate.Day)
 
                     If DateDiff(DateInterval.Day, lastHolidayAdded, hdate) > 0 And DateDiff(DateInterval.Day, dtNow, hdate) <= 0 Then
 
@@ -117,8 +119,9 @@ Public Class DiaHolidayProgress
                             If tpInsertHolidayForAll(hdate, dtProfile.Rows(Idx).Item("BirthdayHours"), dtProfile.Rows(Idx)) Then
                                 TestBool = True
                             End If
-                        Catch
-
+                        Catch ex As Exception
+                            holidayFailed = True
+                            MsgBox("The birthday holiday could not be inserted for " & HolName & ": " & ex.Message)
                         End Try
 
 
@@ -140,8 +143,10 @@ Public Class DiaHolidayProgress
 
         ' Stores the full time, but the next run keeps only the day. Dates up to today are then
         ' never picked up again.
-        dtSys.Rows(0).Item("LastHolidayInsertion") = Now()
-        taSys.Update(dtSys)
+        If dtSys.Rows.Count > 0 AndAlso Not holidayFailed Then
+            dtSys.Rows(0).Item("LastHolidayInsertion") = Now()
+            taSys.Update(dtSys)
+        End If
 
         If tmUpdate Then
             ' OK tells the caller that at least one profile's totals changed. None means nothing
