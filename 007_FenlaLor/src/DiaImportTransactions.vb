@@ -21,8 +21,9 @@ Public Class DiaImportTransactions
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        ofdImportFile.ShowDialog()
-        txtFileLocation.Text = ofdImportFile.FileName
+        If ofdImportFile.ShowDialog() = DialogResult.OK Then
+            txtFileLocation.Text = ofdImportFile.FileName
+        End If
     End Sub
 
     Private Sub DiaImportTransactions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
