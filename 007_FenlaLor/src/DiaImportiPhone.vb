@@ -60,9 +60,13 @@ Public Class DiaImportiPhone
         Dim FileList() As String
         Dim i As Integer
 
-        ' The path comes from Load even when no folder was found, and GetFiles throws if the path
-        ' does not exist. A three-letter extension pattern also matches longer extensions that
+        ' The path comes from Load even when no folder was found, so it is checked before
+        ' GetFiles. A three-letter extension pattern also matches longer extensions that
         ' start with "csv".
+        If Not IO.Directory.Exists(DropBoxLoc) Then
+            MsgBox("The import folder could not be found.", MsgBoxStyle.Information)
+            Exit Sub
+        End If
         FileList = IO.Directory.GetFiles(DropBoxLoc, "iP*.csv")
 
         For i = 0 To FileList.GetUpperBound(0)
@@ -98,6 +102,8 @@ Public Class DiaImportiPhone
         Dim idxProfile As Double
         ' One slot per user ID from 0 to 10000, with -1 marking an ID not seen in this file.
         Dim CurrentProfile(10000) As Double, ErrorOcc As Boolean = False
+        ' Profiles whose user ID is above the last slot.
+        Dim ExtraProfiles As New System.Collections.Generic.List(Of Double)
 
         tpNetwork_tbl4520TA = New FenlaLor.dstpNetworkTableAdapters.tbl4520TableAdapter
 
@@ -128,7 +134,7 @@ Public Class DiaImportiPhone
 
             tpNetwork_tbl4520TA.Connection.ConnectionString = tpChangeDatabaseDataSource(My.Settings.Item("tpNetworkConnectionString"), IO.Path.Combine(tpDataPath.Root, "tpNetwork.mdb"))
             lines = System.IO.File.ReadAllLines(F)
-            pbarImport.Maximum = lines.GetUpperBound(0)
+            pbarImport.Maximum = Math.Max(0, lines.GetUpperBound(0))
             pbarImport.Value = 0
 
             Dim TranType As String = ""
@@ -186,10 +192,14 @@ Public Class DiaImportiPhone
                             ErrorOcc = True
                         Else
                             idxProfile = dtProfile.Rows(0)("idxProfile")
-                            ' The user ID is used as an array index, so it must be 0 to 10000 or
-                            ' the file is abandoned. The slot is set before the duplicate check,
+                            ' The user ID is used as an array index up to 10000, and higher IDs
+                            ' are kept in a list. The slot is set before the duplicate check,
                             ' so a profile with only duplicate lines is still recalculated.
-                            CurrentProfile(Spliter(1)) = idxProfile
+                            If CDbl(Spliter(1)) <= CurrentProfile.GetUpperBound(0) Then
+                                CurrentProfile(Spliter(1)) = idxProfile
+                            ElseIf Not ExtraProfiles.Contains(idxProfile) Then
+                                ExtraProfiles.Add(idxProfile)
+                            End If
                         End If
                     Else
                         ErrorOcc = True
@@ -309,6 +319,9 @@ Public Class DiaImportiPhone
                 If CurrentProfile(X) <> -1 Then
                     TPCalcProfile(CurrentProfile(X))
                 End If
+            Next
+            For Each P As Double In ExtraProfiles
+                TPCalcProfile(P)
             Next
 
             MsgBox(Valid_Count & " transactions were imported successfully!", MsgBoxStyle.Information)
