@@ -3,8 +3,12 @@ Public Class DiaLastHolidayDate
     Private dtSys As DataTable
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        dtSys.Rows(0).Item("LastHolidayInsertion") = dtpLastDate.Value
-        taSys.Update(dtSys)
+        ' Without a system row the date is not stored: a bare row would lack the settings that
+        ' the start reads from it.
+        If dtSys.Rows.Count > 0 Then
+            dtSys.Rows(0).Item("LastHolidayInsertion") = dtpLastDate.Value
+            taSys.Update(dtSys)
+        End If
         DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
