@@ -21,9 +21,12 @@ Public Class DiaOpenPayPeriod
             If Not (File.Exists(TPDataPath.Database)) Then
                 MsgBox("This Pay Period is empty and does not contain any data." & vbCrLf & vbCrLf & _
                        "Select a different Pay Period to open or try extracting the pay period again.", MsgBoxStyle.Information)
-                ' Directory.Delete without the recursive flag removes only an empty folder and
-                ' throws if anything remains.
-                Directory.Delete(directories(paydate))
+                ' Directory.Delete without the recursive flag removes only an empty folder; a
+                ' folder that still holds other files is left as it is.
+                Try
+                    Directory.Delete(directories(paydate))
+                Catch ex As IOException
+                End Try
                 ' Refilling drops the deleted period so list positions match directories again.
                 DisplayCompanyPayPeriods()
                 Exit Sub
