@@ -152,6 +152,11 @@ Public Class DiaUserDefinedExport
             ' New mode takes its name from the text box. Modify mode reuses the selected
             ' definition's name, so saving there overwrites that file.
             filePath = TPRegistryMod.TPDataPath.Root & "ExportDef\tpExp_" & txtExportName.Text.Trim & ".DEF"
+            If System.IO.File.Exists(filePath) = True Then
+                If MsgBox("An export definition with this name already exists." & vbCrLf & vbCrLf & "Do you want to replace it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then
+                    Exit Function
+                End If
+            End If
         Else
             If cboxDefinitions.Text.Trim = "" Then
                 Exit Function
@@ -203,17 +208,17 @@ Public Class DiaUserDefinedExport
             fileDefinition = fileDefinition & "Ignore: No" & vbCrLf
         End If
 
-        ' The key and value here go through ml_string, but the reader compares against the English
+        ' The key and value are written in English, because the reader compares against the English
         ' texts "Time Format", "Hours and Minutes", "Hundredths" and "Minutes Only".
-        fileDefinition = fileDefinition & MLString.ml_string(1113, "Time Format: ")
+        fileDefinition = fileDefinition & "Time Format: "
         If rbHoursMinutes.Checked = True Then
-            fileDefinition = fileDefinition & MLString.ml_string(464, "Hours and Minutes") & vbCrLf
+            fileDefinition = fileDefinition & "Hours and Minutes" & vbCrLf
         End If
         If rbHundredths.Checked = True Then
-            fileDefinition = fileDefinition & MLString.ml_string(1114, "Hundredths") & vbCrLf
+            fileDefinition = fileDefinition & "Hundredths" & vbCrLf
         End If
         If rbMinutes.Checked = True Then
-            fileDefinition = fileDefinition & MLString.ml_string(466, "Minutes Only") & vbCrLf
+            fileDefinition = fileDefinition & "Minutes Only" & vbCrLf
         End If
 
         fileDefinition = fileDefinition & "Fields:" & vbCrLf
@@ -267,7 +272,11 @@ Public Class DiaUserDefinedExport
             dgvIncluded.Rows.Clear()
         Else
             If cboxDefinitions.Items.Count > 0 Then
-                cboxDefinitions.SelectedIndex = 0
+                If cboxDefinitions.SelectedIndex = 0 Then
+                    Call cboxDefinitions_SelectedIndexChanged(cboxDefinitions, EventArgs.Empty)
+                Else
+                    cboxDefinitions.SelectedIndex = 0
+                End If
             End If
         End If
     End Sub
@@ -412,6 +421,13 @@ Public Class DiaUserDefinedExport
                             chkHeader.Checked = True
                         Else
                             chkHeader.Checked = False
+                        End If
+
+                    Case "Ignore"
+                        If lineContent = "Yes" Then
+                            chkSuppressIgnore.Checked = True
+                        Else
+                            chkSuppressIgnore.Checked = False
                         End If
 
                     Case "Time Format"
