@@ -134,6 +134,7 @@ Public Class DiaVetroTransferChanges
                                 MsgBox("There was an error creating a setup file for the Vetro clock " & LogicalName & " !", _
                                   MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
                                 Me.Close()
+                                Exit Sub
                             End If
                         Next
                         ' Reached after every clock's file has been attempted, one file per clock
@@ -218,6 +219,7 @@ Public Class DiaVetroTransferChanges
 
         'Now creat the file.....
         swSetupFile = File.CreateText(SetupFileName)
+        Try
 
         ' Points the adapter at the current database path before GetData runs.
         tblEmployeeProfileTableAdapter.Connection.ConnectionString = TPUtilityMod.TPChangeDatabaseDataSource(My.Settings.Item("ZalvaRexConnectionString"), TPRegistryMod.TPDataPath.Database)
@@ -318,6 +320,9 @@ Public Class DiaVetroTransferChanges
             MsgBox("There are no active employees setup in ZalvaRex Central to transfer to the clocks.", MsgBoxStyle.Information)
             Return False
         End If
+        Finally
+            swSetupFile.Close()
+        End Try
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
