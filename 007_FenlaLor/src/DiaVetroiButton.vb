@@ -9,7 +9,7 @@ Public Class DiaVetroiButton
         ' the dialog still closes.
         If chkDisplay.Checked = True Then
             Try
-                IO.File.Create(TPRegistryMod.TPDataPath.Root & "Temp\DisplayiButton.tmp")
+                IO.File.Create(TPRegistryMod.TPDataPath.Root & "Temp\DisplayiButton.tmp").Dispose()
             Catch
 
             End Try
@@ -20,7 +20,7 @@ Public Class DiaVetroiButton
     Private Sub btnBlueDotContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlueDotContinue.Click
         If chkDisplay.Checked = True Then
             Try
-                IO.File.Create(TPRegistryMod.TPDataPath.Root & "\Temp\DisplayiButton.tmp")
+                IO.File.Create(TPRegistryMod.TPDataPath.Root & "\Temp\DisplayiButton.tmp").Dispose()
             Catch
 
             End Try
