@@ -336,6 +336,7 @@ Partial Public Class FrmMain
         Dim PPDatabaseExists_F As Boolean
         Dim UpdateFilePath As String
         Dim strVersion As String
+        Dim UpdateFailed_F As Boolean = False
 
         Try
             dbVersion = taSystem.GetDBVersion
@@ -400,6 +401,7 @@ Partial Public Class FrmMain
                                 Dim ExtDBConnection As String = TPChangeDatabaseDataSource(My.Settings.Item("ZalvaRexConnectionString"), ExtDatabase)
                                 tpUpdateExtDatabaseDesign2(ExtDBConnection)
                             Catch ex As Exception
+                                UpdateFailed_F = True
                                 Continue For
                             End Try
 
@@ -409,14 +411,17 @@ Partial Public Class FrmMain
 
                 PanelProgress.Visible = False
                 ' The marker is written only after every company has been walked. A single
-                ' pay-period database that throws is skipped by Continue For and is not retried
-                ' once the marker matches. A failure outside that inner Try skips the write, so
-                ' everything is retried on the next start.
-                File.WriteAllText(UpdateFilePath, dbVersion.ToString)
+                ' pay-period database that throws is skipped by Continue For, and the marker is
+                ' then not written, so it is retried on the next start. A failure outside that
+                ' inner Try skips the write, so everything is retried on the next start.
+                If Not UpdateFailed_F Then
+                    File.WriteAllText(UpdateFilePath, dbVersion.ToString)
+                End If
             End If
 
         Catch ex As Exception
-
+            PanelProgress.Visible = False
+            MsgBox("Error updating past pay periods: " + ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
 
@@ -582,7 +587,7 @@ Partial Public Class FrmMain
             strDGDataRow = strRecData + ","
 
             strRecData = .Item("NameDisplay")
-            strRecData = """" + strRecData.Trim + ""","
+            strRecData = """" + strRecData.Trim.Replace("""", """""") + ""","
             strDGDataRow = strDGDataRow & strRecData
 
             strRecData = .Item("UserID")
@@ -659,7 +664,7 @@ Partial Public Class FrmMain
             'COMPANY
             '=================================
             strRecData = .Item("NameCompany")
-            strDGDataRow = strDGDataRow & """" & strRecData & ""","
+            strDGDataRow = strDGDataRow & """" & strRecData.Replace("""", """""") & ""","
 
 
             '=================================
@@ -667,19 +672,19 @@ Partial Public Class FrmMain
             '=================================
 
             strRecData = .Item("NameLocation")
-            strDGDataRow = strDGDataRow & """" & strRecData & ""","
+            strDGDataRow = strDGDataRow & """" & strRecData.Replace("""", """""") & ""","
 
             '=================================
 
 
             strRecData = .Item("NameDepartment")
-            strDGDataRow = strDGDataRow & """" & strRecData & ""","
+            strDGDataRow = strDGDataRow & """" & strRecData.Replace("""", """""") & ""","
 
             strRecData = .Item("NameShift")
-            strDGDataRow = strDGDataRow & """" & strRecData & ""","
+            strDGDataRow = strDGDataRow & """" & strRecData.Replace("""", """""") & ""","
 
             strRecData = .Item("NamePayType")
-            strDGDataRow = strDGDataRow & """" & strRecData & ""","
+            strDGDataRow = strDGDataRow & """" & strRecData.Replace("""", """""") & ""","
 
             strRecData = "Station Name"
             strDGDataRow = strDGDataRow & """" & strRecData & ""","
