@@ -362,6 +362,7 @@ Partial Public Class FrmMain
                 dstpNetwork.SetDBVersion("4.41")
 
             Catch ex As Exception
+                If cn IsNot Nothing Then cn.Dispose()
                 dstpNetwork.SetDBVersion("4.41")
             End Try
         End If
