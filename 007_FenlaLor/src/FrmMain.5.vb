@@ -38,6 +38,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.1))
@@ -267,6 +268,7 @@ Partial Public Class FrmMain
                 Try
                     ' AllowMultipleAutoLunch is also added by the 4.35 step. A database that
                     ' already passed 4.35 fails this ADD, and the error is ignored.
+                    cnDatabase.Close()
                     cnDatabase = New OleDbConnection(My.Settings.ZalvaRexConnectionString)
                     ' Open the connection
                     cnDatabase.Open()
@@ -590,6 +592,8 @@ Partial Public Class FrmMain
             dr("OutBuffer") = 0
             dr("AMPM") = True
             dr("EnableCloudConnection") = False
+            dr("AllowMultipleAutoLunch") = False
+            dr("EnableFixedPayRateAmount") = False
             dt.Rows.Add(dr)
             'Cut in the info above
             taSystem.Update(dt)
