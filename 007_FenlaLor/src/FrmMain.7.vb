@@ -298,7 +298,7 @@ Partial Public Class FrmMain
    Private Sub dgvProfileList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvProfileList.DoubleClick
       Dim i As Integer
 
-      If dgvProfileList.CurrentRow.Index >= 0 Then
+      If dgvProfileList.CurrentRow IsNot Nothing AndAlso dgvProfileList.CurrentRow.Index >= 0 Then
 
          FirstScrollPosition = dgvProfileList.FirstDisplayedScrollingRowIndex
          ' The selection is found again by idxProfile, not by its old row index, and the saved
