@@ -141,6 +141,7 @@ Partial Public Class FrmMain
             ' missing.
             regkey = Registry.CurrentUser.OpenSubKey(keyPath, True)   'Opens the Top Location of the keypath
             regkey.SetValue("CloudPath", tpCloudWizardMod.tpCloudPath.Root)
+            regkey.Close()
             tpUpdateCloudWithActiveProfiles()
         End If
 
@@ -159,7 +160,7 @@ Partial Public Class FrmMain
 
         path = System.Windows.Forms.Application.StartupPath
 
-        ' Any error outside the inner launch Try is swallowed, so a failed launch may show no
+        ' Any error outside the inner launch Try is reported to the user with a
         ' message.
         Try
             Dim DesignPath As String
@@ -196,7 +197,8 @@ Partial Public Class FrmMain
                 If dia.DialogResult = Windows.Forms.DialogResult.OK Then
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox("Failed to launch ZalvaRex Clock Manager." & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
