@@ -204,7 +204,7 @@ Partial Public Class FrmReport
 
         ' The first refresh runs while DoneLoading is still False. The flag is set to True only
         ' after that refresh has finished.
-        btnRefresh.PerformClick()
+        Me.InvokeOnClick(btnRefresh, EventArgs.Empty)
 
         DoneLoading = True
         Cursor = Cursors.Default
