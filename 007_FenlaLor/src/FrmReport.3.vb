@@ -280,7 +280,7 @@ Partial Public Class FrmReport
             SelectionString = ""
         End If
 
-        If cboxDateRanges.Text = "Current Pay Period" Then
+        If cboxDateRanges.Text = MLString.ml_string(678, "Current Pay Period") Then
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
