@@ -182,7 +182,7 @@ Partial Public Class FrmReport
             Else
                 ' The pay-period condition is parenthesised so any Or inside it stays grouped
                 ' within itself.
-                s &= " AND (" & SelectString2 & ")"
+                s = "(" & s & ") AND (" & SelectString2 & ")"
             End If
         End If
 
@@ -318,7 +318,7 @@ Partial Public Class FrmReport
             If s = "" Then
                 s = SelectString2
             Else
-                s &= " AND (" & SelectString2 & ")"
+                s = "(" & s & ") AND (" & SelectString2 & ")"
             End If
         End If
 
@@ -456,7 +456,7 @@ Partial Public Class FrmReport
             If s = "" Then
                 s = SelectString2
             Else
-                s &= " AND (" & SelectString2 & ")"
+                s = "(" & s & ") AND (" & SelectString2 & ")"
             End If
         End If
 
