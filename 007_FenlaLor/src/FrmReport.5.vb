@@ -256,7 +256,7 @@ Partial Public Class FrmReport
             SelectionString = ""
         End If
 
-        If cboxDateRanges.Text = "Current Pay Period" Then
+        If cboxDateRanges.Text = MLString.ml_string(678, "Current Pay Period") Then
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
@@ -407,7 +407,7 @@ Partial Public Class FrmReport
             SelectionString = ""
         End If
 
-        If cboxDateRanges.Text = "Current Pay Period" Then
+        If cboxDateRanges.Text = MLString.ml_string(678, "Current Pay Period") Then
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
@@ -583,6 +583,7 @@ Partial Public Class FrmReport
 
         CrystalReportViewer1.ReportSource = rptDoc
 
+        Me.Cursor = Cursors.Default
     End Sub
 
 End Class
