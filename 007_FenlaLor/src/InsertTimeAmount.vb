@@ -89,8 +89,8 @@ Public Class InsertTimeAmount
         If bsTblProfile.Count = 0 Then
             MessageBox.Show(ml_string(1225, "Not Authorized to insert a transaction"), ml_string(1226, "User not authorized."), _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Me.Dispose()
-            ' Leave at once so no later step touches the disposed form.
+            Me.DialogResult = DialogResult.Cancel
+            ' Leave at once so no later step touches the closing form.
             Exit Sub
         End If
         taTblProfile.ClearBeforeFill = True
