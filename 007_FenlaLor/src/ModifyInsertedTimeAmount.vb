@@ -211,6 +211,7 @@ Partial Public Class ModifyInsertedTimeAmount
 
         ' timeAmount has held only the magnitude since load, so the sign is put back here from
         ' lblPM, which follows cboxNegative.
+        timeAmount = Math.Abs(timeAmount)
         If lblPM.Text = "-" Then        'save with the minus if it is
             timeAmount = timeAmount * -1
         End If
