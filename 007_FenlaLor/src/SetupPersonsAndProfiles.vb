@@ -95,6 +95,8 @@ Public Class SetupPersonsAndProfiles
         panAddProfiles.Enabled = False
         btnEditPerson.Enabled = False
         btnDeletePerson.Enabled = False
+        btnEditProfile.Enabled = False
+        btnDeleteProfile.Enabled = False
         tvProfiles.SelectedNode = Nothing
         tvProfiles.ExpandAll()
     End Sub
