@@ -67,7 +67,7 @@ Module TPRegistryMod
 		Try
 			RegKeyPath = "Software\ZalvaRex Corporation\Time and Attendance IV\View Column All\"
 			RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyPath, True)
-			RegKeyOpen = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyPath, True)
+			RegKeyOpen = RegKey
 			
 			' The key is not created here. If it is absent, False is returned and nothing is
 			' written.
@@ -102,7 +102,7 @@ Module TPRegistryMod
 		Try
             RegKeyPath = "Software\ZalvaRex Corporation\Time and Attendance IV\View Column Profile\"
             RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyPath, True)
-            RegKeyOpen = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyPath, True)
+            RegKeyOpen = RegKey
 
             If RegKeyOpen Is Nothing Then
                 TPSetViewColumnProfile = False
@@ -143,11 +143,12 @@ Module TPRegistryMod
 					Path = Path & RegKeys(i)
 					' The "Software" key itself is never opened or created here.
 					If Not Path = "Software" Then
+						If Not RegKey Is Nothing Then RegKey.Close()
 						RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Path, True)
 						If RegKey Is Nothing Then
 							' KeyName still holds the parent path from the previous segment.
 							RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(KeyName, True)
-							RegKey.CreateSubKey(RegKeys(i))
+							RegKey.CreateSubKey(RegKeys(i)).Close()
 						End If
 					End If
 					KeyName = Path
@@ -248,7 +249,7 @@ Module TPRegistryMod
 	Public Function tpSetCloudPath(ByVal S As String) As Boolean
 		Dim blnReturn As Boolean
         blnReturn = tpSetRegEntry("CurrentUser", "Software\ZalvaRex Corporation\Time and Attendance IV\Cloud", "CloudPath", S)
-		tpSetCloudPath = True
+		tpSetCloudPath = blnReturn
 	End Function
 	
 	Public Function TPGetDataPath() As Boolean
@@ -293,6 +294,7 @@ Module TPRegistryMod
 			TPDataPath.Root = ""
 			TPDataPath.UNC = ""
 			TPGetDataPath = True
+			RegKey.Close()
 			Exit Function
 		End If
 		
@@ -435,6 +437,7 @@ Module TPRegistryMod
 		
 		RegKey.Close()
 		
+		EndLoop = True
 		TPUpdateDataPathRegistry = EndLoop
 		
 	End Function
