@@ -31,6 +31,7 @@ Public Class WizHoliday
     End Sub
 
     Private Sub btnEditHolidays_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditHolidays.Click
+        If lboxHolidaysNames.SelectedIndex = -1 OrElse bsHolidays.Current Is Nothing Then Exit Sub
         Call CallAddOrEdit(bsHolidays.Current("idxHoliday"))
     End Sub
 
@@ -48,6 +49,7 @@ Public Class WizHoliday
         Dim msg As String
         Dim countHoliday As Integer = 0
 
+        If lboxHolidaysNames.SelectedIndex = -1 OrElse bsHolidays.Current Is Nothing Then Exit Sub
         Call taProfile.Fill(DSSetup.tblProfile)
         ' Deletion is refused while any profile still refers to this idxHoliday, so a count of
         ' zero is the only case that reaches the confirmation.
