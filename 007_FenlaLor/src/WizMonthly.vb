@@ -52,7 +52,7 @@ Public Class WizMonthly
                 dFirst = 16
             Case ml_string(60, "17th of Month")
                 dFirst = 17
-            Case ml_string(942, "18thof Month")
+            Case ml_string(61, "18th of Month")
                 dFirst = 18
             Case ml_string(62, "19th of Month")
                 dFirst = 19
@@ -64,11 +64,11 @@ Public Class WizMonthly
                 dFirst = 22
             Case ml_string(66, "23rd of Month")
                 dFirst = 23
-            Case ml_string(943, "24rd of Month")
+            Case ml_string(67, "24th of Month")
                 dFirst = 24
-            Case ml_string(944, "25rd of Month")
+            Case ml_string(68, "25th of Month")
                 dFirst = 25
-            Case ml_string(945, "26rd of Month")
+            Case ml_string(69, "26th of Month")
                 dFirst = 26
             Case ml_string(70, "27th of Month")
                 dFirst = 27
@@ -116,7 +116,7 @@ Public Class WizMonthly
                 dSecond = 16
             Case ml_string(60, "17th of Month")
                 dSecond = 17
-            Case ml_string(942, "18thof Month")
+            Case ml_string(61, "18th of Month")
                 dSecond = 18
             Case ml_string(62, "19th of Month")
                 dSecond = 19
@@ -128,11 +128,11 @@ Public Class WizMonthly
                 dSecond = 22
             Case ml_string(66, "23rd of Month")
                 dSecond = 23
-            Case ml_string(943, "24rd of Month")
+            Case ml_string(67, "24th of Month")
                 dSecond = 24
-            Case ml_string(944, "25rd of Month")
+            Case ml_string(68, "25th of Month")
                 dSecond = 25
-            Case ml_string(945, "26rd of Month")
+            Case ml_string(69, "26th of Month")
                 dSecond = 26
             Case ml_string(70, "27th of Month")
                 dSecond = 27
