@@ -31,7 +31,12 @@ Public Class WizPayTypes
     Private Sub btnEditPayType_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEditPayType.Click
         Dim idx As Double = bsPayType.Current.item("idxPayType")
         CallAddOrEdit(idx)
-        bsPayType.Current.item("idxPayType") = idx
+        ' The refill moves the selection to the first row, so return to the edited row first.
+        Dim pos As Integer = bsPayType.Find("idxPayType", idx)
+        If pos >= 0 Then
+            bsPayType.Position = pos
+            bsPayType.Current.item("idxPayType") = idx
+        End If
 
     End Sub
     Private Sub ShowAllPayType()
