@@ -23,10 +23,11 @@ Public Class WizRounding
         End If
 
 
-        ' CInt throws if the text is empty or not a number. Minutes are saved even when rounding
-        ' is off.
-        intMinutes = CInt(cboxRoundingMinutes.Text)
-        taCompany.SetRoundingMinutes(1, intMinutes)
+        ' Minutes are saved only when the text is a whole number, even when rounding is off;
+        ' otherwise the stored minutes are kept.
+        If Integer.TryParse(cboxRoundingMinutes.Text, intMinutes) Then
+            taCompany.SetRoundingMinutes(1, intMinutes)
+        End If
 
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
