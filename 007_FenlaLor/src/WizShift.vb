@@ -31,8 +31,9 @@ Public Class WizShift
     ''' reloaded however the dialog closes.
     ''' </summary>
     Public Sub CallAddOrEdit(ByRef idx As Double)
-        Dim Add = New AddOrEditShift(idx)
-        Add.ShowDialog()
+        Using Add As New AddOrEditShift(idx)
+            Add.ShowDialog()
+        End Using
         ShowAllShift()
     End Sub
 
