@@ -233,7 +233,7 @@ Module iBTMEXMod
 
         'Do the access, then read the block.
         OP = TMAccess(SHandle, state_buffer(0))
-        OP = TMBlockStream(SHandle, ReadBuf(0), 35)
+        ReadDS1996Page = TMBlockStream(SHandle, ReadBuf(0), 35)
     End Function
 
     'Takes the Session Handle, Data buffer to be written to memory,  Page Number, CRC Flag.
@@ -351,9 +351,8 @@ Module iBTMEXMod
         Dim s As String
         Dim elapsedsec As Integer
         Dim t0 As Date
-        ' Under Option Strict Off this string becomes a Date through the current culture's date
-        ' parsing.
-        t0 = "January 1, 1970"
+        ' The epoch is built from its year, month and day, so the current culture plays no part.
+        t0 = New Date(1970, 1, 1)
         ' No time-zone conversion is applied; T and t0 are compared as given. DateDiff returns a
         ' Long, and a count beyond the Integer range fails on this assignment.
         elapsedsec = DateDiff(DateInterval.Second, t0, T)
@@ -607,7 +606,7 @@ Module iBTMEXMod
             'Repeat the above statements until all bytes of data have been shifted in.
         Next i
 
-        TempCRC = Hex(Not ThisCRC)
+        TempCRC = Hex((Not ThisCRC) And &HFFFF)
 
         Select Case Len(TempCRC)
             Case 1
@@ -965,6 +964,10 @@ Module iBTMEXMod
         NewArary(317) = &H81C1
         NewArary(318) = &H8081
         NewArary(319) = &H4040
+        'Entries 128 to 319 hold table rows 64 to 255; move them into place.
+        For i As Integer = 64 To 255
+            NewArary(i) = NewArary(i + 64)
+        Next i
         aCRC16Table = NewArary
 
     End Function
@@ -1285,7 +1288,7 @@ Module iBTMEXMod
     'Takes the Sesion Handle, page number to read, and read buffer
     'effects: none
     'functions returns the results from TMBlockStream
-    Public Declare Function TMReadPacket Lib "IBFS32.DLL" (ByVal session_handle As Integer, ByRef state_buffer As Byte, ByVal StartPg As Integer, ByVal ReadBuf As Byte, ByVal MaxRead As Integer) As Integer
+    Public Declare Function TMReadPacket Lib "IBFS32.DLL" (ByVal session_handle As Integer, ByRef state_buffer As Byte, ByVal StartPg As Integer, ByRef ReadBuf As Byte, ByVal MaxRead As Integer) As Integer
 
     'Takes the Sesion Handle, page number , write buffer, the number of bytes to write
     'effects:none
@@ -1301,7 +1304,7 @@ Module iBTMEXMod
     'effects:none
     'function returns TMAccess result
     'use to read memory
-    Public Declare Function TMExtendedReadPage Lib "IBFS32.DLL" (ByVal session_handle As Integer, ByVal state_buffer As Byte, ByVal StartPg As Integer, ByVal ReadBuf As Byte, ByVal MSpace As Integer) As Integer
+    Public Declare Function TMExtendedReadPage Lib "IBFS32.DLL" (ByVal session_handle As Integer, ByRef state_buffer As Byte, ByVal StartPg As Integer, ByRef ReadBuf As Byte, ByVal MSpace As Integer) As Integer
 
     'Takes the Session Handle, the Variable to write to, the Memory Space (to write), the address to be programmed, the code to be written to the variable, the bits to be programmed, the bits that are already programmed
     'effects:Writes Read/Write Memory Device
