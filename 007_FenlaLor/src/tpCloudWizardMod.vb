@@ -343,6 +343,7 @@ Module tpCloudWizardMod
         CreateRegistryPathKeys(CloudFolder, "CurrentUser")
         RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(CloudFolder, True)
         RegKey.SetValue("CloudPath", V)
+        RegKey.Close()
 
     End Sub
 End Module
