@@ -168,7 +168,7 @@ Public Class DiaProgress
                                     ' file with the .cpy extension after employees are saved and
                                     ' before transactions, replacing any earlier copy.
                                     If Current_F = True Then
-                                        tpDBCopy = tpNewDBPath.Replace(".mdb", ".cpy")
+                                        tpDBCopy = Path.ChangeExtension(tpNewDBPath, ".cpy")
                                         If File.Exists(tpDBCopy) Then File.Delete(tpDBCopy)
                                         System.IO.File.Copy(tpNewDBPath, tpDBCopy)
                                     End If
@@ -581,8 +581,8 @@ Public Class DiaProgress
                             .Item("Deleted") = False
                         End With
                         ' The person row is saved before the profile, whose ptrPerson holds its
-                        ' idxPerson. A failed profile insert only shows its message, and the loop
-                        ' goes on with the next employee.
+                        ' idxPerson. A failed profile insert shows its message and ends the
+                        ' step.
                         P.Rows.Add(R)
                         Me.taPerson.Update(Me.DsTPDataSet)
                         Try
@@ -590,6 +590,7 @@ Public Class DiaProgress
                             Me.taProfile.Update(Me.DsTPDataSet)
                         Catch ex As Exception
                             MsgBox(ex.Message)
+                            Return False
                         End Try
 
                     End If
@@ -984,7 +985,7 @@ Public Class DiaProgress
             SysRecord = SysTable.Rows(0)
 
             With SysRecord
-                .Item("DBVersion") = 4.0
+                .Item("DBVersion") = tpConvert.tpDatabaseVersion
                 .Item("Job1Enable") = False
                 .Item("UserDefined1Enable") = False
                 .Item("UserIDLength") = 4
@@ -1030,7 +1031,7 @@ Public Class DiaProgress
             Dim PP() As String  'An array of the TimeTrak pay periods found in the Period.int record identified by the company.int file
             C = 0
             Dim X As Integer, R As DataRow
-            For X = 1 To comprec.GetUpperBound(0) Step 15
+            For X = 1 To comprec.GetUpperBound(0) - 14 Step 15
                 If tpModUtility.tpTrimNull(comprec(X + 1)) <> "" Then
                     'First get the associated pay period.
                     R = T.NewRow
@@ -1129,7 +1130,7 @@ Public Class DiaProgress
                             T.Rows.Add(R)
                             Me.taCompany.Update(Me.DsTPDataSet)
                         Catch ex As Exception
-
+                            Throw
                         End Try
                     End With
                 End If
@@ -1145,7 +1146,7 @@ Public Class DiaProgress
     ''' <summary>
     ''' Splits on every comma, including commas inside quotes, and strips double quotes without
     ''' trimming. Callers read indexes 1 to 7, so a record with fewer than 8 fields makes the
-    ''' company conversion skip that company.
+    ''' company conversion fail.
     ''' </summary>
     Function tpGetPayPeriods(ByVal R As String) As String()
         Dim tmp() As String
@@ -1436,7 +1437,7 @@ Public Class DiaProgress
             HolidaySchedules = tpModUtility.tpReadFile(Path.Combine(Loc, "Holiday.Int"))
             tpHolidayArray = HolidaySchedules.Split(vbCr)  ' break up the record into 10 records.
 
-            Me.taDept.Fill(Me.DsTPDataSet.tblDepartment)
+            Me.taHolidays.Fill(Me.DsTPDataSet.tblHolidays)
             T = Me.DsTPDataSet.Tables("tblHolidays")
 
             J = 0
@@ -1450,9 +1451,9 @@ Public Class DiaProgress
                             TmpStr = tpModUtility.tpTrimNull(tpHolidayArray(I + 1)).Replace(ControlChars.Quote, "")
                             If Current_F = True Then
                                 ' In a current conversion the first converted schedule gets
-                                ' idxHoliday 1. In merge mode a schedule with the same name in the
-                                ' current database keeps its index.
-                                If J = 0 Then
+                                ' idxHoliday 1 when no row has it yet. In merge mode a schedule
+                                ' with the same name in the current database keeps its index.
+                                If J = 0 AndAlso T.Select("idxHoliday = 1").Length = 0 Then
                                     .Item("idxHoliday") = 1
                                     .Item("SortPriority") = 1
                                 Else
@@ -1599,9 +1600,9 @@ Public Class DiaProgress
                     .Item("Rate1SunHours") = 0
                     .Item("Rate2Multiplier") = 2.0
                     .Item("Rate2DayEnable") = False
-                    .Item("Rate2DayHours") = 12
+                    .Item("Rate2DayHours") = 12 * 60
                     .Item("Rate2WeekEnable") = False
-                    .Item("Rate2WeekHours") = 60
+                    .Item("Rate2WeekHours") = 60 * 60
                     .Item("Rate2HolidayEnable") = False
                     .Item("Rate2HolidayHours") = 0
                     .Item("Rate26thDayEnable") = False
@@ -1614,9 +1615,9 @@ Public Class DiaProgress
                     .Item("Rate2SunHours") = 0
                     .Item("Rate3Multiplier") = 3.0
                     .Item("Rate3DayEnable") = False
-                    .Item("Rate3DayHours") = 8
+                    .Item("Rate3DayHours") = 8 * 60
                     .Item("Rate3WeekEnable") = False
-                    .Item("Rate3WeekHours") = 60
+                    .Item("Rate3WeekHours") = 60 * 60
                     .Item("Rate3HolidayEnable") = False
                     .Item("Rate3HolidayHours") = 0
                     .Item("Rate36thDayEnable") = False
@@ -1917,26 +1918,26 @@ Public Class DiaProgress
                         .Item("EndSun") = "2007-01-07 " + tpGetShiftTime(tpShifts(2)).TimeOfDay.ToString
 
                         tpShifts = tpExtractShiftFields(Shifts(X + 9))
-                        .Item("LunchBeginMon") = "2007-01-01 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndMon") = "2007-01-01 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginMon") = "2007-01-01 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndMon") = "2007-01-01 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
                         tpShifts = tpExtractShiftFields(Shifts(X + 10))
-                        .Item("LunchBeginTue") = "2007-01-02 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndTue") = "2007-01-02 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginTue") = "2007-01-02 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndTue") = "2007-01-02 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
                         tpShifts = tpExtractShiftFields(Shifts(X + 11))
-                        .Item("LunchBeginWed") = "2007-01-03 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndWed") = "2007-01-03 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginWed") = "2007-01-03 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndWed") = "2007-01-03 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
                         tpShifts = tpExtractShiftFields(Shifts(X + 12))
-                        .Item("LunchBeginThu") = "2007-01-04 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndThu") = "2007-01-04 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginThu") = "2007-01-04 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndThu") = "2007-01-04 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
                         tpShifts = tpExtractShiftFields(Shifts(X + 13))
-                        .Item("LunchBeginFri") = "2007-01-05 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndFri") = "2007-01-05 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginFri") = "2007-01-05 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndFri") = "2007-01-05 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
                         tpShifts = tpExtractShiftFields(Shifts(X + 14))
-                        .Item("LunchBeginSat") = "2007-01-06 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndSat") = "2007-01-06 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginSat") = "2007-01-06 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndSat") = "2007-01-06 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
                         tpShifts = tpExtractShiftFields(Shifts(X + 15))
-                        .Item("LunchBeginSun") = "2007-01-07 " & tpGetShiftTime(tpShifts(0))
-                        .Item("LunchEndSun") = "2007-01-07 " & tpGetShiftTime(tpShifts(1))
+                        .Item("LunchBeginSun") = "2007-01-07 " & tpGetShiftTime(tpShifts(0)).TimeOfDay.ToString
+                        .Item("LunchEndSun") = "2007-01-07 " & tpGetShiftTime(tpShifts(1)).TimeOfDay.ToString
 
                         .Item("DayBoundary") = "12:00am"  'Not needed in TimeTrak 1.0
                         ' Every converted shift gets the same on-time and snap settings from
@@ -2068,7 +2069,7 @@ Public Class DiaProgress
         ' Only an exact 34-field record is returned for use. Any other count has its first field
         ' blanked so callers skip it.
         If tpOT.GetUpperBound(0) = 33 Then
-            For I = 0 To 32
+            For I = 0 To 33
                 tpOT(I) = tpOT(I).Replace(Chr(34), "")  'Remove quotes
             Next
             Return tpOT
@@ -2089,6 +2090,8 @@ Public Class DiaProgress
             Case 1 'This is a day off entry
                 tpST(0) = (tpST(0).Replace(Chr(34), ""))
                 tpST(1) = (tpST(1).Replace(Chr(34), ""))
+                ReDim Preserve tpST(2)
+                tpST(2) = ""
                 Return tpST
             Case 2 'This is a day on entry
                 tpST(0) = (tpST(0).Replace(Chr(34), ""))
