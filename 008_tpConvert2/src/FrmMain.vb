@@ -130,8 +130,8 @@ Public Class FrmMain
         '**Copy Network Settings into TPNetwork.mdb file
         '***
         Try
-            ' Runs only when the old folder has a Network.mdb. The empty Catch means any failure
-            ' here is ignored and the conversion goes on without hardware settings.
+            ' Runs only when the old folder has a Network.mdb. Any failure here is reported and
+            ' the conversion goes on without hardware settings.
             If File.Exists(TxtOldDB.Text & "\Network.mdb") Then
                 If File.Exists(Path.Combine(TxtNewDB.Text, "tpNetwork.mdb")) Then
                     Dim dresult As MsgBoxResult
@@ -152,6 +152,7 @@ Public Class FrmMain
                 End If
             End If
         Catch
+            MsgBox("Error copying network database! Hardware settings were not transferred.", MsgBoxStyle.Exclamation)
         End Try
 
         '***
