@@ -75,10 +75,11 @@ Module TPRegistryMod
                 If ref(i) <> "" Then
                     x = x & ref(i)
                     If x <> "Software" Then
+                        If Key IsNot Nothing Then Key.Close()
                         Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(x, True)
                         If Key Is Nothing Then
                             Key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegNew, True)
-                            Key.CreateSubKey(ref(i))
+                            Key.CreateSubKey(ref(i)).Close()
                         End If
                     End If
                     RegNew = x
@@ -145,6 +146,7 @@ Module TPRegistryMod
                 tpGetOldDataPath = ""
             Else
                 ZalvaRexDataPath = Key.GetValue("Data Path", "") 'Obtain value in registry
+                Key.Close()
                 tpGetOldDataPath = ZalvaRexDataPath
             End If
         Catch
@@ -182,6 +184,7 @@ Module TPRegistryMod
             TPDataPath.Drive = ""
             TPDataPath.Root = ""
             TPDataPath.UNC = ""
+            Key.Close()
             Return True
         End If
 
@@ -261,6 +264,7 @@ Module TPRegistryMod
             i += 1
         Next
         Key.Close()
+        Return True
 
     End Function
 End Module
