@@ -56,7 +56,8 @@ Module tpConvert
                             System.IO.Directory.CreateDirectory(DBLoc)
                             Return True
                         End If
-                    Catch
+                    Catch ex As Exception
+                        MsgBox("The directory: " & DBLoc & " could not be created." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
                         Return False
                     End Try
 
