@@ -138,12 +138,14 @@ Module tpModUtility
                         ' The parent must be opened writable to create the child. For the first
                         ' segment RegNew is "", which opens the HKEY_CURRENT_USER root.
                         RegOUT = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegNew, True)
-                        RegOUT.CreateSubKey(RootSplit(i))
+                        RegOUT.CreateSubKey(RootSplit(i)).Close()
                     End If
                     RegNew = x
                 Catch
                     SetupCurrentUserRegistryKey = False
                     Exit Function
+                Finally
+                    If RegOUT IsNot Nothing Then RegOUT.Close()
                 End Try
             Next
             RegOUT.Close()
@@ -173,6 +175,7 @@ Module tpModUtility
                 tpReadFile = StreamText.ReadToEnd()
                 StreamText.Close()
             Catch
+                StreamText.Close()
                 MsgBox("Error Reading: " & FileName, MsgBoxStyle.Critical)
                 tpReadFile = ""
             End Try
@@ -181,8 +184,8 @@ Module tpModUtility
         End Try
     End Function
     ''' <summary>
-    ''' Key digits are yyMMddhhmmss plus three millisecond digits, 15 digits in all, which fits in a
-    ''' Long. "hh" is the 12-hour clock, so 14:05:09.042 ends in 020509042. The loop spins until the
+    ''' Key digits are yyMMddHHmmss plus three millisecond digits, 15 digits in all, which fits in a
+    ''' Long. "HH" is the 24-hour clock, so 14:05:09.042 ends in 140509042. The loop spins until the
     ''' clock gives a value different from the last key, so two calls never return the same key in
     ''' one run.
     ''' </summary>
@@ -193,7 +196,7 @@ Module tpModUtility
         NowKey = K
 
         While NowKey = K
-            NowKey = Val(Format(Now, "yyMMddhhmmss") & Now.Millisecond.ToString.PadLeft(3, "0"))
+            NowKey = Val(Format(Now, "yyMMddHHmmss") & Now.Millisecond.ToString.PadLeft(3, "0"))
         End While
 
         K = NowKey
