@@ -58,6 +58,7 @@ Module selriLixMod
          TPDataPath.Drive = ""
          TPDataPath.Root = ""
          TPDataPath.UNC = ""
+         regKey.Close()
          Return True
       End If
 
@@ -92,10 +93,11 @@ Module selriLixMod
             If path(i) = "" Then Continue For
             pathstr &= path(i)
             If pathstr <> "Software" Then
+               key1.Close()
                key1 = Registry.CurrentUser.OpenSubKey(pathstr, True)
                If key1 Is Nothing Then
                   key1 = Registry.CurrentUser.OpenSubKey(prevpath, True)
-                  key1.CreateSubKey(path(i))
+                  key1.CreateSubKey(path(i)).Close()
                End If
             End If
             prevpath = pathstr
@@ -142,6 +144,8 @@ Module selriLixMod
    End Function
 
    Public Function TPTrimNull(ByVal inStr As String) As String
+      Dim nullPos As Integer = inStr.IndexOf(vbNullChar)
+      If nullPos >= 0 Then inStr = inStr.Substring(0, nullPos)
       inStr = Trim(inStr)
       inStr = inStr.Replace(vbCrLf, "")
       inStr = inStr.Replace(vbCr, "")
@@ -561,6 +565,7 @@ Module selriLixMod
       tpAppPath.AppName = AssName.Name
       tpAppPath.AppVersion = AssName.Version.Major & "." & AssName.Version.Minor & AssName.Version.Revision & "  Build: " & AssName.Version.Build
       tpAppPath.Root = Path.GetDirectoryName(ownAssembly.Location)
+      Return True
 
    End Function
 
