@@ -129,9 +129,10 @@ Module tpUserDefExportMod
    End Function
 
    ''' <summary>
-   ''' Trims spaces at both ends, but removes line breaks anywhere in the string.
+   ''' Trims spaces at both ends, but removes line breaks and null characters anywhere in the string.
    ''' </summary>
    Public Function TPTrimNull(ByVal inStr As String) As String
+      inStr = inStr.Replace(vbNullChar, "")
       inStr = Trim(inStr)
       inStr = inStr.Replace(vbCrLf, "")
       inStr = inStr.Replace(vbCr, "")
@@ -176,6 +177,7 @@ Module tpUserDefExportMod
          TPDataPath.Drive = ""
          TPDataPath.Root = ""
          TPDataPath.UNC = ""
+         RegKey.Close()
          Return True
       End If
       RegKey.Close()
@@ -218,10 +220,12 @@ Module tpUserDefExportMod
                RegCurrentPath = RegCurrentPath & RegKeys(i)
                ' "Software" is never checked or created here.
                If RegCurrentPath <> "Software" Then
+                  If RegKey IsNot Nothing Then RegKey.Close()
                   RegKey = Registry.CurrentUser.OpenSubKey(RegCurrentPath, True)
                   If RegKey Is Nothing Then
                      RegKey = Registry.CurrentUser.OpenSubKey(RegPrevPath, True)
-                     RegKey.CreateSubKey(RegKeys(i))
+                     Dim NewKey As Microsoft.Win32.RegistryKey = RegKey.CreateSubKey(RegKeys(i))
+                     If NewKey IsNot Nothing Then NewKey.Close()
                   End If
                End If
                RegPrevPath = RegCurrentPath
@@ -245,6 +249,7 @@ Module tpUserDefExportMod
             AssemName.Version.Revision & "  Build: " & AssemName.Version.Build
       End With
       tpAppPath.Root = System.IO.Path.GetDirectoryName(Assem.Location)
+      Return True
 
    End Function
 
