@@ -28,7 +28,7 @@ Public Class WizTwo
     End Sub
 
     Private Sub WizDateTime_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        LblNow.Text = Format(Now(), "MMM d, yyyy h:mm:ss")
+        LblNow.Text = Format(Now(), "MMM d, yyyy h:mm:ss tt")
         g_QueryCanceLAutoPlay = RegisterWindowMessage("QueryCancelAutoPlay")
     End Sub
 
