@@ -2,6 +2,11 @@ Public Class DiaRename
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
+        If TxtStationName.Text.Contains("+") Then
+            MsgBox("Station names cannot contain the '+' character.", vbExclamation)
+            Exit Sub
+        End If
+
         tp2830(StnIndex).Name = TxtStationName.Text
 
         UpdateStationInfo(tp2830(StnIndex))
