@@ -48,6 +48,10 @@ Public Class WizOne
     End Sub
 
     Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        If TxtStationName.Text.Contains("+") OrElse TxtCompanyName.Text.Contains("+") Then
+            MsgBox("Station and company names cannot contain the '+' character.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         ' MaxLength caps typed input at 16 characters, and empty text is stored as is.
         tpTmpStation = TxtStationName.Text()
         tpTmpCompany = TxtCompanyName.Text()
