@@ -119,6 +119,64 @@ Public Class StationDataTests
     End Sub
 
     <Fact>
+    Public Sub ImportPunches_GoesOnPastAShortLineAndADeclinedFile_AndKeepsOrphansPerFile()
+        TestData.Reset()
+        AddProfile()
+        TestData.AddStation("Front Door      ", "2830-00001")
+        norviVexMod.tpSettings.DiscardOrphans = False
+        'File one: a punch, a cut-off line, an orphan, then a month-13 date where the user stops reading it.
+        Dim first As String = TestData.Usb & "X0000101.DAT"
+        Dim second As String = TestData.Usb & "X0000102.DAT"
+        File.WriteAllText(first, Header & "15011508300000012345AB" & vbCrLf & "1501151000000" & vbCrLf &
+                          "1501151000000000FFFFFF" & vbCrLf & "15131508300000012345AB" & vbCrLf & "95011512000000012345AB" & vbCrLf)
+        File.WriteAllText(second, Header & "95011517000000012345AB" & vbCrLf)
+        norviVexMod.Records = New String() {first, second}
+        Dim counts As String = ""
+        'Mono's message box gives its No button DialogResult Cancel.
+        Dim drv As New ModalDriver With {.MessageAnswer = DialogResult.Cancel}
+        drv.On("DiaImportPrompt", Sub(f) ModalDriver.Click(f, "BtnImport"))
+        drv.On("DiaFileStats", Sub(f) ModalDriver.Click(f, "BtnContinue"))
+        drv.On("DiaFileStats", Sub(f) ModalDriver.Click(f, "BtnContinue"))
+        drv.On("DiaImportSuccessful", Sub(f)
+                                          Dim d = CType(f, DiaImportSuccessful)
+                                          counts = d.lblTotalCount.Text & "/" & d.lblNewCount.Text & "/" & d.lblDupCount.Text & "/" & d.lblOrphanCount.Text
+                                          ModalDriver.Click(f, "OK_Button")
+                                      End Sub)
+        drv.Run(Sub() Call New DiaImportPrompt().ShowDialog())
+
+        Assert.StartsWith("Invalid Date entry in file", drv.Messages.Single())
+        Assert.Equal("5/2/0/1", counts)
+        Dim trans = TestData.Query("tpData.mdb", "SELECT * FROM tblTransactions WHERE ptrProfile = ? ORDER BY TransDate", 100.0)
+        Assert.Equal(2, trans.Rows.Count)
+        Assert.Equal(510, CInt(trans.Rows(1)("TransTotal")))
+        Dim orphans As String = File.ReadAllText(TestData.Root & "Extreme/Orphan Transactions/X0000101.DAT")
+        Assert.Contains("1501151000000" & vbCrLf, orphans)
+        Assert.Contains("1501151000000000FFFFFF", orphans)
+        Assert.False(File.Exists(TestData.Root & "Extreme/Orphan Transactions/X0000102.DAT"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportPrompt_EscapeImportsNothing()
+        TestData.Reset()
+        AddProfile()
+        TestData.AddStation("Front Door      ", "2830-00001")
+        Dim dataFile As String = TestData.Usb & "X0000101.DAT"
+        File.WriteAllText(dataFile, Header & "15011508300000012345AB" & vbCrLf)
+        norviVexMod.Records = New String() {dataFile}
+        Dim drv As New ModalDriver
+        drv.On("DiaImportPrompt", Sub(f)
+                                      f.GetType().GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                          Invoke(f, New Object() {Keys.Escape})
+                                  End Sub)
+        drv.On("DiaFileStats", Sub(f) ModalDriver.Click(f, "BtnContinue"))
+        drv.On("DiaImportSuccessful", Sub(f) ModalDriver.Click(f, "OK_Button"))
+        drv.Run(Sub() Call New DiaImportPrompt().ShowDialog())
+
+        Assert.True(File.Exists(dataFile))
+        Assert.Equal(0, TestData.Query("tpData.mdb", "SELECT * FROM tblTransactions WHERE ptrProfile = ?", 100.0).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub TransferAndEmail_MoveTheDataFilesToTheStore_AndMailThem()
         TestData.Reset()
         Dim store As String = norviVexMod.tpSettings.FileStorePath
