@@ -63,6 +63,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch ex As Exception
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.2))
@@ -87,6 +88,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch ex As Exception
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.3))
@@ -111,6 +113,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch ex As Exception
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.35))
@@ -136,6 +139,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch ex As Exception
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.4))
@@ -162,6 +166,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch ex As Exception
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.5))
@@ -360,6 +365,7 @@ Partial Public Class FrmMain
                 ' Close connection
                 cnDatabase.Close()
             Catch ex As Exception
+                If cnDatabase IsNot Nothing Then cnDatabase.Close()
             End Try
             ' Update the version 
             taSystem.SetDBVersion(New Decimal(4.75))
