@@ -252,6 +252,7 @@ Partial Public Class FrmMain
       ''''''''''''''''''''''''''''''''''''''''''
       Dim lastProListIdx As Double
 
+      If dgvProfileList.CurrentRow Is Nothing Then Exit Sub
       lastProListIdx = dgvProfileList.Item("ColidxProfile", dgvProfileList.CurrentRow.Index).Value
 
    End Sub
