@@ -120,8 +120,9 @@ Public Class DiaUserDefinedExport
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        fbdFileLocation.ShowDialog()
-        txtFileLocation.Text = fbdFileLocation.SelectedPath
+        If fbdFileLocation.ShowDialog() = DialogResult.OK Then
+            txtFileLocation.Text = fbdFileLocation.SelectedPath
+        End If
     End Sub
 
     ''' <summary>
