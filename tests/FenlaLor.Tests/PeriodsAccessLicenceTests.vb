@@ -187,4 +187,16 @@ Public Class PeriodsAccessLicenceTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub Extract_CopiesTheUsersAccessRightsIntoThePeriod()
+        For Each kind As String In New String() {"Company", "Department", "Location", "Shift"}
+            StartDriver.Sql(db, "INSERT INTO tblAccessRights" & kind & " VALUES (1, 1, 1, 0)")
+        Next
+        StartAndExtractLastWeek()
+        Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        For Each kind As String In New String() {"Company", "Department", "Location", "Shift"}
+            Assert.Equal(1L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblAccessRights" & kind)))
+        Next
+    End Sub
+
 End Class
