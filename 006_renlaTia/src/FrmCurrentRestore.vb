@@ -54,6 +54,7 @@ Public Class FrmCurrentRestore
             BackupLocKey = My.Computer.Registry.CurrentUser.OpenSubKey(BackupLocSubKey, True)
 
             tpGetBackupLocation = CStr(BackupLocKey.GetValue("Backup Location", ""))
+            BackupLocKey.Close()
 
             If tpGetBackupLocation <> "" Then
 
