@@ -20,7 +20,7 @@ Public Class FrmPastBackup
         Dim Dirs As String() = System.IO.Directory.GetDirectories(TPDataPath.Root)
 
         cboxCompanies.Items.Clear()
-        If Dirs.GetUpperBound(0) <> 0 Then
+        If Dirs.GetUpperBound(0) >= 0 Then
             Dim strCompany As String
             For intRow As Integer = 0 To Dirs.GetUpperBound(0)
 
@@ -30,7 +30,8 @@ Public Class FrmPastBackup
                     cboxCompanies.Items.Add(strCompany)
                 End If
             Next
-        Else
+        End If
+        If cboxCompanies.Items.Count = 0 Then
             ' A single blank entry keeps SelectedIndex = 0 valid, and tpDisplayTimePeriods treats
             ' a blank name as no company.
             cboxCompanies.Items.Add(" ")
@@ -69,15 +70,14 @@ Public Class FrmPastBackup
 
     Public Function tpDisplayBackedUpFiles()
         lstBackups.Items.Clear()
-        ' GetFiles sits outside the Try, so a missing or inaccessible backup folder raises to the
-        ' caller.
-        Dim Files As String() = Directory.GetFiles(lblBackupLoc.Text, "*.BAK")
+        Dim Files As String()
         Dim strFileName As String
         Dim strBackupDate As String
 
-        ' Any failure after the listing is swallowed, leaving the list as filled so far and the
-        ' date label unchanged.
+        ' Any failure, including a missing or inaccessible backup folder, is swallowed, leaving
+        ' the list as filled so far and the date label unchanged.
         Try
+            Files = Directory.GetFiles(lblBackupLoc.Text, "*.BAK")
 
             If Files.Count > 0 Then
                 lstBackups.Visible = True
@@ -217,6 +217,7 @@ Public Class FrmPastBackup
                 ' case returns an empty string.
                 BackupLoc = .GetValue("Backup Location", "")
             End With
+            key.Close()
         Catch
             BackupLoc = ""
         End Try
@@ -355,6 +356,7 @@ Public Class FrmPastBackup
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKey, True)
         ' Saving the folder here lets tpGetBackupLocation return it on the next load.
         key.SetValue("Backup Location", lblBackupLoc.Text)
+        key.Close()
     End Sub
 
     Private Sub lstBackups_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstBackups.MouseDown
