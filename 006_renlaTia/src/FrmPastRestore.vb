@@ -138,11 +138,9 @@ Public Class FrmPastRestore
         Dim fileName As String
         Dim backuplocation As String
 
-        ' This call is outside the Try, so a missing or unreadable backup folder throws to the
-        ' caller.
-        files = IO.Directory.GetFiles(lblBackupLoc.Text, "*.BAK")  'was .SET
-
         Try
+            ' A missing or unreadable backup folder leaves the list empty.
+            files = IO.Directory.GetFiles(lblBackupLoc.Text, "*.BAK")  'was .SET
 
             ' With no .BAK files the list stays empty and the date label keeps its previous text.
             If files.Count > 0 Then
@@ -223,5 +221,6 @@ Public Class FrmPastRestore
         key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(keypath, True)
 
         key.SetValue("Backup Location", lblBackupLoc.Text)
+        key.Close()
     End Sub
 End Class
