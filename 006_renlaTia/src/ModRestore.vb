@@ -80,12 +80,13 @@ Public Module ModRestore
     End Function
 
     ''' <summary>
-    ''' Trim removes only spaces, so line breaks are removed afterwards wherever they occur. "abc
-    ''' \r\n" becomes "abc " because the trailing space sits before the break. Nothing becomes an
-    ''' empty string.
+    ''' Trim removes only spaces, so null characters and line breaks are removed afterwards
+    ''' wherever they occur. "abc \r\n" becomes "abc " because the trailing space sits before the
+    ''' break. Nothing becomes an empty string.
     ''' </summary>
     Public Function TPTrimNull(InStr As String) As String
         InStr = Trim(InStr)
+        InStr = InStr.Replace(vbNullChar, "")
         InStr = InStr.Replace(vbNewLine, "")
         InStr = InStr.Replace(vbCr, "")
         InStr = InStr.Replace(vbLf, "")
