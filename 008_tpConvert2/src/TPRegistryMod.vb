@@ -200,7 +200,7 @@ Module TPRegistryMod
                                         RootUNCLen)
 
         tmpUNC = Trim$(tmpUNC)
-        tmpUNC = tpTrimNull(tmpUNC)
+        tmpUNC = tpTrimNull(tmpUNC.Replace(vbNullChar, ""))
         TPDataPath.UNC = tmpUNC
         TPDataPath.Database = TPDataPath.Root & "tpData.mdb"
         Return True
