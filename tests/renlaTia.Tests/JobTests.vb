@@ -151,4 +151,45 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BackupForms_WithTheStoredBackupFolderGone_OpenWithAnEmptyList()
+        Using p As New ProgramDriver()
+            ProgramDriver.BackupLocation = p.Root & "Removed backups"
+            Dim counts As New List(Of Integer)
+            p.StartLoggedIn()
+            p.OnForm(Of FrmDeleteBackups)(Sub(f)
+                                              counts.Add(ProgramDriver.Find(Of ListBox)(f, "lstBackups").Items.Count)
+                                              ProgramDriver.Find(Of Button)(f, "btnClose").PerformClick()
+                                          End Sub)
+            p.ClickMain("btnCurrentDelete")
+            p.OnForm(Of FrmCurrentRestore)(Sub(f)
+                                               counts.Add(ProgramDriver.Find(Of ListBox)(f, "lstBackups").Items.Count)
+                                               ProgramDriver.Find(Of Button)(f, "Cancel_Button").PerformClick()
+                                           End Sub)
+            p.ClickMain("btnRestoreCurrent")
+
+            Assert.Equal({0, 0}, counts.ToArray())
+            Assert.Empty(p.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteExtractedTimePeriod_WithTheOnlyFolderBeingOneCompany_ListsItsPeriods()
+        Using p As New ProgramDriver()
+            Directory.CreateDirectory(p.Root & "Acme/2024-01-15")
+            Dim periods As New List(Of String)
+            p.StartLoggedIn()
+            p.OnForm(Of FrmDeletePast)(Sub(f)
+                                           periods.Add(ProgramDriver.Find(Of ComboBox)(f, "cboxCompanies").Text)
+                                           For Each item As Object In ProgramDriver.Find(Of ListBox)(f, "lstTimePeriods").Items
+                                               periods.Add(CStr(item))
+                                           Next
+                                           ProgramDriver.Find(Of Button)(f, "btnClose").PerformClick()
+                                       End Sub)
+            p.ClickMain("btnPastDelete")
+
+            Assert.Equal({"Acme", "2024-01-15"}, periods.ToArray())
+        End Using
+    End Sub
+
 End Class
