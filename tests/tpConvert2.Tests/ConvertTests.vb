@@ -47,6 +47,12 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Public Sub Convert_StoresTheDefaultNoOvertimeLimitsInMinutes()
+        ' Rate 2 from 12 a day and 60 a week, rate 3 from 8 a day and 60 a week, like the converted policies.
+        Assert.Equal({"720|3600|480|3600"}, run.Column("TPData.mdb", "SELECT CAST(Rate2DayHours AS INTEGER) || '|' || CAST(Rate2WeekHours AS INTEGER) || '|' || CAST(Rate3DayHours AS INTEGER) || '|' || CAST(Rate3WeekHours AS INTEGER) FROM tblOvertime WHERE NameOvertime = 'No Overtime'"))
+    End Sub
+
+    <Fact>
     Public Sub CopyHardwareSetup_WritesTheOldNetworkRowsIntoTpNetwork()
         Assert.DoesNotContain("Error copying data", run.Output)
         Const db As String = "tpNetwork.mdb"
