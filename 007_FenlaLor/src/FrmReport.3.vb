@@ -110,9 +110,9 @@ Partial Public Class FrmReport
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
-                ' The pay period formula is wrapped in parentheses so an Or inside it cannot bind
-                ' to the name terms across the And.
-                SelectionString = SelectionString & " AND " & "(" & SelectString2 & ")"
+                ' The name terms and the pay period formula are each wrapped in parentheses, so
+                ' the And applies to every name and not only to the last one.
+                SelectionString = "(" & SelectionString & ") AND " & "(" & SelectString2 & ")"
             End If
 
         End If
@@ -284,7 +284,7 @@ Partial Public Class FrmReport
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
-                SelectionString = SelectionString & " AND " & "(" & SelectString2 & ")"
+                SelectionString = "(" & SelectionString & ") AND " & "(" & SelectString2 & ")"
             End If
 
         End If
