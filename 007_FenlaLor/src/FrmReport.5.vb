@@ -101,7 +101,7 @@ Partial Public Class FrmReport
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
-                SelectionString = SelectionString + " AND (" + SelectString2 + ")"
+                SelectionString = "(" + SelectionString + ") AND (" + SelectString2 + ")"
             End If
         End If
 
@@ -260,7 +260,7 @@ Partial Public Class FrmReport
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
-                SelectionString = SelectionString + " AND (" + SelectString2 + ")"
+                SelectionString = "(" + SelectionString + ") AND (" + SelectString2 + ")"
             End If
         End If
 
@@ -411,7 +411,7 @@ Partial Public Class FrmReport
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
-                SelectionString = SelectionString + " AND (" + SelectString2 + ")"
+                SelectionString = "(" + SelectionString + ") AND (" + SelectString2 + ")"
             End If
         End If
 
