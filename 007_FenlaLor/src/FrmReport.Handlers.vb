@@ -283,7 +283,7 @@ Partial Public Class FrmReport
             If SelectionString = "" Then
                 SelectionString = SelectString2
             Else
-                SelectionString = SelectionString + " AND (" + SelectString2 + ")"
+                SelectionString = "(" + SelectionString + ") AND (" + SelectString2 + ")"
             End If
         End If
 
