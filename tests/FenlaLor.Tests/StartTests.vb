@@ -117,4 +117,29 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub WizardMonthly_DaysKeptOrPickedAreStored()
+        Using drv As New StartDriver
+            drv.MakeDataFolder()
+            Dim db As String = drv.Root & "tpData.mdb"
+            drv.UseDatabase(db)
+            Dim days As String = "SELECT DayFirst || ',' || DayLast FROM tblCompany WHERE idxCompany = 1"
+            StartDriver.Sql(db, "UPDATE tblCompany SET PayCycle = 'Semi-Monthly', DayFirst = 24, DayLast = 26 WHERE idxCompany = 1")
+
+            ' The stored days, shown again and kept.
+            drv.OnForm(Of WizMonthly)(Sub(f) StartDriver.Find(Of Button)(f, "btnNext").PerformClick())
+            drv.Run(Sub() Call New WizMonthly().ShowDialog())
+            Assert.Equal("24,26", CStr(StartDriver.Sql(db, days)))
+
+            ' The 18th and the 25th picked from the lists.
+            drv.OnForm(Of WizMonthly)(Sub(f)
+                                          StartDriver.Find(Of ComboBox)(f, "cboxFirst").SelectedIndex = 17
+                                          StartDriver.Find(Of ComboBox)(f, "cboxSecond").SelectedIndex = 24
+                                          StartDriver.Find(Of Button)(f, "btnNext").PerformClick()
+                                      End Sub)
+            drv.Run(Sub() Call New WizMonthly().ShowDialog())
+            Assert.Equal("18,25", CStr(StartDriver.Sql(db, days)))
+        End Using
+    End Sub
+
 End Class
