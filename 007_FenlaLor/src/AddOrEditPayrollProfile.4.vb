@@ -154,11 +154,11 @@ Partial Public Class AddOrEditPayrollProfile
         Dim J As Integer
         Dim guess As Integer = 0
         J = 0
-        ' Leading entries of -1 are skipped before counting. If the scan reaches
-        ' upperBoundAllProfileNames first, 0 is suggested.
+        ' Leading entries of -1 are skipped before counting. If every entry is -1, 0 is
+        ' suggested.
         While allUserIDs(J) = -1
             J += 1
-            If J = upperBoundAllProfileNames Then Return 0
+            If J > upperBoundAllProfileNames Then Return 0
         End While
 
         ' Walks the IDs while they run 0, 1, 2, … and returns the first number missing from that
@@ -167,9 +167,8 @@ Partial Public Class AddOrEditPayrollProfile
         While allUserIDs(J) = guess
             J += 1
             guess += 1
-            ' On reaching the bound, guess is incremented once more past the last matched value.
-            If J = upperBoundAllProfileNames Then
-                guess += 1
+            ' Past the last entry every ID matched, so guess is the next one after them.
+            If J > upperBoundAllProfileNames Then
                 Exit While
             End If
         End While
