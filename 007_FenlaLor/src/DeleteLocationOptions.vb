@@ -17,6 +17,8 @@ Public Class DeleteLocationOptions
         For Each i In Me.bsTblProfile
             Me.taTblProfile.UpdateLocation(1, i("idxProfile"))
         Next
+        ' The access rights to this location go either way.
+        Me.taTblAccessRightsLocation.DeleteByLocation(Me.idx)
         ' Rows are only deleted when no transaction refers to this location; otherwise it is
         ' flagged deleted and renamed so transactions keep their reference.
         If Me.taTblTransactions.GetCountLocation(Me.idx) = 0 Then
@@ -24,7 +26,6 @@ Public Class DeleteLocationOptions
         Else
             Me.taTblLocation.SetDeletedStatus(Me.idx)
             Me.taTblLocation.AppendStarToName(Me.idx)
-            Me.taTblAccessRightsLocation.DeleteByLocation(Me.idx)
         End If
 
         Me.Close()
