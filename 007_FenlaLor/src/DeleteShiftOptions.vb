@@ -31,15 +31,15 @@ Public Class DeleteShiftOptions
 
         Dim CountTrans As Integer = 0
         CountTrans = taTblTransactions.GetCountShift(idx)
+        ' The access rights to this shift go either way.
+        taTblAccessRightsShift.DeleteByShift(idx)
         ' Delete the shift only when no transaction uses it; otherwise keep the row so
-        ' transactions still point to it, and flag it deleted, star its name and drop its access
-        ' rights.
+        ' transactions still point to it, and flag it deleted and star its name.
         If CountTrans = 0 Then
             taTblShift.DeleteShift(idx)
         Else
             taTblShift.SetDeletedStatus(idx)
             taTblShift.AppendStarToName(idx)
-            taTblAccessRightsShift.DeleteByShift(idx)
         End If
         Me.Close()
 
