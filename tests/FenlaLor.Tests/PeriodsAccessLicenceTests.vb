@@ -199,4 +199,40 @@ Public Class PeriodsAccessLicenceTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub UserEditor_SavesEachRowsRightAndAnEditWithoutRights()
+        StartDriver.Sql(db, "INSERT INTO tblCompany SELECT 2, 'Branch', PayCycle, WeekDefinition, DayFirst, DayLast, TimePeriod, Address, Phone, Fax, TaxID, FedID, StateID, SICCode, InBuffer, OutBuffer, RoundingType, RoundingMinutes, SortPriority, Deleted FROM tblCompany")
+        Dim cellClick As Reflection.MethodInfo = GetType(AddOrEditUser).GetMethod("dgvRights_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' Both companies chosen: company 1 may be edited, company 2 only viewed (its View cell clicked).
+        drv.OnForm(Of AddOrEditUser)(Sub(f)
+                                         StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = "clerk"
+                                         StartDriver.Find(Of TextBox)(f, "txtPassword").Text = "pw"
+                                         StartDriver.Find(Of RadioButton)(f, "rbCompany").Checked = True
+                                         Dim rights As DataGridView = StartDriver.Find(Of DataGridView)(f, "dgvRights")
+                                         For r As Integer = 0 To rights.Rows.Count - 1
+                                             cellClick.Invoke(f, New Object() {rights, New DataGridViewCellEventArgs(0, r)})
+                                             If CInt(rights("ColIdx", r).Value) = 2 Then cellClick.Invoke(f, New Object() {rights, New DataGridViewCellEventArgs(3, r)})
+                                         Next
+                                         StartDriver.Find(Of Button)(f, "btnQuitSave").PerformClick()
+                                     End Sub)
+        drv.Run(Sub() Call New AddOrEditUser(0, New String() {"Administrator"}).ShowDialog())
+        Assert.Equal(1L, CLng(StartDriver.Sql(db, "SELECT COUNT(*) FROM tblAccessRightsCompany WHERE ptrCompany = 1 AND EditEnable <> 0")))
+        Assert.Equal(1L, CLng(StartDriver.Sql(db, "SELECT COUNT(*) FROM tblAccessRightsCompany WHERE ptrCompany = 2 AND EditEnable = 0")))
+
+        ' A user with no access chosen: a later change of the password is saved.
+        drv.OnForm(Of AddOrEditUser)(Sub(f)
+                                         StartDriver.Find(Of TextBox)(f, "txtLoginName").Text = "guest"
+                                         StartDriver.Find(Of TextBox)(f, "txtPassword").Text = "pw"
+                                         StartDriver.Find(Of Button)(f, "btnQuitSave").PerformClick()
+                                     End Sub)
+        drv.Run(Sub() Call New AddOrEditUser(0, New String() {"Administrator", "clerk"}).ShowDialog())
+        Dim guest As Double = CDbl(StartDriver.Sql(db, "SELECT idxAccessUser FROM tblAccessUsers WHERE LoginName = 'guest'"))
+        drv.OnForm(Of AddOrEditUser)(Sub(f)
+                                         StartDriver.Find(Of TextBox)(f, "txtPassword").Text = "pw2"
+                                         StartDriver.Find(Of Button)(f, "btnQuitSave").PerformClick()
+                                     End Sub)
+        drv.Run(Sub() Call New AddOrEditUser(guest, New String() {"Administrator", "clerk", "guest"}).ShowDialog())
+        Assert.Equal("pw2", CStr(StartDriver.Sql(db, "SELECT Password FROM tblAccessUsers WHERE LoginName = 'guest'")))
+    End Sub
+
 End Class
