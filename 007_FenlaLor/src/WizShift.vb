@@ -99,15 +99,15 @@ Public Class WizShift
 
         CountTransactions = 0
 
-        ' Shifts with recorded punches are only marked deleted and starred, and their access
-        ' rights are removed. These queries go straight to the database, so the list is refilled
-        ' afterwards to show the change.
+        ' The access rights to this shift go either way.
+        taAccessRightsShift.DeleteByShift(idxShift)
+        ' Shifts with recorded punches are only marked deleted and starred. These queries go
+        ' straight to the database, so the list is refilled afterwards to show the change.
         If Not taTransaction.GetCountShift(bsShift.Current("idxShift")) = CountTransactions Then
 
 
             taShift.SetDeletedStatus(idxShift)
             taShift.AppendStarToName(idxShift)
-            taAccessRightsShift.DeleteByShift(idxShift)
         Else
 
             ' The row is found by list position, which matches DSSetup.tblShift only while bsShift
