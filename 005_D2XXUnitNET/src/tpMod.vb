@@ -967,6 +967,9 @@ Public Module tpMod
                         Next
 
                         If allWorked = True Then
+                            row2.Item("OT1") = 0
+                            row2.Item("OT2") = 0
+                            row2.Item("OT3") = 0
                             regtot = row2.Item("DailyTotal")
                             If regtot > OT36Hrs Then '3
                                 row2.Item("OT3") = regtot - OT36Hrs
@@ -1048,6 +1051,9 @@ Public Module tpMod
                     Next
 
                     If allWorked = True Then
+                        row1.Item("OT1") = 0
+                        row1.Item("OT2") = 0
+                        row1.Item("OT3") = 0
                         regtot = row1.Item("DailyTotal")
 
                         'Calculate the OT
@@ -1077,6 +1083,9 @@ Public Module tpMod
                     Next
 
                     If allWorked = True Then
+                        row2.Item("OT1") = 0
+                        row2.Item("OT2") = 0
+                        row2.Item("OT3") = 0
                         regtot = row2.Item("DailyTotal")
 
                         If regtot > OT36Hrs Then
@@ -1248,6 +1257,9 @@ Public Module tpMod
 
                     If allWorked = True Then
                         regtot = row1.Item("DailyTotal")
+                        row1.Item("OT1") = 0
+                        row1.Item("OT2") = 0
+                        row1.Item("OT3") = 0
                         OT17Hrs = 7 * 24 * 60
                         If rowOT.Item("Rate17thDayEnable") Then
                             OT17Hrs = rowOT.Item("Rate17thDayHours")
