@@ -265,6 +265,7 @@ ButtonStep:
         TPDataPath.Drive = TPDataPath.Drive.Replace("\", "")
         Dim result As Integer = WNetGetConnection(TPDataPath.Drive, UNCPath, Length)
         UNCPath = Trim(UNCPath)
+        If UNCPath.IndexOf(Chr(0)) >= 0 Then UNCPath = UNCPath.Substring(0, UNCPath.IndexOf(Chr(0)))
         UNCPath = TPTrimNull(UNCPath)
         TPDataPath.UNC = UNCPath
 
