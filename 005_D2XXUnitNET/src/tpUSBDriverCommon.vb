@@ -173,7 +173,7 @@ Module tpUSBDriverCommon
 
         Try
 
-            Dim Reader As New IO.StreamReader(FileName, System.Text.Encoding.UTF7)
+            Dim Reader As New IO.StreamReader(FileName, System.Text.Encoding.Default)
             Msg = Reader.ReadToEnd
             Reader.Close()
             ' The file holds fixed 32-character records, each two 16-character display lines.
@@ -225,7 +225,7 @@ Module tpUSBDriverCommon
 
         Try
 
-            Dim Reader As New IO.StreamReader(FileName, System.Text.Encoding.UTF7)
+            Dim Reader As New IO.StreamReader(FileName, System.Text.Encoding.Default)
             Msg = Reader.ReadToEnd
             Reader.Close()
             ' Msg_Ptr counts the messages already shown, so the record on screen is Msg_Ptr - 1.
@@ -243,7 +243,7 @@ Module tpUSBDriverCommon
                     StnInfo.Msg_Ptr -= 1
                 End If
                 FileName = tpDataPath.Root & "\Messages\" & StnInfo.EmpRec.ID & ".MSG"
-                Dim Reader2 As New IO.StreamReader(FileName, System.Text.Encoding.UTF7)
+                Dim Reader2 As New IO.StreamReader(FileName, System.Text.Encoding.Default)
                 Msg = Reader2.ReadToEnd
                 Reader2.Close()
                 If Msg.Length \ 32 > StnInfo.Msg_Ptr Then
@@ -469,7 +469,7 @@ Module tpUSBDriverCommon
         ' then deleted, so only one badge is captured, and the badge ID is written to iButton.int.
         ' The function returns before any profile lookup, so no transaction is prepared.
         If IO.File.Exists(tpDataPath.Root & "iBRegister.int") Then
-            R = New IO.StreamReader(tpDataPath.Root & "iBRegister.int", System.Text.Encoding.UTF7)
+            R = New IO.StreamReader(tpDataPath.Root & "iBRegister.int", System.Text.Encoding.UTF8)
             S = R.ReadToEnd
             Arr = S.Split(Chr(10))
             Status = " Registered To: "
