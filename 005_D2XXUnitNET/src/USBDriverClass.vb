@@ -467,8 +467,12 @@ Public Class USBDriverClass
 
             If DebugOn Then
                 ' Written directly rather than through DisplayDebug, so the 100-packet clear does
-                ' not apply and it runs on the caller's thread.
-                TxtUSBDebug.Text = TxtUSBDebug.Text & vbCrLf & "TX:    " & CmdText & vbTab & HexString(CheckString)
+                ' not apply; a call from the receive thread is passed to the UI thread.
+                If TxtUSBDebug.InvokeRequired Then
+                    TxtUSBDebug.BeginInvoke(New Action(Of String)(AddressOf TxtUSBDebug.AppendText), vbCrLf & "TX:    " & CmdText & vbTab & HexString(CheckString))
+                Else
+                    TxtUSBDebug.Text = TxtUSBDebug.Text & vbCrLf & "TX:    " & CmdText & vbTab & HexString(CheckString)
+                End If
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
