@@ -93,4 +93,17 @@ Public Class PinStartupDataLocationTests
             Assert.Equal("2800-12345 3 4 False", shown)
         End Using
     End Sub
+
+    ''' <summary>The PIN answer carries its action and time-out bytes in the order of every other display packet.</summary>
+    <Fact>
+    Public Sub PinAnswerSendsActionBeforeTimeOut()
+        Using h As New DriverHarness
+            h.Start()
+            tpCommonMod.tpStnOpt(0).PIN = True
+            h.SendAndWaitDisplay(&H3, Ascii(DriverHarness.UserID))
+            h.SendAndWaitDisplay(&H4, Ascii("1234"))
+            Dim d() As Byte = DriverHarness.Frames().Last(Function(f) f.Cmd = &H2).Data
+            Assert.Equal({1, 5}, {CInt(d(32)), CInt(d(33))})
+        End Using
+    End Sub
 End Class

@@ -98,4 +98,57 @@ Public Class RuleTests
             Assert.False(f.tpGetSystemInformation())
         End Using
     End Sub
+
+    ''' <summary>A day that crosses both thresholds keeps its minutes below the first one as regular time.</summary>
+    <Fact>
+    Public Sub OvertimeSplitKeepsRegularMinutesBelowTheFirstThreshold()
+        Dim regTotal As Integer = 2000, regTime As Integer = 1200
+        Dim ot1Total, ot2Total, ot3Total, ot1, ot2, ot3 As Integer
+        tpMod.calcOT123(regTotal, ot1Total, ot2Total, ot3Total, regTime, ot1, ot2, ot3, 2400, 3000, 3600)
+        Assert.Equal({400, 600, 200, 0}, {regTime, ot1, ot2, ot3})
+    End Sub
+
+    ''' <summary>
+    ''' A 10-hour Sunday under an 8-hour Sunday overtime rule: the 2 hours of overtime reach the
+    ''' profile's totals row and the week's totals on its last row.
+    ''' </summary>
+    <Fact>
+    Public Sub SundayOvertimeIsCountedInTheTotals()
+        Dim dir As String = DriverHarness.MakeDataFolder(True, False)
+        DriverHarness.Execute(dir, "UPDATE tblOvertime SET Rate1SunEnable = ?, Rate1SunHours = ? WHERE idxOvertime = ?", True, 480, 1.0)
+        Dim n As Integer = 0
+        For Each p As Object() In {New Object() {1, #1/7/2024 8:00:00 AM#}, New Object() {0, #1/7/2024 6:00:00 PM#}}
+            n += 1
+            DriverHarness.Execute(dir, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, TimeAmount, Deleted, NotCurrent, Ignore, " &
+                                  "ptrCompany, ptrShift, ptrDepartment, ptrLocation) VALUES (?, ?, ?, ?, ?, 1, 0, 0, 0, 0, 1, 1, 1, 1)", CDbl(n), DriverHarness.ProfileIdx, p(0), p(1), p(1))
+        Next
+        Dim settings As D2XXUnit_NET.My.MySettings = D2XXUnit_NET.My.MySettings.Default
+        Dim saved As String = CStr(settings("tpDataConnectionString"))
+        settings("tpDataConnectionString") = DriverHarness.ConnectionString(dir, "tpData.mdb")
+        Try
+            Assert.True(tpMod.tpCalcProfile(DriverHarness.ProfileIdx))
+        Finally
+            settings("tpDataConnectionString") = saved
+        End Try
+        Using cn As New System.Data.OleDb.OleDbConnection(DriverHarness.ConnectionString(dir, "tpData.mdb"))
+            cn.Open()
+            Dim totals As New DataTable
+            totals.Load(New System.Data.OleDb.OleDbCommand("SELECT RegularTotal, OT1 FROM tblTotals", cn).ExecuteReader())
+            Assert.Equal({480, 120}, {CInt(totals.Rows(0)(0)), CInt(totals.Rows(0)(1))})
+            Dim week As New DataTable
+            week.Load(New System.Data.OleDb.OleDbCommand("SELECT RegularTotal, OT1Total FROM tblTransactions WHERE idxTransaction = 2", cn).ExecuteReader())
+            Assert.Equal({480, 120}, {CInt(week.Rows(0)(0)), CInt(week.Rows(0)(1))})
+        End Using
+    End Sub
+
+    ''' <summary>A record number past the end of the hours file gives an empty record instead of hanging.</summary>
+    <Fact>
+    Public Sub AccumulatedHoursPastTheEndOfTheFileReturns()
+        Dim f As String = System.IO.Path.GetTempFileName()
+        System.IO.File.WriteAllBytes(f, New Byte() {48, 49, 48, 55, 50, 52, 48, 56, 48, 48, 44, 1, 48, 73})
+        Dim read As Threading.Tasks.Task(Of tpCommonMod.Acc_Mins_Rec) = Threading.Tasks.Task.Run(Function() tpASCIIFileMod.tpGetAccumulatedHours(f, 5))
+        Assert.True(read.Wait(5000))
+        Assert.Equal(0, CInt(read.Result.Acc_Mins))
+        Assert.Equal(300, CInt(tpASCIIFileMod.tpGetAccumulatedHours(f, 2).Acc_Mins))
+    End Sub
 End Class
