@@ -57,7 +57,7 @@ Public Class DeviceImportTests
     Private Sub AddVetroStation()
         Directory.CreateDirectory(Drive)
         Environment.SetEnvironmentVariable("ZALVAREX_USB_DRIVE", Drive)
-        ' tbl4520 as the program's tpNetwork upgrade (FrmMain.4.vb) creates it.
+        ' tbl4520 as the program's tpNetwork upgrade (FrmMain.MenuAccess.vb) creates it.
         Sql("tpNetwork.mdb", "CREATE TABLE tbl4520 ([PKey] INTEGER PRIMARY KEY, [LogicalName] TEXT, [SerialNumber] TEXT, [CompanyName] TEXT, [MfgDateTime] TEXT, [FirmwareVersion] TEXT, [LastImportDateTime] TEXT, " &
                              "[IPAddress] TEXT, [SubnetMask] TEXT, [MACaddress] TEXT, [Password] TEXT, [Ethernet_Enabled] BOOLEAN, [Gateway] TEXT, [DHCP_Enabled] BOOLEAN, [Sync_Enabled] BOOLEAN, [Sync_Interval] INTEGER)")
         Sql("tpNetwork.mdb", "INSERT INTO tbl4520 (PKey, SerialNumber, LogicalName) VALUES (1, '4520-123456', 'Front Door')")

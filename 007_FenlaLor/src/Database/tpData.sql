@@ -1,7 +1,7 @@
 -- Template of tpData.mdb, the main database (copied to <data folder>\tpData.mdb by ZalvaRex Central).
 -- Built into <output>\Database\tpData.mdb with sqlite3 by stubs/JetOleDb/templates.targets; read through the
 -- Jet OLE DB stand-in (stubs/JetOleDb). Tables and columns: the typed DataSets of 007/008 and the schema
--- upgrade DDL in FrmMain.5.vb (tblSystem.DBVersion 4.75, so no upgrade step runs on a new copy).
+-- upgrade DDL in FrmMain.DatabaseUpgrade.vb (tblSystem.DBVersion 4.75, so no upgrade step runs on a new copy).
 -- Types are Jet type names; dates are stored as text yyyy-MM-dd HH:mm:ss, Yes/No as 1/0.
 
 CREATE TABLE [tblSystem] (

@@ -1,7 +1,7 @@
 -- Template of tpNetwork.mdb, the hardware setup database (copied to <data folder>\tpNetwork.mdb).
 -- Built into <output>\Database\tpNetwork.mdb with sqlite3 by stubs/JetOleDb/templates.targets.
 -- Tables and columns: the typed DataSet dstpNetwork (008) and dsNetwork (005). tblSys.DatabaseVersion is
--- 4.0, so the upgrade code (007 FrmMain.4.vb UpdatetpNetworkDatabase, 004 Main.vb) creates tbl4520 and
+-- 4.0, so the upgrade code (007 FrmMain.MenuAccess.vb UpdatetpNetworkDatabase, 004 Main.vb) creates tbl4520 and
 -- tblPhone and their later columns itself.
 
 CREATE TABLE [tbl2634] (
