@@ -15,7 +15,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub Job1_StartUpgradesTheSchemaAndSetsUpThisStation()
+    Public Sub StartUpgradesTheSchemaAndSetsUpThisStation()
         Using h As New DriverHarness
             h.Start()
             Assert.Equal(4.3, CDbl(Scalar("tpData.mdb", "SELECT DBVersion FROM tblSystem")), 3)
@@ -37,7 +37,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub Job2_IdentifiesTheTerminalAndSendsItTheTime()
+    Public Sub IdentifiesTheTerminalAndSendsItTheTime()
         Using h As New DriverHarness
             DriverHarness.Execute(DriverHarness.Root, "tpNetwork.mdb", "UPDATE tbl2800 SET SerialNumber = 0, VersionNumber = '0'", New Object() {})
             h.Start()
@@ -58,7 +58,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PunchesByiButtonAndKeypadAreRecordedAndTotalled()
+    Public Sub PunchesByiButtonAndKeypadAreRecordedAndTotalled()
         Using h As New DriverHarness
             h.Start()
             Dim before As Integer = CInt(Scalar("tpData.mdb", "SELECT COUNT(*) FROM tblTransactions WHERE ptrProfile = ?", DriverHarness.ProfileIdx))
@@ -94,7 +94,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job4_RegistersAnIButtonFor007()
+    Public Sub RegistersAnIButtonFor007()
         Using h As New DriverHarness
             h.Start()
             Dim before As Integer = CInt(Scalar("tpData.mdb", "SELECT COUNT(*) FROM tblTransactions"))
@@ -111,7 +111,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job5_StationProperties()
+    Public Sub StationProperties()
         Using h As New DriverHarness
             h.Start()
             ' Station Properties: new name and language saved to tbl2800; the language is written to the
@@ -133,7 +133,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job5_DebugViewStartupTrayAboutAndClose()
+    Public Sub DebugViewStartupTrayAboutAndClose()
         Using h As New DriverHarness
             h.Start()
             ' Debug view on: the packets are shown in hex.
