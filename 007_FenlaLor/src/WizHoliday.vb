@@ -102,7 +102,7 @@ Public Class WizHoliday
             sPath = tpAppPath.Root & "\Help-Retail\Definitions\holidays.htm"
         End If
 
-        'Ticket #49271: Launch the file using System.Diagnostics.Process.Start so that the OS decides which program will open it.
+        'Launch the file using System.Diagnostics.Process.Start so that the OS decides which program will open it.
         Try
             System.Diagnostics.Process.Start("xdg-open", """" & sPath.Replace("\", "/") & """")
         Catch
