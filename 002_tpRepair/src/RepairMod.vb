@@ -100,8 +100,6 @@ ByRef cbRemoteName As Integer) As Integer
 
         'TRIM BUFFER
         dsn = Trim$(dsn)
-        Dim nulPos As Integer = dsn.IndexOf(Chr(0))
-        If nulPos >= 0 Then dsn = dsn.Substring(0, nulPos)
         dsn = TPTrimNull(dsn)
 
         TPDataPath.UNC = dsn
@@ -184,9 +182,11 @@ ByRef cbRemoteName As Integer) As Integer
     End Function
 
     ''' <summary>
-    ''' Trims outer spaces, then removes CR and LF wherever they occur.
+    ''' Cuts at the first null, trims outer spaces, then removes CR and LF wherever they occur.
     ''' </summary>
     Function TPTrimNull(ByVal inStr As String) As String
+        Dim nulPos As Integer = inStr.IndexOf(Chr(0))
+        If nulPos >= 0 Then inStr = inStr.Substring(0, nulPos)
         inStr = Trim$(inStr)
         inStr = inStr.Replace(Chr(13) & Chr(10), "")
         inStr = inStr.Replace(Chr(13), "")

@@ -265,7 +265,6 @@ ButtonStep:
         TPDataPath.Drive = TPDataPath.Drive.Replace("\", "")
         Dim result As Integer = WNetGetConnection(TPDataPath.Drive, UNCPath, Length)
         UNCPath = Trim(UNCPath)
-        If UNCPath.IndexOf(Chr(0)) >= 0 Then UNCPath = UNCPath.Substring(0, UNCPath.IndexOf(Chr(0)))
         UNCPath = TPTrimNull(UNCPath)
         TPDataPath.UNC = UNCPath
 
@@ -314,6 +313,7 @@ ButtonStep:
     End Function
 
     Function TPTrimNull(ByVal inStr As String) As String
+        If inStr.IndexOf(Chr(0)) >= 0 Then inStr = inStr.Substring(0, inStr.IndexOf(Chr(0)))
         inStr = Trim(inStr)
         inStr = inStr.Replace(vbCrLf, "")
         inStr = inStr.Replace(vbCr, "")

@@ -574,7 +574,6 @@ Public Module tpCommonMod
 		' update it.
 		Dim Res As Integer = WNetGetConnection(tpDataPath.Drive, UNC, LENGTH)
 		UNC = Trim(UNC)
-		If UNC.IndexOf(Chr(0)) >= 0 Then UNC = UNC.Substring(0, UNC.IndexOf(Chr(0)))
 		UNC = tpUSBDriverCommon.TPTrimNull(UNC)
 		tpDataPath.UNC = UNC
 

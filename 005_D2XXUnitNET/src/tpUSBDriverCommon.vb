@@ -1608,6 +1608,7 @@ Module tpUSBDriverCommon
     ''' </summary>
     Public Function TPTrimNull(ByVal inStr As String) As String
         'strips the nulls and vbcrlf from incoming GPO values
+        If inStr.IndexOf(Chr(0)) >= 0 Then inStr = inStr.Substring(0, inStr.IndexOf(Chr(0)))
         inStr = Trim(inStr)
         inStr = inStr.Replace(vbCrLf, "")
         inStr = inStr.Replace(vbCr, "")
