@@ -214,15 +214,7 @@ Public Class FrmCurrentRestore
 
     Private Sub lstBackups_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstBackups.SelectedIndexChanged
 
-        Dim FileName As String
-
-        If Me.lstBackups.SelectedIndex < 0 Then Exit Sub
-
-        ' Get the file name of the selected index
-        FileName = System.IO.Path.Combine(Me.lblBackupLoc.Text, Me.lstBackups.Text)
-
-        ' diplay the file date
-        Me.lblBackupDate.Text = System.IO.File.GetCreationTime(FileName).ToLongDateString & "  -  " & System.IO.File.GetCreationTime(FileName).ToShortTimeString
+        If Me.lstBackups.SelectedIndex >= 0 Then lstBackups_MouseDown(sender, Nothing)
 
     End Sub
 End Class
