@@ -468,10 +468,11 @@ Public Class USBDriverClass
             If DebugOn Then
                 ' Written directly rather than through DisplayDebug, so the 100-packet clear does
                 ' not apply; a call from the receive thread is passed to the UI thread.
+                Dim TxLine As String = vbCrLf & "TX:    " & CmdText & vbTab & HexString(CheckString)
                 If TxtUSBDebug.InvokeRequired Then
-                    TxtUSBDebug.BeginInvoke(New Action(Of String)(AddressOf TxtUSBDebug.AppendText), vbCrLf & "TX:    " & CmdText & vbTab & HexString(CheckString))
+                    TxtUSBDebug.BeginInvoke(New Action(Of String)(AddressOf TxtUSBDebug.AppendText), TxLine)
                 Else
-                    TxtUSBDebug.Text = TxtUSBDebug.Text & vbCrLf & "TX:    " & CmdText & vbTab & HexString(CheckString)
+                    TxtUSBDebug.Text = TxtUSBDebug.Text & TxLine
                 End If
             End If
         Catch ex As Exception
