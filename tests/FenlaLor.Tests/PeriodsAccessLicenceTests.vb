@@ -70,7 +70,7 @@ Public Class PeriodsAccessLicenceTests
         drv.Answer(DialogResult.No)
         drv.ClickMenu(main, "mnuExtract")
         Assert.Contains("The start date must be before the end date.", drv.Messages)
-        Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        Dim periodDb As String = LastWeekDb
         Assert.Equal(4L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblTransactions")))
         Assert.StartsWith("Pay Period:", main.Text)
 
@@ -82,6 +82,13 @@ Public Class PeriodsAccessLicenceTests
                                   End Sub)
         drv.ClickMenu(main, "mnuExtract")
     End Sub
+
+    ''' <summary>The tpData.mdb of last week's period folder, once extracted.</summary>
+    Private ReadOnly Property LastWeekDb As String
+        Get
+            Return Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        End Get
+    End Property
 
     ''' <summary>Starts the program and extracts last week, which opens that period.</summary>
     Private Sub StartAndExtractLastWeek()
@@ -112,7 +119,7 @@ Public Class PeriodsAccessLicenceTests
     <Fact>
     Public Sub ChangePastPeriodDates_CancelOnTheDates_KeepsTheDataThatWasOpen()
         StartAndExtractLastWeek()
-        Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        Dim periodDb As String = LastWeekDb
         ' Cancelled once with the past period open, once with the current data open; an IN punch follows each.
         For Each current As Boolean In New Boolean() {False, True}
             If current Then drv.ClickMenu(main, "mnuOpenCurrent")
@@ -193,7 +200,7 @@ Public Class PeriodsAccessLicenceTests
             StartDriver.Sql(db, "INSERT INTO tblAccessRights" & kind & " VALUES (1, 1, 1, 0)")
         Next
         StartAndExtractLastWeek()
-        Dim periodDb As String = Path.Combine(drv.Root, "Company", weekStart.ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(6).ToString("yyyy-MM-dd"), "tpData.mdb")
+        Dim periodDb As String = LastWeekDb
         For Each kind As String In New String() {"Company", "Department", "Location", "Shift"}
             Assert.Equal(1L, CLng(StartDriver.Sql(periodDb, "SELECT COUNT(*) FROM tblAccessRights" & kind)))
         Next
