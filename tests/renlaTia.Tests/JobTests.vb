@@ -171,6 +171,25 @@ Public Class JobTests
             Assert.Equal({0, 0}, counts.ToArray())
             Assert.Empty(p.Messages)
         End Using
+
+        ' First run: no backup folder stored at all.
+        Using p As New ProgramDriver()
+            Dim counts As New List(Of Integer)
+            p.StartLoggedIn()
+            p.OnForm(Of FrmPastBackup)(Sub(f)
+                                           counts.Add(ProgramDriver.Find(Of ListBox)(f, "lstBackups").Items.Count)
+                                           ProgramDriver.Find(Of Button)(f, "btnCancel").PerformClick()
+                                       End Sub)
+            p.ClickMain("btnBackupPast")
+            p.OnForm(Of FrmPastRestore)(Sub(f)
+                                            counts.Add(ProgramDriver.Find(Of ListBox)(f, "lstBackups").Items.Count)
+                                            ProgramDriver.Find(Of Button)(f, "btnClose").PerformClick()
+                                        End Sub)
+            p.ClickMain("btnRestorePast")
+
+            Assert.Equal({0, 0}, counts.ToArray())
+            Assert.Empty(p.Messages)
+        End Using
     End Sub
 
     <Fact>
