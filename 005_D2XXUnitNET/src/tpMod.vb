@@ -845,8 +845,9 @@ Public Module tpMod
 
 
     ''' <summary>
-    ''' Applies the 6th-day tiers to a whole DailyTotal when the week's worked days cover weekdays 1
-    ''' to 6 (Monday to Saturday), applied to row1, or 0 to 5 (Sunday to Friday), applied to row2,
+    ''' Applies the 6th-day tiers to a whole DailyTotal when the week's worked days cover its days 1
+    ''' to 6, counted from the WeekDefinition weekday as day 0 (Monday to Saturday in a week that
+    ''' starts on Sunday), applied to row1, or its days 0 to 5 (Sunday to Friday), applied to row2,
     ''' the day-end row before row1. Days are marked by weekday, not counted, so six worked days
     ''' that skip a weekday inside either range match neither check.
     ''' </summary>
@@ -929,7 +930,7 @@ Public Module tpMod
 
                         allWorked = True
                         For dayX = 1 To 6
-                            If DayIsWorked(dayX) = False Then
+                            If DayIsWorked((dayX + BeginWeekDayNumber) Mod 7) = False Then
                                 allWorked = False
                             End If
                         Next
@@ -961,7 +962,7 @@ Public Module tpMod
 
                         allWorked = True
                         For dayX = 0 To 5
-                            If DayIsWorked(dayX) = False Then
+                            If DayIsWorked((dayX + BeginWeekDayNumber) Mod 7) = False Then
                                 allWorked = False
                             End If
                         Next
@@ -1045,7 +1046,7 @@ Public Module tpMod
 
                     allWorked = True
                     For dayX = 1 To 6
-                        If DayIsWorked(dayX) = False Then
+                        If DayIsWorked((dayX + BeginWeekDayNumber) Mod 7) = False Then
                             allWorked = False
                         End If
                     Next
@@ -1077,7 +1078,7 @@ Public Module tpMod
 
                     allWorked = True
                     For dayX = 0 To 5
-                        If DayIsWorked(dayX) = False Then
+                        If DayIsWorked((dayX + BeginWeekDayNumber) Mod 7) = False Then
                             allWorked = False
                         End If
                     Next

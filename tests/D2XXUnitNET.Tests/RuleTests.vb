@@ -141,6 +141,39 @@ Public Class RuleTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A week that starts on Wednesday, worked Thursday to Tuesday for 10 hours a day, under an 8-hour
+    ''' 6th-day rule: the 2 hours over on the sixth day are overtime.
+    ''' </summary>
+    <Fact>
+    Public Sub SixthDayOvertimeFollowsAMidWeekWeekStart()
+        Dim dir As String = DriverHarness.MakeDataFolder(True, False)
+        DriverHarness.Execute(dir, "UPDATE tblCompany SET WeekDefinition = ? WHERE idxCompany = ?", 3, 1.0)
+        DriverHarness.Execute(dir, "UPDATE tblOvertime SET Rate1WeekEnable = ?, Rate16thDayEnable = ?, Rate16thDayHours = ? WHERE idxOvertime = ?", False, True, 480, 1.0)
+        Dim n As Integer = 0
+        For d As Integer = 4 To 9
+            For Each p As Object() In {New Object() {1, New Date(2024, 1, d, 8, 0, 0)}, New Object() {0, New Date(2024, 1, d, 18, 0, 0)}}
+                n += 1
+                DriverHarness.Execute(dir, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, TimeAmount, Deleted, NotCurrent, Ignore, " &
+                                      "ptrCompany, ptrShift, ptrDepartment, ptrLocation) VALUES (?, ?, ?, ?, ?, 1, 0, 0, 0, 0, 1, 1, 1, 1)", CDbl(n), DriverHarness.ProfileIdx, p(0), p(1), p(1))
+            Next
+        Next
+        Dim settings As D2XXUnit_NET.My.MySettings = D2XXUnit_NET.My.MySettings.Default
+        Dim saved As String = CStr(settings("tpDataConnectionString"))
+        settings("tpDataConnectionString") = DriverHarness.ConnectionString(dir, "tpData.mdb")
+        Try
+            Assert.True(tpMod.tpCalcProfile(DriverHarness.ProfileIdx))
+        Finally
+            settings("tpDataConnectionString") = saved
+        End Try
+        Using cn As New System.Data.OleDb.OleDbConnection(DriverHarness.ConnectionString(dir, "tpData.mdb"))
+            cn.Open()
+            Dim sixth As New DataTable
+            sixth.Load(New System.Data.OleDb.OleDbCommand("SELECT RegularTime, OT1 FROM tblTransactions WHERE idxTransaction = 12", cn).ExecuteReader())
+            Assert.Equal({480, 120}, {CInt(sixth.Rows(0)(0)), CInt(sixth.Rows(0)(1))})
+        End Using
+    End Sub
+
     ''' <summary>A record number past the end of the hours file gives an empty record instead of hanging.</summary>
     <Fact>
     Public Sub AccumulatedHoursPastTheEndOfTheFileReturns()
