@@ -61,7 +61,7 @@ Public Module tpASCIIFileMod
     End Function
 
     Function tpGetEmpRecByID(ByVal FileName As String, ByVal KeyPadID As Integer, ByRef RN As Integer) As tpEmployee_Rec
-        Dim Rec As String
+        Dim Rec As String = ""
 
         ' Fills the shared tblProfile table; rowProfile takes the first match and keeps its
         ' previous row when nothing matches.

@@ -184,4 +184,15 @@ Public Class RuleTests
         Assert.Equal(0, CInt(read.Result.Acc_Mins))
         Assert.Equal(300, CInt(tpASCIIFileMod.tpGetAccumulatedHours(f, 2).Acc_Mins))
     End Sub
+
+    ''' <summary>Looking an employee up by keypad ID loads the profile instead of throwing.</summary>
+    <Fact>
+    Public Sub EmployeeLookupByKeypadIDLoadsTheProfile()
+        Dim cn As Object = GetType(dstpDataTableAdapters.tblProfileTableAdapter).GetProperty("Connection", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(tpASCIIFileMod.taProfile, Nothing)
+        cn.ConnectionString = DriverHarness.ConnectionString(DriverHarness.Root, "tpData.mdb")
+        Dim rn As Integer
+        tpASCIIFileMod.tpGetEmpRecByID(DriverHarness.Root & "Employee.INT", CInt(DriverHarness.UserID), rn)
+        Assert.Equal(DriverHarness.NameDisplay, CStr(tpASCIIFileMod.rowProfile("NameDisplay")))
+        Assert.Equal(-1, rn)
+    End Sub
 End Class
