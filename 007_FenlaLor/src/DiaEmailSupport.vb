@@ -50,8 +50,6 @@ Public Class DiaEmailSupport
                 """mailto:" & to_address & "?subject=" & subject & "&body=" & body & """")
         Catch ex As System.Exception
             MsgBox("Couldn't start default email application" & vbCrLf & ex.Message)
-            Throw New System.Exception( _
-                "Couldn't start default email application" & ex.Message)
 
         End Try
     End Sub

@@ -62,6 +62,29 @@ Public Class HelpOpenerTests
     End Sub
 
     <Fact>
+    Public Sub SupportMail_WithoutAMailProgram_SaysSoAndTheDialogStaysOpen()
+        Dim bin As String = Path.Combine(Path.GetTempPath(), "noopener." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(bin)
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin)
+        Try
+            Using drv As New StartDriver
+                drv.Answer(DialogResult.OK)
+                drv.Run(Sub()
+                            Using dia As New DiaEmailSupport
+                                dia.Show()
+                                StartDriver.Find(Of Button)(dia, "Button1").PerformClick()
+                            End Using
+                        End Sub)
+                Assert.StartsWith("Couldn't start default email application", drv.Messages(0))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+            Directory.Delete(bin)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PayrollDownload_WithoutTheFolder_SaysNoExportProgramsAreInstalled()
         Using drv As New StartDriver
             renlaTia.ModRestore.tpAppPath.Root = StartDriver.AppFolder.TrimEnd("/"c)
