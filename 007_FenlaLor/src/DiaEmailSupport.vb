@@ -60,8 +60,6 @@ Public Class DiaEmailSupport
         Dim sMailSrv As New System.Net.Mail.SmtpClient
         Dim sMail As New System.Net.Mail.MailMessage
 
-        sMail.From = New System.Net.Mail.MailAddress(txtFrom.Text)
-        sMail.To.Add(txtTo.Text)
         sMail.Subject = "Subject"
         sMail.IsBodyHtml = False
         sMail.Body = txtBody.Text
@@ -81,6 +79,8 @@ Public Class DiaEmailSupport
         sMailSrv.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.Network
 
         Try 'Sending email.
+            sMail.From = New System.Net.Mail.MailAddress(txtFrom.Text)
+            sMail.To.Add(txtTo.Text)
             sMailSrv.Send(sMail)
         Catch ex As Exception
             MsgBox(ex.Message)

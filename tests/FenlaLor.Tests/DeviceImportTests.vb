@@ -333,4 +333,17 @@ Public Class DeviceImportTests
         Assert.Contains("The clock at the front door stopped.", mail)
     End Sub
 
+    <Fact>
+    Public Sub SupportRequestSecondButton_WithoutASender_SaysSoAndTheDialogStaysOpen()
+        drv.Answer(DialogResult.OK)
+        drv.Run(Sub()
+                    Using dia As New DiaEmailSupport
+                        dia.Show()
+                        StartDriver.Find(Of TextBox)(dia, "txtTo").Text = "support@example.com"
+                        StartDriver.Find(Of Button)(dia, "Button2").PerformClick()
+                    End Using
+                End Sub)
+        Assert.Single(drv.Messages)
+    End Sub
+
 End Class
