@@ -449,13 +449,21 @@ Partial Public Class FrmMain
         'rename the directory based on new dates returned
         Dim strDirectoryName As String = Format(dates(0), "yyyy-MM-dd") & " to " & Format(dates(1), "yyyy-MM-dd")
         Dim pathToRename As String = Path.GetDirectoryName(pastPeriodPath) & "\" & strDirectoryName
+        'another period already has a folder of these dates: change neither period
+        If Directory.Exists(pathToRename) AndAlso strDirectoryName <> strPeriodName Then
+            MsgBox(ml_string(1085, "Directory already exists."), MsgBoxStyle.Information)
+            My.Settings("ZalvaRexConnectionString") = defaultConnectString
+            My.Settings.Save()
+            UpdateTableAtapters()
+            Exit Sub
+        End If
         'update the connection and table adapters to use new period names
         Cursor.Current = Cursors.WaitCursor
         Me.Enabled = False
         taSystem.SetStartDate(dates(0))
         taSystem.SetEndDate(dates(1))
 
-        'check to see if directory already corresponds to any other period...
+        'check to see if directory already corresponds to this period's new dates...
         If Not Directory.Exists(pathToRename) Then
             'if rename directory name to the new selected dates
             Directory.CreateDirectory(pathToRename)

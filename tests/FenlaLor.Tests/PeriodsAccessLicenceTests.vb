@@ -117,6 +117,33 @@ Public Class PeriodsAccessLicenceTests
     End Sub
 
     <Fact>
+    Public Sub ChangePastPeriodDates_ToTheDatesOfAnotherPeriod_ChangesNeitherPeriod()
+        StartAndExtractLastWeek()
+        Dim periodDb As String = LastWeekDb
+        ' The week before is a period of its own.
+        Dim otherName As String = weekStart.AddDays(-7).ToString("yyyy-MM-dd") & " to " & weekStart.AddDays(-1).ToString("yyyy-MM-dd")
+        Dim otherDb As String = Path.Combine(drv.Root, "Company", otherName, "tpData.mdb")
+        Directory.CreateDirectory(Path.GetDirectoryName(otherDb))
+        File.Copy(periodDb, otherDb)
+        StartDriver.Sql(otherDb, "UPDATE tblSystem SET StartDatePeriod = @p0, EndDatePeriod = @p1", weekStart.AddDays(-7), weekStart.AddDays(-1))
+        drv.OnForm(Of DiaOpenPayPeriod)(Sub(f)
+                                            Dim periods As ComboBox = StartDriver.Find(Of ComboBox)(f, "cboxDates")
+                                            periods.SelectedIndex = periods.Items.IndexOf(Path.GetFileName(Path.GetDirectoryName(periodDb)))
+                                            StartDriver.Find(Of Button)(f, "btnOK").PerformClick()
+                                        End Sub)
+        drv.OnForm(Of SelectStartAndEndDates)(Sub(f)
+                                                  StartDriver.Find(Of DateTimePicker)(f, "dtpStart").Value = weekStart.AddDays(-7)
+                                                  StartDriver.Find(Of DateTimePicker)(f, "dtpEnd").Value = weekStart.AddDays(-1)
+                                                  StartDriver.Find(Of Button)(f, "OK_Button").PerformClick()
+                                              End Sub)
+        drv.Answer(DialogResult.OK)
+        drv.ClickMenu(main, "mnuChangePastPeriodDates")
+        Assert.Contains("Directory already exists.", drv.Messages)
+        Assert.Equal(weekStart, CDate(StartDriver.Sql(periodDb, "SELECT StartDatePeriod FROM tblSystem")).Date)
+        Assert.Equal(weekStart.AddDays(-7), CDate(StartDriver.Sql(otherDb, "SELECT StartDatePeriod FROM tblSystem")).Date)
+    End Sub
+
+    <Fact>
     Public Sub ChangePastPeriodDates_CancelOnTheDates_KeepsTheDataThatWasOpen()
         StartAndExtractLastWeek()
         Dim periodDb As String = LastWeekDb
