@@ -24,7 +24,7 @@ Public Class DeleteMultiTransactions
 
 
     ''' <summary>
-    ''' Returns only the ids that were kept with No or No to All, in the order they were shown.
+    ''' Returns only the ids that were kept with No or No to All, or that Yes to All failed to delete, in the order they were shown.
     ''' </summary>
     Public Function StartDeleteMultiTransactions() As Double()
         Me.ShowDialog()
@@ -153,6 +153,10 @@ Public Class DeleteMultiTransactions
                         'dont't calc Profile 
                 End Select
             Catch ex As Exception
+                'the transaction stays: returned as with No
+                Dim index As Integer = returnList.Length
+                ReDim Preserve returnList(index)
+                returnList(index) = listTransactions(i)
             End Try
         Next
         'Calc Profile
