@@ -848,8 +848,9 @@ Public Module tpMod
     ''' Applies the 6th-day tiers to a whole DailyTotal when the week's worked days cover its days 1
     ''' to 6, counted from the WeekDefinition weekday as day 0 (Monday to Saturday in a week that
     ''' starts on Sunday), applied to row1, or its days 0 to 5 (Sunday to Friday), applied to row2,
-    ''' the day-end row before row1. Days are marked by weekday, not counted, so six worked days
-    ''' that skip a weekday inside either range match neither check.
+    ''' the day-end row before row1, when day 6 was also worked, else to row1. Days are marked by
+    ''' weekday, not counted, so six worked days that skip a weekday inside either range match
+    ''' neither check.
     ''' </summary>
     Public Sub tpCalcOT6Days()  ' Daily Overtime for 6 Days Worked in Work Week
         If rowOT.Item("Rate16thDayEnable") Or rowOT.Item("Rate26thDayEnable") Or rowOT.Item("Rate36thDayEnable") Then
@@ -968,6 +969,7 @@ Public Module tpMod
                         Next
 
                         If allWorked = True Then
+                            If DayIsWorked((6 + BeginWeekDayNumber) Mod 7) = False Then row2 = row1
                             row2.Item("OT1") = 0
                             row2.Item("OT2") = 0
                             row2.Item("OT3") = 0
@@ -1084,6 +1086,7 @@ Public Module tpMod
                     Next
 
                     If allWorked = True Then
+                        If DayIsWorked((6 + BeginWeekDayNumber) Mod 7) = False Then row2 = row1
                         row2.Item("OT1") = 0
                         row2.Item("OT2") = 0
                         row2.Item("OT3") = 0

@@ -142,16 +142,19 @@ Public Class RuleTests
     End Sub
 
     ''' <summary>
-    ''' A week that starts on Wednesday, worked Thursday to Tuesday for 10 hours a day, under an 8-hour
-    ''' 6th-day rule: the 2 hours over on the sixth day are overtime.
+    ''' Six days worked for 10 hours a day under an 8-hour 6th-day rule: the 2 hours over on the sixth
+    ''' day, and not on the fifth, are overtime. Thursday to Tuesday in a week that starts on Wednesday;
+    ''' Sunday to Friday in a week that starts on Sunday.
     ''' </summary>
-    <Fact>
-    Public Sub SixthDayOvertimeFollowsAMidWeekWeekStart()
+    <Theory>
+    <InlineData(3, 4)>
+    <InlineData(0, 7)>
+    Public Sub SixthDayOvertimeFollowsTheWeekStart(ByVal weekDefinition As Integer, ByVal firstDay As Integer)
         Dim dir As String = DriverHarness.MakeDataFolder(True, False)
-        DriverHarness.Execute(dir, "UPDATE tblCompany SET WeekDefinition = ? WHERE idxCompany = ?", 3, 1.0)
+        DriverHarness.Execute(dir, "UPDATE tblCompany SET WeekDefinition = ? WHERE idxCompany = ?", weekDefinition, 1.0)
         DriverHarness.Execute(dir, "UPDATE tblOvertime SET Rate1WeekEnable = ?, Rate16thDayEnable = ?, Rate16thDayHours = ? WHERE idxOvertime = ?", False, True, 480, 1.0)
         Dim n As Integer = 0
-        For d As Integer = 4 To 9
+        For d As Integer = firstDay To firstDay + 5
             For Each p As Object() In {New Object() {1, New Date(2024, 1, d, 8, 0, 0)}, New Object() {0, New Date(2024, 1, d, 18, 0, 0)}}
                 n += 1
                 DriverHarness.Execute(dir, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, TimeAmount, Deleted, NotCurrent, Ignore, " &
@@ -168,9 +171,9 @@ Public Class RuleTests
         End Try
         Using cn As New System.Data.OleDb.OleDbConnection(DriverHarness.ConnectionString(dir, "tpData.mdb"))
             cn.Open()
-            Dim sixth As New DataTable
-            sixth.Load(New System.Data.OleDb.OleDbCommand("SELECT RegularTime, OT1 FROM tblTransactions WHERE idxTransaction = 12", cn).ExecuteReader())
-            Assert.Equal({480, 120}, {CInt(sixth.Rows(0)(0)), CInt(sixth.Rows(0)(1))})
+            Dim days As New DataTable
+            days.Load(New System.Data.OleDb.OleDbCommand("SELECT RegularTime, OT1 FROM tblTransactions WHERE idxTransaction IN (10, 12) ORDER BY idxTransaction", cn).ExecuteReader())
+            Assert.Equal({600, 0, 480, 120}, {CInt(days.Rows(0)(0)), CInt(days.Rows(0)(1)), CInt(days.Rows(1)(0)), CInt(days.Rows(1)(1))})
         End Using
     End Sub
 
