@@ -1,7 +1,7 @@
 Module tpConvert
 
 #Region "Structures and Contants"
-    Public Function tpConvert2xTo4x(ByVal FromDB As String, ByVal ToDB As String) As Boolean
+    Public Function tpConvert2xTo4x(ByVal FromDB As String, ByRef ToDB As String) As Boolean
         Dim CON As Boolean = True
         ' The checks stop at the first failure, so only one location's message is ever shown. The
         ' source is checked before the target.
@@ -31,7 +31,7 @@ Module tpConvert
             Return False
         End If
     End Function
-    Public Function tpCheckToLocation(ByVal DBLoc As String) As Boolean
+    Public Function tpCheckToLocation(ByRef DBLoc As String) As Boolean
         'Check the string passed for valid path
         If System.IO.Directory.Exists(DBLoc) Then
             ' Any three-character path, such as "C:\", is treated as a drive root.

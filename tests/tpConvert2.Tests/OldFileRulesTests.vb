@@ -46,4 +46,26 @@ Public Class OldFileRulesTests
             Directory.Delete(dir, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub NewLocation_AtADriveRoot_IsReplacedByTheTpDataFolderItCreates()
+        ' A three-character target counts as a drive root; "new" is one, relative to the current folder.
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "tpConvert2.Tests." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(dir, "old", "TA", "Trans"))
+        Directory.CreateDirectory(Path.Combine(dir, "new"))
+        Dim convert As Reflection.MethodInfo = GetType(tpConvert2.DiaProgress).Assembly.GetType("tpConvert2.tpConvert").GetMethod("tpConvert2xTo4x")
+        Dim cwd As String = Environment.CurrentDirectory
+        Dim driver As New DialogDriver
+        Try
+            Environment.CurrentDirectory = dir
+            Dim args() As Object = {Path.Combine(dir, "old"), "new"}
+            Assert.True(CBool(convert.Invoke(Nothing, args)))
+            Assert.Equal(Path.Combine("new", "tpData"), args(1))
+            Assert.True(Directory.Exists(Path.Combine(dir, "new", "tpData")))
+        Finally
+            Environment.CurrentDirectory = cwd
+            driver.Stop()
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Class
