@@ -1199,8 +1199,9 @@ Public Class FrmCalcTrans
     End Sub
 
     ''' <summary>
-    ''' Looks at blocks of seven days. If a block has day totals on every day from Monday to
-    ''' Saturday, the latest day-closing row is capped by the 6th-day limits. If Sunday to Friday
+    ''' Looks at blocks of seven days. If a block has day totals on every one of the week's days 1
+    ''' to 6, counted from the WeekDefinition day as day 0 (Monday to Saturday in a week that starts
+    ''' on Sunday), the latest day-closing row is capped by the 6th-day limits. If its days 0 to 5
     ''' are all covered, the row before it is capped too. The excess goes to OT1Total-OT3Total.
     ''' </summary>
     Public Sub tpCalcOT6Days(ByRef dtTrans As DataTable, ByVal rowOT As DataRow, ByVal rowCompany As DataRow)
@@ -1264,8 +1265,8 @@ Public Class FrmCalcTrans
                         End If
                         Dim bonusdays As Boolean = True
                         Dim i2 As Integer
-                        For i2 = 1 To 6 ' Monday - Saturday
-                            If Not CBool(WeekLog(i2)) Then
+                        For i2 = 1 To 6 ' the week's days 1 - 6 (Monday - Saturday in a week that starts on Sunday)
+                            If Not CBool(WeekLog((i2 + timeDef) Mod 7)) Then
                                 bonusdays = False
                             End If
                         Next
@@ -1292,8 +1293,8 @@ Public Class FrmCalcTrans
                             baseRow.Item("RegularTime") = RegularTime
                         End If
                         bonusdays = True
-                        For i2 = 0 To 5 ' Sunday - Friday
-                            If Not CBool(WeekLog(i2)) Then
+                        For i2 = 0 To 5 ' the week's days 0 - 5 (Sunday - Friday in a week that starts on Sunday)
+                            If Not CBool(WeekLog((i2 + timeDef) Mod 7)) Then
                                 bonusdays = False
                             End If
                         Next
@@ -1356,8 +1357,8 @@ Public Class FrmCalcTrans
                     Dim bonusdays As Boolean = True
                     Dim i2 As Integer
                     Dim RegularTime As Integer
-                    For i2 = 1 To 6 ' Monday - Saturday
-                        If Not CBool(WeekLog(i2)) Then
+                    For i2 = 1 To 6 ' the week's days 1 - 6 (Monday - Saturday in a week that starts on Sunday)
+                        If Not CBool(WeekLog((i2 + timeDef) Mod 7)) Then
                             bonusdays = False
                         End If
                     Next
@@ -1391,8 +1392,8 @@ Public Class FrmCalcTrans
                         End If
                         baseRow.Item("RegularTime") = RegularTime
                         bonusdays = True
-                        For i2 = 0 To 5 ' Sunday - Friday
-                            If Not CBool(WeekLog(i2)) Then
+                        For i2 = 0 To 5 ' the week's days 0 - 5 (Sunday - Friday in a week that starts on Sunday)
+                            If Not CBool(WeekLog((i2 + timeDef) Mod 7)) Then
                                 bonusdays = False
                             End If
                         Next
