@@ -402,8 +402,10 @@ Public Class DiaImportPrompt
 
                 End If
 
-                ' Files are archived whether they were imported or declined in the stats dialog.
-                ArchiveDataFile(tpFileName)
+                ' Files are archived whether they were imported or declined in the stats dialog. In AE
+                ' mode an imported file stays where it is while the file-store folder is missing, since
+                ' its rows cannot be written there.
+                If AE_F = False Or System.IO.Directory.Exists(tpSettings.FileStorePath) = True Then ArchiveDataFile(tpFileName)
 
             Else
 
@@ -432,8 +434,8 @@ Public Class DiaImportPrompt
                        "      " & tpSettings.FileStorePath & vbCrLf & vbCrLf & _
                        "does not exist!" & vbCrLf & vbCrLf & _
                        "Check location setup under 'File --> Settings", MsgBoxStyle.Exclamation)
-                ' Leaving here discards tpData although the files are already archived, and no
-                ' profile is recalculated.
+                ' Leaving here discards tpData and recalculates no profile; the imported files were
+                ' left in place above, so they can be imported again once the folder is set.
                 Exit Sub
             End If
 

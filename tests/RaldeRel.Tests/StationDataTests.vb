@@ -119,6 +119,28 @@ Public Class StationDataTests
     End Sub
 
     <Fact>
+    Public Sub ImportPunches_InAEMode_WithNoStoreFolder_KeepsTheDataFile()
+        TestData.Reset()
+        TestData.AddStation("Front Door      ", "2830-00001")
+        File.Copy(TestData.Root & "Network.mdb", TestData.Root & "AE.mdb")
+        TestData.Execute("AE.mdb", "CREATE TABLE tblLookUp (iButton TEXT(16), TaskID TEXT(10), AEId INTEGER, Transfer YESNO)")
+        TestData.Execute("AE.mdb", "INSERT INTO tblLookUp (iButton, TaskID, AEId, Transfer) VALUES (?, ?, ?, ?)", "0000012345AB", "T7", 5, True)
+        Directory.SetCurrentDirectory(TestData.Root)
+        norviVexMod.AE_F = True
+        Dim dataFile As String = TestData.Usb & "X0000101.DAT"
+        File.WriteAllText(dataFile, Header & "15011508300000012345AB" & vbCrLf)
+        norviVexMod.Records = New String() {dataFile}
+        Dim drv As New ModalDriver
+        drv.On("DiaImportPrompt", Sub(f) ModalDriver.Click(f, "BtnImport"))
+        drv.On("DiaFileStats", Sub(f) ModalDriver.Click(f, "BtnContinue"))
+        drv.Run(Sub() Call New DiaImportPrompt().ShowDialog())
+        norviVexMod.AE_F = False
+
+        Assert.StartsWith("The Directory:", drv.Messages.Single())
+        Assert.True(File.Exists(dataFile))
+    End Sub
+
+    <Fact>
     Public Sub ImportPunches_GoesOnPastAShortLineAndADeclinedFile_AndKeepsOrphansPerFile()
         TestData.Reset()
         AddProfile()
