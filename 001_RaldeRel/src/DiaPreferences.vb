@@ -159,10 +159,9 @@ Public Class DiaPreferences
             ' On failure the dialog stays open so the settings can be corrected.
             Exit Sub
         End Try
-        ' After a successful test the dialog closes as OK, but the typed values are not copied
-        ' into tpSettings here.
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Close()
+        ' After a successful test the dialog closes as OK through the OK path, which saves the
+        ' typed values.
+        OK_Button_Click(sender, e)
 
 
     End Sub

@@ -305,6 +305,11 @@ Public Class StationDataTests
         drv.Run(Sub() Call New DiaPreferences().ShowDialog())
         Assert.Equal("Email was sent successfully!", drv.Messages.Single())
         Assert.Contains("Subject: Test", smtp.Received.Single())
+        'The dialog closed as OK after the test mail, so what was typed is saved.
+        Using reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Key)
+            Assert.Equal("127.0.0.1", reg.GetValue("EmailSMTP"))
+            Assert.Equal("Transfer", reg.GetValue("DataMethod"))
+        End Using
 
         drv = New ModalDriver
         drv.On("DiaPreferences", Sub(f)
