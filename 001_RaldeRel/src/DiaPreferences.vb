@@ -136,21 +136,21 @@ Public Class DiaPreferences
         ' Load connection settings
         SmtpMail.Credentials = nwc
         ' The port must be numeric and the To and From addresses well formed. These conversions
-        ' happen before the Try, which guards only the send.
-        SmtpMail.Port = TxtPort.Text
-        SmtpMail.Host = TxtSMTP.Text
-        SmtpMail.EnableSsl = ChkSSL.Checked
-
-        ' Prepare mail content
-        Dim MailMsg As New System.Net.Mail.MailMessage
-        MailMsg.To.Clear()
-        MailMsg.To.Add(New System.Net.Mail.MailAddress(TxtTo.Text))
-        MailMsg.From = New System.Net.Mail.MailAddress(TxtFrom.Text)
-        MailMsg.Subject = TxtSubject.Text
-
-
-        ' Send out mail
+        ' happen inside the Try, so a bad value shows the same error as a failed send.
         Try
+            SmtpMail.Port = TxtPort.Text
+            SmtpMail.Host = TxtSMTP.Text
+            SmtpMail.EnableSsl = ChkSSL.Checked
+
+            ' Prepare mail content
+            Dim MailMsg As New System.Net.Mail.MailMessage
+            MailMsg.To.Clear()
+            MailMsg.To.Add(New System.Net.Mail.MailAddress(TxtTo.Text))
+            MailMsg.From = New System.Net.Mail.MailAddress(TxtFrom.Text)
+            MailMsg.Subject = TxtSubject.Text
+
+
+            ' Send out mail
             MailMsg.Body = TxtBody.Text
             SmtpMail.Send(MailMsg)
             MsgBox("Email was sent successfully!", MsgBoxStyle.Information)

@@ -328,6 +328,26 @@ Public Class StationDataTests
     End Sub
 
     <Fact>
+    Public Sub Preferences_TestMailWithABadPortOrAddress_ShowsTheError()
+        TestData.Reset()
+        Dim drv As New ModalDriver
+        drv.On("DiaPreferences", Sub(f)
+                                     Dim d = CType(f, DiaPreferences)
+                                     Try
+                                         d.TxtPort.Text = "x"
+                                         ModalDriver.Click(f, "BtnSend")
+                                         d.TxtPort.Text = "25"
+                                         d.TxtTo.Text = ""
+                                         ModalDriver.Click(f, "BtnSend")
+                                     Finally
+                                         ModalDriver.Click(f, "Cancel_Button")
+                                     End Try
+                                 End Sub)
+        drv.Run(Sub() Call New DiaPreferences().ShowDialog())
+        Assert.Equal(New String() {"Error Sending Email", "Error Sending Email"}, drv.Messages.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub HelpDialogs_ExplainDaylightSaving_ShowTheAboutBox_AndWriteTheProductionSetup()
         TestData.Reset()
         Dim explained As String = ""
