@@ -12,26 +12,26 @@ Public Class DiaEmailData
 
         Dim SMTP = New SmtpClient
 
-        SMTP.Host = tpSettings.EmailSMTP
-        SMTP.Credentials = New Net.NetworkCredential(tpSettings.EmailUserName, tpSettings.EmailPassword)
-        SMTP.Port = tpSettings.EmailPort
-        SMTP.EnableSsl = tpSettings.EmailSSLEnabled
-
-        Dim MyMessage = New MailMessage
-
-        MyMessage.To.Clear()
-        ' Address parsing throws on empty or malformed text, and it runs before the Try below.
-        MyMessage.To.Add(New MailAddress(TxtTo.Text))
-        MyMessage.From = New MailAddress(TxtFrom.Text)
-        MyMessage.Subject = TxtSubject.Text
-
-        ' Each checked item is a full path from GetFiles, and Attachment opens that file.
-        For i = 0 To ChkLstFiles.CheckedItems.Count - 1
-            [cstr] = ChkLstFiles.CheckedItems(i)
-            MyMessage.Attachments.Add(New Attachment([cstr]))
-        Next
-
         Try
+            SMTP.Host = tpSettings.EmailSMTP
+            SMTP.Credentials = New Net.NetworkCredential(tpSettings.EmailUserName, tpSettings.EmailPassword)
+            SMTP.Port = tpSettings.EmailPort
+            SMTP.EnableSsl = tpSettings.EmailSSLEnabled
+
+            Dim MyMessage = New MailMessage
+
+            MyMessage.To.Clear()
+            ' Address parsing throws on empty or malformed text; inside the Try that shows the error.
+            MyMessage.To.Add(New MailAddress(TxtTo.Text))
+            MyMessage.From = New MailAddress(TxtFrom.Text)
+            MyMessage.Subject = TxtSubject.Text
+
+            ' Each checked item is a full path from GetFiles, and Attachment opens that file.
+            For i = 0 To ChkLstFiles.CheckedItems.Count - 1
+                [cstr] = ChkLstFiles.CheckedItems(i)
+                MyMessage.Attachments.Add(New Attachment([cstr]))
+            Next
+
             MyMessage.Body = TxtBody.Text
             SMTP.Send(MyMessage)
             MsgBox("Email was sent successfully!", MsgBoxStyle.Information)

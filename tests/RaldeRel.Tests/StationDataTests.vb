@@ -227,6 +227,27 @@ Public Class StationDataTests
     End Sub
 
     <Fact>
+    Public Sub EmailData_WithABadPortOrAnEmptyRecipient_ShowsTheError()
+        TestData.Reset()
+        With norviVexMod.tpSettings
+            .EmailSMTP = " " : .EmailPort = "x" : .EmailTo = "office@example.com" : .EmailFrom = "clock@example.com"
+        End With
+        Dim drv As New ModalDriver
+        drv.On("DiaEmailData", Sub(f)
+                                   Try
+                                       ModalDriver.Click(f, "OK_Button")
+                                       norviVexMod.tpSettings.EmailPort = "25"
+                                       CType(f, DiaEmailData).TxtTo.Text = " "
+                                       ModalDriver.Click(f, "OK_Button")
+                                   Finally
+                                       ModalDriver.Click(f, "Cancel_Button")
+                                   End Try
+                               End Sub)
+        drv.Run(Sub() Call New DiaEmailData().ShowDialog())
+        Assert.Equal(New String() {"Error Sending Email", "Error Sending Email"}, drv.Messages.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub StationCommands_WriteTheirCommandFiles_AndUpdateTable2830()
         TestData.Reset()
         norviVexMod.StnIndex = TestData.AddStation("Front Door", "2830-00001")
