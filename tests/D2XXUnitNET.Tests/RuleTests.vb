@@ -108,16 +108,10 @@ Public Class RuleTests
         Assert.Equal({400, 600, 200, 0}, {regTime, ot1, ot2, ot3})
     End Sub
 
-    ''' <summary>
-    ''' A 10-hour Sunday under an 8-hour Sunday overtime rule: the 2 hours of overtime reach the
-    ''' profile's totals row and the week's totals on its last row.
-    ''' </summary>
-    <Fact>
-    Public Sub SundayOvertimeIsCountedInTheTotals()
-        Dim dir As String = DriverHarness.MakeDataFolder(True, False)
-        DriverHarness.Execute(dir, "UPDATE tblOvertime SET Rate1SunEnable = ?, Rate1SunHours = ? WHERE idxOvertime = ?", True, 480, 1.0)
+    ''' <summary>Stores the (Status, time) punches, numbered from 1, for the harness profile in dir and totals them.</summary>
+    Private Shared Sub CalcPunches(ByVal dir As String, ByVal punches As IEnumerable(Of Object()))
         Dim n As Integer = 0
-        For Each p As Object() In {New Object() {1, #1/7/2024 8:00:00 AM#}, New Object() {0, #1/7/2024 6:00:00 PM#}}
+        For Each p As Object() In punches
             n += 1
             DriverHarness.Execute(dir, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, TimeAmount, Deleted, NotCurrent, Ignore, " &
                                   "ptrCompany, ptrShift, ptrDepartment, ptrLocation) VALUES (?, ?, ?, ?, ?, 1, 0, 0, 0, 0, 1, 1, 1, 1)", CDbl(n), DriverHarness.ProfileIdx, p(0), p(1), p(1))
@@ -130,6 +124,17 @@ Public Class RuleTests
         Finally
             settings("tpDataConnectionString") = saved
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A 10-hour Sunday under an 8-hour Sunday overtime rule: the 2 hours of overtime reach the
+    ''' profile's totals row and the week's totals on its last row.
+    ''' </summary>
+    <Fact>
+    Public Sub SundayOvertimeIsCountedInTheTotals()
+        Dim dir As String = DriverHarness.MakeDataFolder(True, False)
+        DriverHarness.Execute(dir, "UPDATE tblOvertime SET Rate1SunEnable = ?, Rate1SunHours = ? WHERE idxOvertime = ?", True, 480, 1.0)
+        CalcPunches(dir, {New Object() {1, #1/7/2024 8:00:00 AM#}, New Object() {0, #1/7/2024 6:00:00 PM#}})
         Using cn As New System.Data.OleDb.OleDbConnection(DriverHarness.ConnectionString(dir, "tpData.mdb"))
             cn.Open()
             Dim totals As New DataTable
@@ -153,22 +158,12 @@ Public Class RuleTests
         Dim dir As String = DriverHarness.MakeDataFolder(True, False)
         DriverHarness.Execute(dir, "UPDATE tblCompany SET WeekDefinition = ? WHERE idxCompany = ?", weekDefinition, 1.0)
         DriverHarness.Execute(dir, "UPDATE tblOvertime SET Rate1WeekEnable = ?, Rate16thDayEnable = ?, Rate16thDayHours = ? WHERE idxOvertime = ?", False, True, 480, 1.0)
-        Dim n As Integer = 0
+        Dim punches As New List(Of Object())
         For d As Integer = firstDay To firstDay + 5
-            For Each p As Object() In {New Object() {1, New Date(2024, 1, d, 8, 0, 0)}, New Object() {0, New Date(2024, 1, d, 18, 0, 0)}}
-                n += 1
-                DriverHarness.Execute(dir, "INSERT INTO tblTransactions (idxTransaction, ptrProfile, Status, TransDate, CalcAsTransDate, TransType, TimeAmount, Deleted, NotCurrent, Ignore, " &
-                                      "ptrCompany, ptrShift, ptrDepartment, ptrLocation) VALUES (?, ?, ?, ?, ?, 1, 0, 0, 0, 0, 1, 1, 1, 1)", CDbl(n), DriverHarness.ProfileIdx, p(0), p(1), p(1))
-            Next
+            punches.Add({1, New Date(2024, 1, d, 8, 0, 0)})
+            punches.Add({0, New Date(2024, 1, d, 18, 0, 0)})
         Next
-        Dim settings As D2XXUnit_NET.My.MySettings = D2XXUnit_NET.My.MySettings.Default
-        Dim saved As String = CStr(settings("tpDataConnectionString"))
-        settings("tpDataConnectionString") = DriverHarness.ConnectionString(dir, "tpData.mdb")
-        Try
-            Assert.True(tpMod.tpCalcProfile(DriverHarness.ProfileIdx))
-        Finally
-            settings("tpDataConnectionString") = saved
-        End Try
+        CalcPunches(dir, punches)
         Using cn As New System.Data.OleDb.OleDbConnection(DriverHarness.ConnectionString(dir, "tpData.mdb"))
             cn.Open()
             Dim days As New DataTable
